@@ -1,0 +1,4 @@
+Partial Class Stats
+    Inherits Telerik.WinControls.UI.RadForm
+
+End Class

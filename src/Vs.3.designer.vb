@@ -1,0 +1,4 @@
+Partial Class Vs
+    Inherits Telerik.WinControls.UI.RadForm
+
+End Class
