@@ -127,7 +127,7 @@ Public Class next_games_frm
         Dim matcha As String = String.Empty
         Dim lä As WebClient = New WebClient
         ' Year, month and day are not zero-padded, for example "month=3&day=5".
-        tekstas = "http://www.betexplorer.com/next/soccer/?year=" & Year(dd1) & "&month=" & Month(dd1) & "&day=" & Day(dd1) & "&sortby=1"
+        tekstas = "http://www.betexplorer.com/next/soccer/?year=" & Year(dd1) & "&month=" & Month(dd1) & "&day=" & DateAndTime.Day(dd1) & "&sortby=1"
         matcha = tekstas.Substring(tekstas.LastIndexOf("/") + 1)
         lä.DownloadFile(tekstas, "C:\sport-analyzer\database.txt")
         ' These locals live outside the loop. A "league-title" line sets league for every
