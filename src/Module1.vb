@@ -7,23 +7,11 @@ Module Module1
    ''' Nothing.
    ''' </summary>
    Public Function pasikartoja()
-        Dim retvalulu As Integer = 0
-        Dim retvaluw As Integer = 0
-        Dim retvalul As Integer = 0
-        Dim retvalud As Integer = 0
-        Dim retvalud_nois As Integer = 0
-        Dim retvalud_nodr As Integer = 0
-        Dim count_o As Integer = 0
-        Dim count_u As Integer = 0
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
         Dim rdr, rdr2, rdr3 As OleDbDataReader
         Dim returnValue As Integer
         Dim sql As String
-        Dim goal_a_plus As Integer = 0
-        Dim goal_a_minus As Integer = 0
-        Dim goal_b_plus As Integer = 0
-        Dim goal_b_minus As Integer = 0
         Dim eil_nr2 As Integer = 0
 
 
@@ -39,6 +27,18 @@ Module Module1
         cmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
+            Dim retvalulu As Integer = 0
+            Dim retvaluw As Integer = 0
+            Dim retvalul As Integer = 0
+            Dim retvalud As Integer = 0
+            Dim retvalud_nois As Integer = 0
+            Dim retvalud_nodr As Integer = 0
+            Dim count_o As Integer = 0
+            Dim count_u As Integer = 0
+            Dim goal_a_plus As Integer = 0
+            Dim goal_a_minus As Integer = 0
+            Dim goal_b_plus As Integer = 0
+            Dim goal_b_minus As Integer = 0
             eil_nr2 = eil_nr2 + 1
 
             ' There is no WHERE clause, so every row of filtr gets this team's name. It is written
@@ -54,9 +54,10 @@ Module Module1
             Do While rdr3.Read = True
 
 
-                ' Each counter grows while its condition holds and drops to zero as soon as it
-                ' fails. After the loop it holds the length of the run at the end of the rows, in
-                ' the order the query returns them, so the query's sort order decides which run
+                ' Each counter starts at 0 for each team (its Dim is inside the team loop), grows while
+                ' its condition holds and drops to zero as soon as it fails. After the loop it holds
+                ' the length of this team's run at the end of the rows, in the order the query returns
+                ' them, so the query's sort order decides which run
                 ' counts as current. Example: field 12 reading 1, 3, 3, 0, 3, 3 leaves retvalulu
                 ' at 2, retvalul at 0, retvalud at 0 and retvalud_nodr at 2.
                 If rdr3(12) = 3 Then retvalulu = retvalulu + 1 Else retvalulu = 0
@@ -106,23 +107,11 @@ Module Module1
     ''' rows are replaced by home-only runs.
     ''' </summary>
     Public Function pasikartoja_namuos()
-        Dim retvalulu As Integer = 0
-        Dim retvaluw As Integer = 0
-        Dim retvalul As Integer = 0
-        Dim retvalud As Integer = 0
-        Dim retvalud_nois As Integer = 0
-        Dim retvalud_nodr As Integer = 0
-        Dim count_o As Integer = 0
-        Dim count_u As Integer = 0
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
         Dim rdr, rdr2, rdr3 As OleDbDataReader
         Dim returnValue As Integer
         Dim sql As String
-        Dim goal_a_plus As Integer = 0
-        Dim goal_a_minus As Integer = 0
-        Dim goal_b_plus As Integer = 0
-        Dim goal_b_minus As Integer = 0
         Dim eil_nr2 As Integer = 0
 
 
@@ -136,6 +125,18 @@ Module Module1
         cmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
+            Dim retvalulu As Integer = 0
+            Dim retvaluw As Integer = 0
+            Dim retvalul As Integer = 0
+            Dim retvalud As Integer = 0
+            Dim retvalud_nois As Integer = 0
+            Dim retvalud_nodr As Integer = 0
+            Dim count_o As Integer = 0
+            Dim count_u As Integer = 0
+            Dim goal_a_plus As Integer = 0
+            Dim goal_a_minus As Integer = 0
+            Dim goal_b_plus As Integer = 0
+            Dim goal_b_minus As Integer = 0
             eil_nr2 = eil_nr2 + 1
 
             sql = "UPDATE filtr SET filtr.streak_team = ?"
@@ -186,23 +187,11 @@ Module Module1
     ''' runs.
     ''' </summary>
     Public Function pasikartoja_isvykoje()
-        Dim retvalulu As Integer = 0
-        Dim retvaluw As Integer = 0
-        Dim retvalul As Integer = 0
-        Dim retvalud As Integer = 0
-        Dim retvalud_nois As Integer = 0
-        Dim retvalud_nodr As Integer = 0
-        Dim count_o As Integer = 0
-        Dim count_u As Integer = 0
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
         Dim rdr, rdr2, rdr3 As OleDbDataReader
         Dim returnValue As Integer
         Dim sql As String
-        Dim goal_a_plus As Integer = 0
-        Dim goal_a_minus As Integer = 0
-        Dim goal_b_plus As Integer = 0
-        Dim goal_b_minus As Integer = 0
         Dim eil_nr2 As Integer = 0
 
 
@@ -216,6 +205,18 @@ Module Module1
         cmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
+            Dim retvalulu As Integer = 0
+            Dim retvaluw As Integer = 0
+            Dim retvalul As Integer = 0
+            Dim retvalud As Integer = 0
+            Dim retvalud_nois As Integer = 0
+            Dim retvalud_nodr As Integer = 0
+            Dim count_o As Integer = 0
+            Dim count_u As Integer = 0
+            Dim goal_a_plus As Integer = 0
+            Dim goal_a_minus As Integer = 0
+            Dim goal_b_plus As Integer = 0
+            Dim goal_b_minus As Integer = 0
             eil_nr2 = eil_nr2 + 1
 
             sql = "UPDATE filtr SET filtr.streak_team = ?"

@@ -12,19 +12,6 @@ Module Module2
         Dim oDR2 As OleDbDataReader
         Dim oDR3 As OleDbDataReader
         Dim sqlstr, text1 As String
-        Dim over25sum As Integer = 0
-        Dim under25sum As Integer = 0
-        Dim over25suml As Integer = 0
-        Dim over25sumr As Integer = 0
-        Dim c9sum As Integer = 0
-        Dim c8sum As Integer = 0
-        Dim r7sum As Integer = 0
-        Dim l8sum As Integer = 0
-
-        Dim i_goal As Integer = 0
-        Dim i_nogoal As Integer = 0
-        Dim i_goal_b As Integer = 0
-        Dim i_nogoal_b As Integer = 0
 
         Dim ians1 As Integer
         Dim iansn As Integer
@@ -46,6 +33,19 @@ Module Module2
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
+            Dim over25sum As Integer = 0
+            Dim under25sum As Integer = 0
+            Dim over25suml As Integer = 0
+            Dim over25sumr As Integer = 0
+            Dim c9sum As Integer = 0
+            Dim c8sum As Integer = 0
+            Dim r7sum As Integer = 0
+            Dim l8sum As Integer = 0
+
+            Dim i_goal As Integer = 0
+            Dim i_nogoal As Integer = 0
+            Dim i_goal_b As Integer = 0
+            Dim i_nogoal_b As Integer = 0
             i_total = i_total + 1
             ' There is no WHERE clause, so every row of filtr gets this team name. It is set
             ' before ztreaks_ is opened for this team.
@@ -55,9 +55,10 @@ Module Module2
             iansn = oCmd.ExecuteNonQuery()
             oCmd = New OleDbCommand("SELECT [ztreaks_].* FROM [ztreaks_]", oCon)
             oDR3 = oCmd.ExecuteReader
-            ' Each counter grows while its condition holds and resets to 0 otherwise. Its final
-            ' value is therefore the length of the run at the end of ztreaks_, in the order the
-            ' query returns rows, not a total. Example: codes 0, 3, 3 leave over25sum at 2.
+            ' Each counter starts at 0 for each team (its Dim is inside the team loop), grows while
+            ' its condition holds and resets to 0 otherwise. Its final value is therefore the length
+            ' of this team's run at the end of ztreaks_, in the order the query returns rows, not a
+            ' total. Example: codes 0, 3, 3 leave over25sum at 2.
             Do While oDR3.Read
                 ' The tests come in pairs (= 3 and <> 3, = 1 and <> 1, = 0 and <> 0) that together
                 ' cover every row. After any row exactly one counter of each pair is nonzero.
@@ -166,19 +167,6 @@ Module Module2
         Dim oDR2 As OleDbDataReader
         Dim oDR3 As OleDbDataReader
         Dim sqlstr, text1 As String
-        Dim over25sum As Integer = 0
-        Dim under25sum As Integer = 0
-        Dim over25suml As Integer = 0
-        Dim over25sumr As Integer = 0
-        Dim c9sum As Integer = 0
-        Dim c8sum As Integer = 0
-        Dim r7sum As Integer = 0
-        Dim l8sum As Integer = 0
-
-        Dim i_goal As Integer = 0
-        Dim i_nogoal As Integer = 0
-        Dim i_goal_b As Integer = 0
-        Dim i_nogoal_b As Integer = 0
 
         Dim ians1 As Integer
         Dim iansn As Integer
@@ -200,6 +188,19 @@ Module Module2
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
+            Dim over25sum As Integer = 0
+            Dim under25sum As Integer = 0
+            Dim over25suml As Integer = 0
+            Dim over25sumr As Integer = 0
+            Dim c9sum As Integer = 0
+            Dim c8sum As Integer = 0
+            Dim r7sum As Integer = 0
+            Dim l8sum As Integer = 0
+
+            Dim i_goal As Integer = 0
+            Dim i_nogoal As Integer = 0
+            Dim i_goal_b As Integer = 0
+            Dim i_nogoal_b As Integer = 0
             i_total = i_total + 1
             sqlstr = "UPDATE filtr SET filtr.streak_team = ?"
             oCmd = New OleDbCommand(sqlstr, oCon)
@@ -304,19 +305,6 @@ Module Module2
         Dim oDR2 As OleDbDataReader
         Dim oDR3 As OleDbDataReader
         Dim sqlstr, text1 As String
-        Dim over25sum As Integer = 0
-        Dim under25sum As Integer = 0
-        Dim over25suml As Integer = 0
-        Dim over25sumr As Integer = 0
-        Dim c9sum As Integer = 0
-        Dim c8sum As Integer = 0
-        Dim r7sum As Integer = 0
-        Dim l8sum As Integer = 0
-
-        Dim i_goal As Integer = 0
-        Dim i_nogoal As Integer = 0
-        Dim i_goal_b As Integer = 0
-        Dim i_nogoal_b As Integer = 0
 
         Dim ians1 As Integer
         Dim iansn As Integer
@@ -338,6 +326,19 @@ Module Module2
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
+            Dim over25sum As Integer = 0
+            Dim under25sum As Integer = 0
+            Dim over25suml As Integer = 0
+            Dim over25sumr As Integer = 0
+            Dim c9sum As Integer = 0
+            Dim c8sum As Integer = 0
+            Dim r7sum As Integer = 0
+            Dim l8sum As Integer = 0
+
+            Dim i_goal As Integer = 0
+            Dim i_nogoal As Integer = 0
+            Dim i_goal_b As Integer = 0
+            Dim i_nogoal_b As Integer = 0
             i_total = i_total + 1
             sqlstr = "UPDATE filtr SET filtr.streak_team = ?"
             oCmd = New OleDbCommand(sqlstr, oCon)

@@ -65,7 +65,8 @@ Public MustInherit Class JobTest
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If f.Modal Then
-                                           text = String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & f.Text
+                                           ' Mono's message box draws its text, which it keeps in a private field.
+                                           text = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
                                            f.Close()
                                        End If
                                    Next

@@ -170,7 +170,7 @@ Namespace Global.System.Data.OleDb
             If m.Success Then
                 Dim source = Columns(m.Groups(2).Value)
                 Dim common = Columns(m.Groups(1).Value).Where(Function(c) source.Contains(c, StringComparer.OrdinalIgnoreCase)).ToList()
-                sql = "INSERT INTO " & m.Groups(1).Value & " ([" & String.Join("], [", common) & "]) SELECT " &
+                If common.Count > 0 Then sql = "INSERT INTO " & m.Groups(1).Value & " ([" & String.Join("], [", common) & "]) SELECT " &
                     String.Join(", ", common.Select(Function(c) m.Groups(2).Value & ".[" & c & "]")) & m.Groups(3).Value
             End If
             Return sql

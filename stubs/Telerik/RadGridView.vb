@@ -397,7 +397,8 @@ Namespace Global.Telerik.WinControls.UI
         ' An AutoSize grid is as large as its visible columns and rows.
         Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
             If Not AutoSize Then Return MyBase.GetPreferredSize(proposedSize)
-            Return New Size(Columns.GetColumnsWidth(DataGridViewElementStates.Visible) + If(RowHeadersVisible, RowHeadersWidth, 0) + 2,
+            ' Mono's GetColumnsWidth counts no column as visible, so the widths are summed here.
+            Return New Size(Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Sum(Function(c) c.Width) + If(RowHeadersVisible, RowHeadersWidth, 0) + 2,
                             Rows.GetRowsHeight(DataGridViewElementStates.Visible) + If(ColumnHeadersVisible, ColumnHeadersHeight, 0) + 2)
         End Function
 
