@@ -218,18 +218,18 @@ Public Class Chess
             ' score. For "2:1" that is "2" and "1", and a draw "1:1" gives "1" and "1". The check
             ' on Left(..., 1) keeps an empty cell out of the draw branch, since two empty sides
             ' would otherwise count as equal.
-            If Replace(Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 1).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 1).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -243,18 +243,18 @@ Public Class Chess
             ' From this block on, Left takes a length equal to the column number instead of 1. Any
             ' positive length still yields "" only for an empty cell, so the draw test works the
             ' same as in column "1".
-            If Replace(Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -263,18 +263,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "3" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 3).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 3).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -283,18 +283,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "4" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 4).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 4).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -303,18 +303,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "5" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 5).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 5).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -323,18 +323,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "6" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 6).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 6).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -343,18 +343,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "7" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 7).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 7).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -363,18 +363,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "8" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 8).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 8).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -383,18 +383,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "9" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 9).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 9).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -403,18 +403,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "10" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 10).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 10).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -423,18 +423,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "11" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 11).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 11).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -443,18 +443,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "12" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 12).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 12).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -463,18 +463,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "13" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 13).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 13).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -483,18 +483,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "14" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 14).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 14).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -503,18 +503,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "15" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 15).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 15).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -524,18 +524,18 @@ Public Class Chess
 
 
         If column.FieldName = "16" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 16).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 16).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -544,18 +544,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "17" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 17).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 17).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -564,18 +564,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "18" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 18).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 18).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -584,18 +584,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "19" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 19).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 19).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -604,18 +604,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "20" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 20).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 20).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -624,18 +624,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "21" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 21).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 21).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -644,18 +644,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "22" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 22).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 22).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -664,18 +664,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "23" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 23).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 23).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -684,18 +684,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "24" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 24).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 24).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -704,18 +704,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "25" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 25).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 25).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -724,18 +724,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "26" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 26).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 26).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -744,18 +744,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "27" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 27).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 27).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -764,18 +764,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "28" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 28).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 28).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -784,18 +784,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "29" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 29).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 29).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -805,18 +805,18 @@ Public Class Chess
 
 
         If column.FieldName = "30" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 30).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 30).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -825,18 +825,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "31" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 31).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 31).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -847,18 +847,18 @@ Public Class Chess
         ' This is the last column handled. A grid with more than 32 team columns shows the extra
         ' results as plain text.
         If column.FieldName = "32" Then
-            If Replace(Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") = Replace(Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") And Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 32).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 32).ToString <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") > Replace(Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") < Replace(Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False

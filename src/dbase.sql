@@ -399,3 +399,26 @@ CREATE VIEW "q-prognoz_total" AS
 SELECT COUNT(A) AS total, TOTAL(A = 1) AS wins, TOTAL(A = 0) AS lost, TOTAL(CASE WHEN A IS NOT NULL THEN units END) AS stake, ROUND(TOTAL(pelnas), 2) AS profit,
   IFNULL(ROUND(100 * TOTAL(pelnas) / SUM(CASE WHEN A IS NOT NULL THEN units END), 2), 0) AS yield, IFNULL(ROUND(100 * TOTAL(A = 1) / COUNT(A), 2), 0) AS strikerate
 FROM "q-prognoz";
+
+-- Matrix (Chess): each team of the current league's table, k1 its place, with its score against
+-- the team in each place "1".."32", its own goals first: its home games in the first row (tbl 0,
+-- w_chess_sub_cross_a), its away games in the second (tbl 1, w_chess_sub_cross_b).
+CREATE VIEW w_chess_sub AS
+SELECT t.tbl, p.Nr AS k1, p.team AS team1, o.Nr AS opp, CASE t.tbl WHEN 0 THEN r.iv1 || ':' || r.iv2 ELSE r.iv2 || ':' || r.iv1 END AS score
+FROM st_sum p CROSS JOIN (SELECT 0 AS tbl UNION ALL SELECT 1) t
+LEFT JOIN rez r ON r.lyg = p.lyg AND CASE t.tbl WHEN 0 THEN r.team1 ELSE r.team2 END = p.team
+LEFT JOIN st_sum o ON o.kind = 'all' AND o.lyg = p.lyg AND o.team = CASE t.tbl WHEN 0 THEN r.team2 ELSE r.team1 END
+WHERE p.kind = 'all' AND p.lyg = (SELECT lygaa FROM filtr);
+CREATE VIEW w_chess_sub_cross AS
+SELECT tbl, k1, team1,
+  MAX(CASE opp WHEN 1 THEN score END) AS "1", MAX(CASE opp WHEN 2 THEN score END) AS "2", MAX(CASE opp WHEN 3 THEN score END) AS "3", MAX(CASE opp WHEN 4 THEN score END) AS "4",
+  MAX(CASE opp WHEN 5 THEN score END) AS "5", MAX(CASE opp WHEN 6 THEN score END) AS "6", MAX(CASE opp WHEN 7 THEN score END) AS "7", MAX(CASE opp WHEN 8 THEN score END) AS "8",
+  MAX(CASE opp WHEN 9 THEN score END) AS "9", MAX(CASE opp WHEN 10 THEN score END) AS "10", MAX(CASE opp WHEN 11 THEN score END) AS "11", MAX(CASE opp WHEN 12 THEN score END) AS "12",
+  MAX(CASE opp WHEN 13 THEN score END) AS "13", MAX(CASE opp WHEN 14 THEN score END) AS "14", MAX(CASE opp WHEN 15 THEN score END) AS "15", MAX(CASE opp WHEN 16 THEN score END) AS "16",
+  MAX(CASE opp WHEN 17 THEN score END) AS "17", MAX(CASE opp WHEN 18 THEN score END) AS "18", MAX(CASE opp WHEN 19 THEN score END) AS "19", MAX(CASE opp WHEN 20 THEN score END) AS "20",
+  MAX(CASE opp WHEN 21 THEN score END) AS "21", MAX(CASE opp WHEN 22 THEN score END) AS "22", MAX(CASE opp WHEN 23 THEN score END) AS "23", MAX(CASE opp WHEN 24 THEN score END) AS "24",
+  MAX(CASE opp WHEN 25 THEN score END) AS "25", MAX(CASE opp WHEN 26 THEN score END) AS "26", MAX(CASE opp WHEN 27 THEN score END) AS "27", MAX(CASE opp WHEN 28 THEN score END) AS "28",
+  MAX(CASE opp WHEN 29 THEN score END) AS "29", MAX(CASE opp WHEN 30 THEN score END) AS "30", MAX(CASE opp WHEN 31 THEN score END) AS "31", MAX(CASE opp WHEN 32 THEN score END) AS "32"
+FROM w_chess_sub GROUP BY tbl, k1, team1;
+CREATE VIEW w_chess_sub_cross_a AS SELECT * FROM w_chess_sub_cross WHERE tbl = 0 ORDER BY k1;
+CREATE VIEW w_chess_sub_cross_b AS SELECT * FROM w_chess_sub_cross WHERE tbl = 1 ORDER BY k1;

@@ -103,7 +103,7 @@ Namespace dbaseDataSetTableAdapters
             For Each c As DataColumn In t.Columns
                 If Not table.Columns.Contains(c.ColumnName) Then
                     table.Columns.Add(c.ColumnName, If(c.ColumnName = "dat", GetType(Date), c.DataType))
-                ElseIf table.Rows.Count = 0 And table.Columns(c.ColumnName).DataType Is GetType(Object) Then
+                ElseIf table.Rows.Count = 0 And table.Columns(c.ColumnName).DataType Is GetType(Object) And Not table.ExtendedProperties.Contains("had rows") Then
                     table.Columns(c.ColumnName).DataType = c.DataType
                 End If
             Next
@@ -119,6 +119,8 @@ Namespace dbaseDataSetTableAdapters
                 table.Rows.Add(n)
             Next
             table.AcceptChanges()
+            ' Once the table has held rows its columns cannot change type: one untyped then stays untyped.
+            If t.Rows.Count > 0 Then table.ExtendedProperties("had rows") = True
             Return t.Rows.Count
         End Function
 

@@ -17,7 +17,7 @@ Public Class NextGamesTest
 
     ' The grid's rows as "time home-away league country".
     Private Function Listed() As String()
-        Return frm.RadGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("tima").Value & " " & r.Cells("kom1").Value & "-" & r.Cells("kom2").Value & " " & r.Cells("league").Value & " " & r.Cells("country").Value).ToArray()
+        Return frm.RadGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Format("{0} {1}-{2} {3} {4}", r.Cells("tima").Value, r.Cells("kom1").Value, r.Cells("kom2").Value, r.Cells("league").Value, r.Cells("country").Value)).ToArray()
     End Function
 
     <Fact>
@@ -64,6 +64,7 @@ Public Class NextGamesTest
 
     <Fact>
     Sub OverUnderFillsEachFixturesOdds()
+        frm.RadButton5.Visible = True
         frm.RadButton5.PerformClick()
         Assert.Equal(6L, Execute("SELECT COUNT(*) FROM next_games WHERE td25 > 0 AND tm25 > 0"))
         Assert.Equal("1.8 2.0", Execute("SELECT td25 || ' ' || tm25 FROM next_games WHERE kom1 = 'Tottenham'"))
@@ -75,6 +76,7 @@ Public Class NextGamesTest
         Dim t0 = Date.Now
         Site.Add("fixture|premier-league-2012-2013|0|0|" & t0.AddHours(2).ToString("HH:mm") & "|Chelsea|Everton|1.50|4.00|6.00|1.70|2.10")
         Site.Add("fixture|premier-league-2012-2013|0|0|" & t0.AddHours(-1).ToString("HH:mm") & "|Liverpool|Fulham|1.50|4.00|6.00|1.70|2.10")
+        frm.RadButton2.Visible = True
         frm.RadButton2.PerformClick()
         Dim t1 = Date.Now
         Dim homes = frm.RadGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("kom1").Value))

@@ -19,4 +19,53 @@ Public Class StartupTest
         Assert.Equal("Premier League 2012/2013", main.cmb_league.Text)
         Assert.Equal(6, main.MasterTemplate.Rows.Count)
     End Sub
+
+    ' J1: the main form opens on the country and league of the last session, with the date of the
+    ' latest game and the number of games.
+    <Fact>
+    Sub StartUpRestoresTheLastCountry()
+        LoadLeague("New Zealand", "Premiership 2012/2013")
+        sport_analyzer.My.MyProject.Forms.Stats.Close()
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.Show()
+        Assert.Equal("New Zealand", main.cmb_salis.Text)
+        Assert.Equal("Premiership 2012/2013", main.cmb_league.Text)
+        Assert.Equal(Date.Today.AddDays(-6).ToString("yyyy.MM.dd"), main.DdLabel1.Text)
+        Assert.Equal("15", main.Skaicius.Text)
+        Assert.Equal("Auckland City", main.MasterTemplate.Rows(0).Cells("Teams").Value)
+        ' Auckland City played all five games at home.
+        Assert.Equal(5, main.RadGridView2.Rows.Count)
+        Assert.Equal({"Waitakere United", "1:0"}, {main.RadGridView2.Rows(0).Cells("team2").Value, main.RadGridView2.Rows(0).Cells("iv").Value})
+    End Sub
+
+    ' J2: another country lists its leagues, and rez and the table follow it.
+    <Fact>
+    Sub ChoosingACountryListsItsLeagues()
+        LoadLeague("New Zealand", "Premiership 2012/2013")
+        LoadLeague("England", "Premier League 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.cmb_salis.SelectedValue = "New Zealand"
+        Assert.Equal({"Premiership 2012/2013"}, main.cmb_league.Items.Cast(Of Object).Select(Function(i) main.cmb_league.GetItemText(i)))
+        Assert.Equal("Premiership 2012/2013", Execute("SELECT group_concat(DISTINCT lyg) FROM rez"))
+        Assert.Equal("Auckland City", main.MasterTemplate.Rows(0).Cells("Teams").Value)
+        Assert.Equal("15", main.Skaicius.Text)
+    End Sub
+
+    ' J3: a league's table, and beside it the home and away games of the team chosen in it.
+    <Fact>
+    Sub ChoosingALeagueShowsItsTableAndATeamsGames()
+        LoadLeague("Argentina", "Primera Division 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.cmb_league.SelectedIndex = main.cmb_league.FindStringExact("Clausura Primera Division 2012/2013")
+        Assert.Equal("9", main.Skaicius.Text)
+        ' Boca Juniors 7 points, River Plate 7 with fewer goals.
+        Assert.Equal({"Boca Juniors", "River Plate"}, {main.MasterTemplate.Rows(0).Cells("Teams").Value, main.MasterTemplate.Rows(1).Cells("Teams").Value})
+        Dim grid As DataGridView = main.MasterTemplate
+        grid.CurrentCell = grid.Rows(1).Cells("Teams")
+        Assert.Equal("River Plate", main.tms1.Text)
+        Assert.Equal(1, main.RadGridView2.Rows.Count)
+        Assert.Equal({"Velez Sarsfield", "2:0"}, {main.RadGridView2.Rows(0).Cells("team2").Value, main.RadGridView2.Rows(0).Cells("iv").Value})
+        Assert.Equal(2, main.RadGridView3.Rows.Count)
+        Assert.Equal({"Racing Club", "2:2"}, {main.RadGridView3.Rows(0).Cells("team1").Value, main.RadGridView3.Rows(0).Cells("iv").Value})
+    End Sub
 End Class

@@ -54,7 +54,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public NotInheritable Class OleDbSchemaGuid
-        Public Shared ReadOnly Tables As New Guid("c8b52229-5cf3-11ce-ade5-00aa0044773d")
+        Public Shared ReadOnly Tables As Guid = Guid.NewGuid()
     End Class
 
     Public Class OleDbParameterCollection

@@ -89,20 +89,6 @@ Namespace Global.Telerik.WinControls.UI
         Public ReadOnly Property RootElement As New RootRadElement
         Public Property ThemeName As String
 
-        ' A form's code calls the string functions Left(text, n) and Right(text, n) unqualified (Chess.vb), which the
-        ' form's own Left and Right properties would otherwise hide.
-        Public Overloads ReadOnly Property Left(text As String, length As Integer) As String
-            Get
-                Return Strings.Left(text, length)
-            End Get
-        End Property
-
-        Public Overloads ReadOnly Property Right(text As String, length As Integer) As String
-            Get
-                Return Strings.Right(text, length)
-            End Get
-        End Property
-
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit

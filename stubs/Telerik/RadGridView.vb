@@ -301,16 +301,22 @@ Namespace Global.Telerik.WinControls.UI
             RaiseEvent CurrentCellChanged(Me, New CurrentCellChangedEventArgs())
         End Sub
 
+        ' A DoubleClick handler may close the grid's form; the DataGridView's own hit test after it then finds no grid.
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            Try
+                MyBase.OnDoubleClick(e)
+            Catch ex As ObjectDisposedException When IsDisposed
+            End Try
+        End Sub
+
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
             BackgroundColor = BackColor
         End Sub
 
         ' Under Mono a BindingSource drops a DataMember naming a relation of a parent BindingSource that is not yet
-        ' initialised, and does not follow the parent when its rows are reloaded. The grid keeps the name and sets it
-        ' again whenever the parent moves or changes.
+        ' initialised, as in the designers. The grid keeps the name and sets it again before it binds.
         Private relation As String
-        Private parentSource As BindingSource
 
         Private boundList As System.ComponentModel.IBindingList
 
@@ -326,10 +332,10 @@ Namespace Global.Telerik.WinControls.UI
             AddHandler bs.DataMemberChanged, AddressOf KeepRelation
         End Sub
 
-        ' Mono's DataGridView finds each column's field only when it binds, not when the list is reset or gains
-        ' fields, so the grid binds again then.
+        ' Mono's DataGridView finds each column's field only when it binds (at the latest when its window is made),
+        ' not when the list is reset or gains fields, so a shown grid binds again then.
         Private Sub ListReset(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
-            If e.ListChangedType = System.ComponentModel.ListChangedType.Reset OrElse e.ListChangedType = System.ComponentModel.ListChangedType.PropertyDescriptorAdded Then
+            If IsHandleCreated AndAlso (e.ListChangedType = System.ComponentModel.ListChangedType.Reset OrElse e.ListChangedType = System.ComponentModel.ListChangedType.PropertyDescriptorAdded) Then
                 OnBindingContextChanged(EventArgs.Empty)
             End If
         End Sub
@@ -340,14 +346,7 @@ Namespace Global.Telerik.WinControls.UI
 
         Private Sub BindRelation()
             Dim bs = TryCast(DataSource, BindingSource)
-            Dim parent = If(bs Is Nothing, Nothing, TryCast(bs.DataSource, BindingSource))
-            If parent Is Nothing OrElse relation = "" Then Return
-            If parent IsNot parentSource Then
-                parentSource = parent
-                AddHandler parent.ListChanged, Sub() BindRelation()
-                AddHandler parent.CurrentChanged, Sub() BindRelation()
-            End If
-            bs.DataMember = relation
+            If bs IsNot Nothing AndAlso TypeOf bs.DataSource Is BindingSource AndAlso relation <> "" Then bs.DataMember = relation
         End Sub
 
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
@@ -404,6 +403,12 @@ Namespace Global.Telerik.WinControls.UI
 
         Private Sub FitRows()
             If AutoSize Then Size = GetPreferredSize(Size.Empty)
+        End Sub
+
+        ' Mono does not size an AutoSize panel docked at the top or bottom to its contents, so the grid does.
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Layout, Sub(p, a) If AutoSize AndAlso p.AutoSize AndAlso (p.Dock = DockStyle.Top Or p.Dock = DockStyle.Bottom) Then p.Height = p.PreferredSize.Height
         End Sub
 
         ' Each data cell is painted from an element that the conditional formatting, then the CellFormatting
