@@ -1187,8 +1187,8 @@ Partial Class Stats
         '
         'RoundasComboBox
         '
-        Me.RoundasComboBox.DataSource = Me.DbaseDataSet
-        Me.RoundasComboBox.DisplayMember = "rounds.roundas"
+        Me.RoundasComboBox.DataSource = Me.RoundsBindingSource
+        Me.RoundasComboBox.DisplayMember = "roundas"
         Me.RoundasComboBox.Font = New System.Drawing.Font("Tahoma", 7.0!)
         Me.RoundasComboBox.FormattingEnabled = True
         Me.RoundasComboBox.Location = New System.Drawing.Point(194, 15)
@@ -1196,7 +1196,7 @@ Partial Class Stats
         Me.RoundasComboBox.Name = "RoundasComboBox"
         Me.RoundasComboBox.Size = New System.Drawing.Size(35, 19)
         Me.RoundasComboBox.TabIndex = 42
-        Me.RoundasComboBox.ValueMember = "rounds.roundas"
+        Me.RoundasComboBox.ValueMember = "roundas"
         '
         'Label2
         '

@@ -68,4 +68,46 @@ Public Class StartupTest
         Assert.Equal(2, main.RadGridView3.Rows.Count)
         Assert.Equal({"Racing Club", "2:2"}, {main.RadGridView3.Rows(0).Cells("team1").Value, main.RadGridView3.Rows(0).Cells("iv").Value})
     End Sub
+
+    ' J4: the table of home games, of away games, of the first and second halves, and after N rounds.
+    <Fact>
+    Sub TableViewsReloadTheTable()
+        LoadLeague("England", "Premier League 2012/2013")
+        Execute("UPDATE ""#England"" SET HT1IV1 = 1 WHERE team1 = 'Fulham' AND team2 = 'Tottenham'")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        Dim top = Function() {main.MasterTemplate.Rows(0).Cells("Teams").Value, main.MasterTemplate.Rows(0).Cells("PO").Value}
+        ' Arsenal played all five games at home, Liverpool won three away.
+        main.RadioButton2.PerformClick()
+        Assert.Equal({"Arsenal", 8}, top())
+        main.RadioButton3.PerformClick()
+        Assert.Equal({"Liverpool", 7}, top())
+        Assert.Equal(5, main.MasterTemplate.Rows.Count)
+        ' Only Fulham - Tottenham had a goal in the first half; no second half had one.
+        main.firstHT.PerformClick()
+        Assert.Equal({"Fulham", 7}, top())
+        main.SecondHalf.PerformClick()
+        Assert.Equal(5, main.MasterTemplate.Rows(0).Cells("PO").Value)
+        ' After two rounds: a user's pick in the combo commits the selection.
+        main.RoundasComboBox.SelectedIndex = 1
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.RoundasComboBox, {EventArgs.Empty})
+        Assert.Equal({"Arsenal", 6}, top())
+        main.RadioButton1.PerformClick()
+        Assert.Equal({"Liverpool", 11}, top())
+    End Sub
+
+    ' J5: the team chosen in the table or as home team, and the away team, show their logos.
+    <Fact>
+    Sub PickingTeamsShowsTheirLogos()
+        LoadLeague("England", "Premier League 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        Dim grid As DataGridView = main.MasterTemplate
+        grid.CurrentCell = grid.Rows(2).Cells("Teams")
+        Assert.Equal("Everton", main.tms1.Text)
+        Assert.Equal("C:\Sport-Analyzer\pix\England\Everton.GIF", main.PictureBox1.ImageLocation)
+        main.tms1.SelectedValue = "Fulham"
+        Assert.Equal("Fulham", grid.CurrentRow.Cells("Teams").Value)
+        Assert.Equal("C:\Sport-Analyzer\pix\England\Fulham.GIF", main.PictureBox1.ImageLocation)
+        main.tms2.SelectedValue = "Chelsea"
+        Assert.Equal("C:\Sport-Analyzer\pix\England\Chelsea.GIF", main.PictureBox2.ImageLocation)
+    End Sub
 End Class
