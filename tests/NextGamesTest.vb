@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports sport_analyzer
 
 ' J13: the "Next Matches" form (next_games_frm), opened from the main form with the English league loaded.
@@ -47,9 +46,11 @@ Public Class NextGamesTest
         frm.RadCalendar1.SelectedDate = Date.Today.AddDays(1)
         frm.RadButton1.PerformClick()
         CType(frm.RadGridView1, DataGridView).CurrentCell = frm.RadGridView1.Rows(1).Cells("kom1")
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.RadGridView1, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.RadGridView1, {EventArgs.Empty})
         Assert.Equal({"England", "Premier League 2012/2013", "Everton", "Liverpool"}, {main.cmb_salis.Text, main.cmb_league.Text, main.tms1.Text, main.tms2.Text})
         Assert.True(frm.IsDisposed)
+        ' The main form loads the teams' pictures in the background: let it finish.
+        Application.DoEvents()
     End Sub
 
     <Fact>
