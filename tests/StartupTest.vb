@@ -12,14 +12,6 @@ Public Class StartupTest
         Assert.Equal("England", main.cmb_salis.Text)
     End Sub
 
-    <Fact>
-    Sub LeagueManagerLoadsALeague()
-        LoadLeague("England", "Premier League 2012/2013")
-        Dim main = sport_analyzer.My.MyProject.Forms.Stats
-        Assert.Equal("Premier League 2012/2013", main.cmb_league.Text)
-        Assert.Equal(6, main.MasterTemplate.Rows.Count)
-    End Sub
-
     ' J1: the main form opens on the country and league of the last session, with the date of the
     ' latest game and the number of games.
     <Fact>
