@@ -55,17 +55,20 @@ Public Class dbaseDataSet
         For Each t As DataTable In {Home_all, Guest_all, Home_all2, Guest_all2}
             Cols(t, "dat,team1,team2,Avg,iv,Diff,T,Avg%")
         Next
-        Cols(stats_h2h, "R1,R3,IMG,Teams,Avg%,Avg,hh,gg,P,W,D,L,F+,A-,Diff,T,PO,R2,spalva")
-        Cols(stats_h2h2, "R1,R3,IMG,Teams,Avg%,Avg,hh,gg,P,W,D,L,F+,A-,Diff,T,PO,R2,spalva")
+        For Each t As DataTable In {stats_h2h, stats_h2h2}
+            Cols(t, "R1,R3,IMG,Teams,Avg%,Avg,hh,gg,P,W,D,L,F+,A-,Diff,T,PO,R2,spalva")
+        Next
         Cols(rez, "dat,team1,iv,team2,iv1,iv2,koef_1,koef_x,koef_2")
-        Cols(top8_1, "dat,avg1,team1,sc,team2,avg2,iv1,iv2")
-        Cols(top8_2, "dat,avg1,team1,sc,team2,avg2,iv1,iv2")
+        For Each t As DataTable In {top8_1, top8_2}
+            Cols(t, "dat,avg1,team1,sc,team2,avg2,iv1,iv2")
+        Next
         Cols(ztreakss, "Team,Wins,Draws,Losses,No Wins,No Draws,No Losses,Over,Under,Scored,No Scored,Clean Sheet,Missed Goal")
         Cols(_q_score_sub, "SCORE,UNITS")
         Cols(next_prognosis, "dat,kom1,kom2,koef1,koefx,koef2,wdl,rez1,rez2,units")
         Cols(_q_prognoz, "dat,team1,rezz1,team2,iv1,iv2,WDL1,prognoz1,prognoz2,WDL2,koef_1,koef_x,koef_2,rezz2,koof,units,pelnas,A,B")
-        Cols(next_games_, "idis,country,dat,tim,pixx,t1,kom1,kom2,t2,koef1,koefx,koef2,league")
-        Cols(next_2_hours, "idis,country,dat,tim,pixx,t1,kom1,kom2,t2,koef1,koefx,koef2,league")
+        For Each t As DataTable In {next_games_, next_2_hours}
+            Cols(t, "idis,country,dat,tim,pixx,t1,kom1,kom2,t2,koef1,koefx,koef2,league")
+        Next
         Cols(local_leagues, "country,league,y,kelias")
         ' Home_all and Guest_all are filled before All_table, so the relations carry no constraints.
         Relations.Add("All_table_home_all", All_table.Columns("Teams"), Home_all.Columns("team1"), False)

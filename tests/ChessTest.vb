@@ -40,18 +40,4 @@ Public Class ChessTest
     Private Shared Function Cells(grid As DataGridView, row As Integer) As String()
         Return grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) Convert.ToString(grid.Rows(row).Cells(c.Index).Value)).ToArray()
     End Function
-
-    ' The colours a grid cell is painted in.
-    Private Shared Function CellColours(grid As DataGridView, column As String, row As Integer) As List(Of Integer)
-        Dim bmp As New Bitmap(grid.Width, grid.Height)
-        grid.DrawToBitmap(bmp, New Rectangle(0, 0, grid.Width, grid.Height))
-        Dim r = grid.GetCellDisplayRectangle(grid.Columns(column).Index, row, False)
-        Dim colours As New List(Of Integer)
-        For x = r.Left + 1 To r.Right - 2
-            For y = r.Top + 1 To r.Bottom - 2
-                colours.Add(bmp.GetPixel(x, y).ToArgb())
-            Next
-        Next
-        Return colours
-    End Function
 End Class

@@ -1,6 +1,7 @@
 Imports System.Globalization
 Imports System.Net
 Imports System.Threading
+Imports System.Drawing
 Imports Mono.Data.Sqlite
 Imports sport_analyzer
 
@@ -75,6 +76,20 @@ Public MustInherit Class JobTest
         action()
         timer.Stop()
         Return text
+    End Function
+
+    ' The colours a grid cell is painted in, from just inside its top left corner on.
+    Protected Shared Function CellColours(grid As DataGridView, column As String, row As Integer) As List(Of Integer)
+        Dim bmp As New Bitmap(grid.Width, grid.Height)
+        grid.DrawToBitmap(bmp, New Rectangle(0, 0, grid.Width, grid.Height))
+        Dim r = grid.GetCellDisplayRectangle(grid.Columns(column).Index, row, False)
+        Dim colours As New List(Of Integer)
+        For x = r.Left + 1 To r.Right - 2
+            For y = r.Top + 1 To r.Bottom - 2
+                colours.Add(bmp.GetPixel(x, y).ToArgb())
+            Next
+        Next
+        Return colours
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -30,20 +30,12 @@ Public Class VsTest
         Assert.Equal({2, 3, 3, 2}, grids.Select(Function(g) g.Rows.Count))
         Assert.All(grids, Sub(g) Assert.Equal(g.Rows.Count, g.DisplayedRowCount(False)))
         Assert.Equal({"Liverpool", "2:2"}, {vs.RadGridView2.Rows(0).Cells("team2").Value, vs.RadGridView2.Rows(0).Cells("iv").Value})
-        Assert.Equal(Color.PaleGreen.ToArgb(), CellColour(vs.RadGridView2, "T", 0).ToArgb())
+        Assert.Equal(Color.PaleGreen.ToArgb(), CellColours(vs.RadGridView2, "T", 0)(0))
 
         ' A new line refills the grids and colours 4 goals under 4.5.
         Execute("INSERT INTO ""#England"" (dat, team1, team2, iv1, iv2, lyg, round) VALUES ('2030.01.01', 'Chelsea', 'Everton', 4, 0, 'Premier League 2012/2013', '6')")
         vs.RadTotal.SelectedIndex = vs.RadTotal.FindStringExact("4.5")
         Assert.Equal(3, vs.RadGridView2.Rows.Count)
-        Assert.Equal(Color.FromArgb(255, 192, 128).ToArgb(), CellColour(vs.RadGridView2, "T", 0).ToArgb())
+        Assert.Equal(Color.FromArgb(255, 192, 128).ToArgb(), CellColours(vs.RadGridView2, "T", 0)(0))
     End Sub
-
-    ' The colour a grid cell is painted in, just inside its top left corner.
-    Private Shared Function CellColour(grid As DataGridView, column As String, row As Integer) As Color
-        Dim bmp As New Bitmap(grid.Width, grid.Height)
-        grid.DrawToBitmap(bmp, New Rectangle(0, 0, grid.Width, grid.Height))
-        Dim r = grid.GetCellDisplayRectangle(grid.Columns(column).Index, row, False)
-        Return bmp.GetPixel(r.X + 2, r.Y + 2)
-    End Function
 End Class
