@@ -57,4 +57,41 @@ Public Class PrognosisTest
         Assert.Equal(3, b.RadGridView1.Rows.Count)
         Assert.Equal({"2", "1", "1", "10", "+9.8", "+98", "50"}, {b.Total.Text, b.wins.Text, b.lost.Text, b.totalstake.Text, b.profit.Text, b.yield.Text, b.Strikerate.Text})
     End Sub
+
+    ' Fixtures of pairs that met before at the same ground are still listed, by date, and predicted with their odds.
+    <Fact>
+    Sub FixturesOfPairsThatMetBeforeAreListedAndPredicted()
+        Dim teams = {"Hamburg", "Bayern Munich", "Schalke", "Dortmund"}
+        Site.Add("league|Germany|bundesliga-2012-2013|Bundesliga|2012/2013")
+        Dim n = 0
+        For Each home In teams
+            Site.Add("team|bundesliga-2012-2013|" & (4001 + Array.IndexOf(teams, home)) & "|" & home)
+            For Each away In teams.Where(Function(t) t <> home)
+                ' Home and away over six rounds of two games, a week apart.
+                Site.Add(String.Format("result|bundesliga-2012-2013|0|{0}|{1}|{2}|{3}|{4}:{5}|2.00|3.30|3.50", n \ 2 + 1, 7 * (n \ 2 - 6), home, away, n Mod 3, n Mod 2))
+                n += 1
+            Next
+        Next
+        Site.Add("fixture|bundesliga-2012-2013|0|0|18:30|Hamburg|Bayern Munich|4.50|3.80|1.70|1.60|2.30")
+        Site.Add("fixture|bundesliga-2012-2013|0|0|20:30|Schalke|Dortmund|2.60|3.40|2.60|1.70|2.10")
+        Site.Add("fixture|bundesliga-2012-2013|0|1|15:30|Bayern Munich|Schalke|1.50|4.20|6.00|1.55|2.40")
+        Site.Add("fixture|bundesliga-2012-2013|0|2|15:30|Dortmund|Hamburg|1.60|4.00|5.50|1.65|2.20")
+        LoadLeague("Germany", "Bundesliga 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.RadButton4.PerformClick()
+        Dim nextGames = sport_analyzer.My.MyProject.Forms.next_games_frm
+        Assert.Equal(4, nextGames.RadGridView1.Rows.Count)
+        Dim first = nextGames.RadGridView1.Rows(0)
+        Assert.Equal({"18:30", "Hamburg", "Bayern Munich", "4.5"}, {CStr(first.Cells("tima").Value), CStr(first.Cells("kom1").Value), CStr(first.Cells("kom2").Value), CStr(first.Cells("koef1").Value)})
+        Assert.Equal(Date.Today, first.Cells("dat").Value)
+        main.tms1.Text = "Hamburg"
+        main.tms2.Text = "Bayern Munich"
+        main.RadButton11.PerformClick()
+        Dim f = sport_analyzer.My.MyProject.Forms.prognosis
+        f.Button1.PerformClick()
+        Assert.Equal({"4.5", "3.8", "1.7"}, {f.koef1.Text, f.koefx.Text, f.koef2.Text})
+        nextGames.RadCalendar1.SelectedDate = Date.Today.AddDays(1)
+        nextGames.RadButton1.PerformClick()
+        Assert.Contains(nextGames.RadGridView1.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("kom1").Value) = "Bayern Munich" And CStr(r.Cells("kom2").Value) = "Schalke")
+    End Sub
 End Class

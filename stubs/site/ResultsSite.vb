@@ -228,10 +228,11 @@ Public Class ResultsSite
         Return Matches.Where(Function(m) m.League Is lg And m.Score IsNot Nothing And (stage = 0 Or m.Stage = stage))
     End Function
 
-    ' Fixtures from today on, by date and time; a fixture that has a result is no longer listed.
+    ' Fixtures from today on, by date and time; a fixture that has a result is no longer listed: a result of
+    ' its pair added after it (an earlier meeting of the pair does not hide it).
     Private Function Fixtures(lg As League, stage As Integer) As IEnumerable(Of Match)
         Return Matches.Where(Function(m) m.League Is lg And m.Score Is Nothing And m.Day >= 0 And (stage = 0 Or m.Stage = stage) And
-            Not Played(lg, 0).Any(Function(r) r.Home = m.Home And r.Away = m.Away)).OrderBy(Function(m) m.Day).ThenBy(Function(m) m.Time)
+            Not Played(lg, 0).Any(Function(r) r.Home = m.Home And r.Away = m.Away And r.Id > m.Id)).OrderBy(Function(m) m.Day).ThenBy(Function(m) m.Time)
     End Function
 
     Private Function StageMenu(lg As League) As String
