@@ -166,8 +166,8 @@ CREATE VIEW kelias AS SELECT league, kelias FROM local_leagues WHERE league = (S
 -- Every loaded league, read by position: 1 country, 2 league, 3 address.
 CREATE VIEW countrys AS SELECT sport, country, league, kelias FROM local_leagues;
 
--- League manager: the country's leagues not loaded yet (b) and those loaded (c).
-CREATE VIEW leagues_b AS SELECT * FROM leagues WHERE NOT EXISTS (SELECT 1 FROM local_leagues l WHERE l.kelias = leagues.cemp);
+-- League manager: the country's leagues not loaded yet (b; a league with stages is loaded once a stage is) and those loaded (c).
+CREATE VIEW leagues_b AS SELECT * FROM leagues WHERE NOT EXISTS (SELECT 1 FROM local_leagues l WHERE l.kelias = leagues.cemp OR instr(l.kelias, leagues.cemp || '/results/?stage=') = 1);
 CREATE VIEW leagues_c AS SELECT * FROM local_leagues WHERE country IN (SELECT country FROM leagues);
 
 -- views of the other forms

@@ -23,6 +23,8 @@ Public Class LeagueManagerTest
         Assert.Equal(24L, Execute("SELECT COUNT(*) FROM rez"))
         Assert.Equal(6L, Execute("SELECT COUNT(*) FROM teams WHERE country = 'Argentina'"))
         Assert.Equal(6L, Execute("SELECT COUNT(*) FROM places WHERE saliss = 'Argentina'"))
+        ' Stored by its stages, the league leaves "Leagues on the site".
+        Assert.Equal(-1, manager.Lygos.FindStringExact("Primera Division 2012/2013"))
 
         manager.Button1.PerformClick()
         Assert.True(main.Visible)
