@@ -1389,7 +1389,7 @@ Partial Class Stats
         '
         'RadMenuItem1
         '
-        Me.RadMenuItem1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadMenuItem3})
+        Me.RadMenuItem1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem3})
         Me.RadMenuItem1.Name = "RadMenuItem1"
         Me.RadMenuItem1.Text = "File"
         '
@@ -1400,7 +1400,7 @@ Partial Class Stats
         '
         'RadMenuItem2
         '
-        Me.RadMenuItem2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadMenuItem4})
+        Me.RadMenuItem2.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem4})
         Me.RadMenuItem2.Name = "RadMenuItem2"
         Me.RadMenuItem2.Text = "Edit"
         '
@@ -1537,7 +1537,7 @@ Partial Class Stats
         '
         'RadMenuItem6
         '
-        Me.RadMenuItem6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadMenuItem8, Me.RadMenuItem9, Me.RadMenuItem10, Me.RadMenuItem11, Me.RadMenuItem15})
+        Me.RadMenuItem6.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem8, Me.RadMenuItem9, Me.RadMenuItem10, Me.RadMenuItem11, Me.RadMenuItem15})
         Me.RadMenuItem6.Name = "RadMenuItem6"
         Me.RadMenuItem6.Text = "Statistics"
         '
@@ -1568,7 +1568,7 @@ Partial Class Stats
         '
         'RadMenuItem12
         '
-        Me.RadMenuItem12.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadMenuItem13, Me.RadMenuItem14, Me.RadMenuItem18, Me.RadMenuItem19})
+        Me.RadMenuItem12.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem13, Me.RadMenuItem14, Me.RadMenuItem18, Me.RadMenuItem19})
         Me.RadMenuItem12.Name = "RadMenuItem12"
         Me.RadMenuItem12.Text = "Data"
         '
@@ -1595,7 +1595,7 @@ Partial Class Stats
         '
         'RadMenuItem16
         '
-        Me.RadMenuItem16.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadMenuItem17})
+        Me.RadMenuItem16.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem17})
         Me.RadMenuItem16.Name = "RadMenuItem16"
         Me.RadMenuItem16.Text = "Help"
         '
@@ -1650,7 +1650,7 @@ Partial Class Stats
         'RadMenu1
         '
         Me.RadMenu1.BackColor = System.Drawing.Color.GhostWhite
-        Me.RadMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadMenuItem1, Me.RadMenuItem2, Me.RadMenuItem6, Me.RadMenuItem12, Me.RadMenuItem16})
+        Me.RadMenu1.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadMenuItem1, Me.RadMenuItem2, Me.RadMenuItem6, Me.RadMenuItem12, Me.RadMenuItem16})
         Me.RadMenu1.Location = New System.Drawing.Point(0, 0)
         Me.RadMenu1.Name = "RadMenu1"
         Me.RadMenu1.Size = New System.Drawing.Size(1104, 28)

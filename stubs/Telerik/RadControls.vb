@@ -34,6 +34,11 @@ Namespace Global.Telerik.WinControls
         Inherits System.ComponentModel.Component
     End Class
 
+    ' The base of the menu items that a menu's and a menu item's Items take.
+    Public Class RadItem
+        Inherits ToolStripMenuItem
+    End Class
+
 End Namespace
 
 Namespace Global.Telerik.WinControls.Enumerations
@@ -117,7 +122,7 @@ Namespace Global.Telerik.WinControls.UI
 
     ' Items are the item's submenu.
     Public Class RadMenuItem
-        Inherits ToolStripMenuItem
+        Inherits Telerik.WinControls.RadItem
         Public ReadOnly Property Items As ToolStripItemCollection
             Get
                 Return DropDownItems
