@@ -279,6 +279,9 @@ Namespace Global.Telerik.WinControls.UI
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+            ' Mono draws a day only if its text line fits in Font.Height, and snaps the size to one or two months:
+            ' at 8.25pt neither holds (no days, two months wide); at 12pt the month fits the designed 257x228.
+            Font = New Font(Font.FontFamily, 12)
         End Sub
     End Class
 
