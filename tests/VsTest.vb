@@ -14,6 +14,9 @@ Public Class VsTest
         main.tms2.SelectedValue = "Liverpool"
         main.RadButton6.PerformClick()
         Dim vs = sport_analyzer.My.MyProject.Forms.Vs
+        ' At its designed size, the standings rows above the percentage boxes.
+        Assert.Equal(New Size(1092, 579), vs.ClientSize)
+        Assert.Equal(vs.Panel4.Bottom, vs.Panel1.Top)
 
         Assert.Equal("Chelsea vs Liverpool / Premier League 2012/2013", vs.Text)
         Assert.Equal("Chelsea", vs.RadGridView5.Rows(0).Cells("Teams").Value)

@@ -89,6 +89,19 @@ Namespace Global.Telerik.WinControls.UI
         Public ReadOnly Property RootElement As New RootRadElement
         Public Property ThemeName As String
 
+        ' The form's own Font does not rescale its layout: its designer keeps the scale it recorded (Vs: 6x13 with a 15.75pt Font).
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            If AutoScaleMode = AutoScaleMode.Font Then AutoScaleDimensions = CurrentAutoScaleDimensions
+            MyBase.OnFontChanged(e)
+        End Sub
+
+        ' Mono's Form.OnLayout lays out an AutoSize form's controls only when the form changes size.
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            Dim before = Size
+            MyBase.OnLayout(e)
+            If AutoSize AndAlso Size = before Then LayoutEngine.Layout(Me, e)
+        End Sub
+
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit

@@ -405,12 +405,6 @@ Namespace Global.Telerik.WinControls.UI
             If AutoSize Then Size = GetPreferredSize(Size.Empty)
         End Sub
 
-        ' Mono does not size an AutoSize panel docked at the top or bottom to its contents, so the grid does.
-        Protected Overrides Sub OnParentChanged(e As EventArgs)
-            MyBase.OnParentChanged(e)
-            If Parent IsNot Nothing Then AddHandler Parent.Layout, Sub(p, a) If AutoSize AndAlso p.AutoSize AndAlso (p.Dock = DockStyle.Top Or p.Dock = DockStyle.Bottom) Then p.Height = p.PreferredSize.Height
-        End Sub
-
         ' Each data cell is painted from an element that the conditional formatting, then the CellFormatting
         ' handlers, have set.
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
