@@ -268,8 +268,22 @@ Namespace dbaseDataSetTableAdapters
     Public Class local_leaguesTableAdapter
         Inherits TableAdapter
         Public Function Fill(t As DataTable, country As String) As Integer
-            Return Run(t, "SELECT * FROM local_leagues WHERE country = ?", country)
+            Fill = Run(t, "SELECT * FROM local_leagues WHERE country = ?", country)
+            ' Mono's bound ComboBox reloads its items on each change of the list and selects its binding
+            ' source's current row again only while the list holds one row (.NET's always does); so after
+            ' the fill each list box on an open form bound to t is set to that row, the first.
+            For Each f As Form In Application.OpenForms
+                SelectCurrent(t, f.Controls)
+            Next
         End Function
+
+        Private Shared Sub SelectCurrent(t As DataTable, controls As Control.ControlCollection)
+            For Each c As Control In controls
+                Dim source = TryCast(TryCast(c, ListControl)?.DataSource, BindingSource)
+                If TypeOf source?.List Is DataView AndAlso CType(source.List, DataView).Table Is t Then CType(c, ListControl).SelectedIndex = source.Position
+                SelectCurrent(t, c.Controls)
+            Next
+        End Sub
     End Class
 
     Public Class All_table_1HTTableAdapter

@@ -19,6 +19,18 @@ Public Class UpdateTest
         Assert.Equal(4, tottenham.Cells("PO").Value)
     End Sub
 
+    ' A country with two stored leagues selects the first it shows, whose new results "Update" brings.
+    <Fact>
+    Sub UpdateAfterSwitchingToATwoLeagueCountry()
+        LoadLeague("Argentina", "Primera Division 2012/2013")
+        LoadLeague("England", "Premier League 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.cmb_salis.SelectedValue = "Argentina"
+        Site.Add("result|primera-division-2012-2013|12345|6|-115|River Plate|Boca Juniors|0:1|2.20|3.10|3.40")
+        main.RadButton2.PerformClick()
+        Assert.Equal(16L, Execute("SELECT COUNT(*) FROM ""#Argentina"" WHERE lyg = 'Apertura Primera Division 2012/2013'"))
+    End Sub
+
     ' J7: the hidden "update all" brings every stored league's new results into its country's table.
     <Fact>
     Sub UpdateAllBringsEveryStoredLeaguesNewResults()
