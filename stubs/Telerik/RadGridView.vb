@@ -4,10 +4,40 @@
 
 Namespace Global.Telerik.WinControls
 
+    Public Enum ValueResetFlags
+        Local
+    End Enum
+
+    ' A style property of a cell element, named as the element's own property.
+    Public Class RadProperty
+        Friend ReadOnly Name As String
+        Friend Sub New(name As String)
+            Me.Name = name
+        End Sub
+    End Class
+
     Public Class VisualElement
+        Public Shared ReadOnly BackColorProperty As New RadProperty("BackColor")
+        Public Shared ReadOnly ForeColorProperty As New RadProperty("ForeColor")
+        Public Shared ReadOnly FontProperty As New RadProperty("Font")
+        Private kept As Dictionary(Of String, Object)
+
         Public Property BackColor As Color
         Public Property ForeColor As Color
         Public Property Font As Font
+
+        ' Keeps the style the grid gave the element, before the CellFormatting handlers set their own.
+        Friend Sub Keep()
+            kept = New Dictionary(Of String, Object)
+            For Each p In GetType(Telerik.WinControls.UI.LightVisualElement).GetProperties()
+                If p.CanWrite Then kept(p.Name) = p.GetValue(Me)
+            Next
+        End Sub
+
+        ' Takes a property back to the style the grid gave the element.
+        Public Sub ResetValue(p As RadProperty, flags As ValueResetFlags)
+            GetType(Telerik.WinControls.UI.LightVisualElement).GetProperty(p.Name).SetValue(Me, kept(p.Name))
+        End Sub
     End Class
 
 End Namespace
@@ -44,6 +74,9 @@ Namespace Global.Telerik.WinControls.UI
 
     Public Class LightVisualElement
         Inherits Telerik.WinControls.VisualElement
+        Public Shared ReadOnly DrawFillProperty As New Telerik.WinControls.RadProperty("DrawFill")
+        Public Shared ReadOnly DrawTextProperty As New Telerik.WinControls.RadProperty("DrawText")
+        Public Shared ReadOnly ImageProperty As New Telerik.WinControls.RadProperty("Image")
         Public Property DrawFill As Boolean
         Public Property DrawText As Boolean = True
         Public Property BackColor2 As Color
@@ -419,6 +452,7 @@ Namespace Global.Telerik.WinControls.UI
                 Dim bytes = TryCast(e.Value, Byte())
                 If bytes IsNot Nothing AndAlso bytes.Length > 0 Then el.Image = Image.FromStream(New IO.MemoryStream(bytes))
                 ApplyConditions(el)
+                el.Keep()
                 RaiseEvent CellFormatting(Me, New CellFormattingEventArgs(el))
             Catch ex As Exception
                 ' As with On Error in the program's own handlers, the cell keeps what was set before the error.
