@@ -78,6 +78,7 @@ Module Module1
                 If rdr3(14) <> 0 Then goal_b_plus = goal_b_plus + 1 Else goal_b_plus = 0
                 If rdr3(14) = 0 Then goal_b_minus = goal_b_minus + 1 Else goal_b_minus = 0
             Loop
+            rdr3.Close()
             ' OleDb binds "?" placeholders by position, not by name, so the AddWithValue calls
             ' below must stay in the same order as this column list. As written, code 3 runs go to
             ' wins, code 1 to draw and code 0 to lost. The three "not equal" runs go to nowins,
@@ -163,6 +164,7 @@ Module Module1
                 If rdr3(14) <> 0 Then goal_b_plus = goal_b_plus + 1 Else goal_b_plus = 0
                 If rdr3(14) = 0 Then goal_b_minus = goal_b_minus + 1 Else goal_b_minus = 0
             Loop
+            rdr3.Close()
             sql = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
@@ -243,6 +245,7 @@ Module Module1
                 If rdr3(14) <> 0 Then goal_b_plus = goal_b_plus + 1 Else goal_b_plus = 0
                 If rdr3(14) = 0 Then goal_b_minus = goal_b_minus + 1 Else goal_b_minus = 0
             Loop
+            rdr3.Close()
             sql = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
@@ -385,9 +388,8 @@ Module Module1
         cmd = New OleDbCommand("SELECT [h2h_grp_top].* FROM [h2h_grp_top]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
-            ' A null second field jumps past the rest of this block, and any rows still unread are
-            ' not used.
-            If IsDBNull(rdr(2)) = True Then GoTo h2h_a_done
+            ' A null second field ends the loop, and any rows still unread are not used.
+            If IsDBNull(rdr(2)) = True Then Exit Do
             ' The doubled formula applies only when rdr(1) exceeds rdr(3) by 2 or 3. Example: 5, 2
             ' and 2 give a difference of 3, so a3 = 5 * 2 + 2 * 0.5 = 11. A difference of 1, or of
             ' 4 or more, uses the plain formula below.
@@ -406,14 +408,13 @@ Module Module1
             End If
         Loop
         con.Close()
-h2h_a_done:
 
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         con.Open()
         cmd = New OleDbCommand("SELECT [h2h_grp_top].* FROM [h2h_grp_top]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
-            If IsDBNull(rdr(2)) = True Then GoTo h2h_b_done
+            If IsDBNull(rdr(2)) = True Then Exit Do
             ' This mirrors the a3 rule with rdr(3) and rdr(1) swapped, read from the same
             ' h2h_grp_top row. Here the result is also rounded to one decimal, which a3 is not.
             ' Example: 1, 3 and 4 give a difference of 3, so b3 = 4 * 2 + 3 * 0.5 = 9.5.
@@ -430,7 +431,6 @@ h2h_a_done:
             End If
         Loop
         con.Close()
-h2h_b_done:
 
         ' 4 tik gg3
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
@@ -471,6 +471,7 @@ h2h_b_done:
             ' values.
             If rdr(0) = 0 Or rdr(1) = 0 Then
             Else
+                con.Close()
                 con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
                 con.Open()
                 cmd = New OleDbCommand("SELECT [q_kom_iv1_sum].* FROM [q_kom_iv1_sum]", con)
@@ -486,6 +487,7 @@ h2h_b_done:
                     End If
 
                 Loop
+                con.Close()
                 con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
                 con.Open()
                 cmd = New OleDbCommand("SELECT [q_kom_iv2_sum].* FROM [q_kom_iv2_sum]", con)
@@ -498,6 +500,7 @@ h2h_b_done:
                 Loop
             End If
         Loop
+        con.Close()
         '9 Ketvirtis
         'Z1
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")

@@ -130,6 +130,7 @@ Module Module2
                 End If
 
             Loop
+            oDR3.Close()
 
 
             sqlstr = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) " _
@@ -271,6 +272,7 @@ Module Module2
                 End If
 
             Loop
+            oDR3.Close()
 
 
             sqlstr = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) " _
@@ -409,6 +411,7 @@ Module Module2
                 End If
 
             Loop
+            oDR3.Close()
 
 
             sqlstr = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) " _

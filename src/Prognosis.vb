@@ -70,7 +70,7 @@ Public Class prognosis
                 koef2.ForeColor = Color.Black
                 unit2.Text = Convert.ToDouble(unit2.Text) + 1
                 w = "D"
-            ElseIf IV1.Text > IV2.Text Then
+            ElseIf CDbl(IV1.Text) > CDbl(IV2.Text) Then
                 koef1.BackColor = Color.Green
                 koef1.ForeColor = Color.White
                 koefx.BackColor = Color.White
@@ -79,7 +79,7 @@ Public Class prognosis
                 koef2.ForeColor = Color.Black
                 unit1.Text = Convert.ToDouble(unit1.Text) + 1
                 w = "W"
-            ElseIf IV1.Text < IV2.Text Then
+            ElseIf CDbl(IV1.Text) < CDbl(IV2.Text) Then
 
                 koef2.BackColor = Color.Green
                 koef2.ForeColor = Color.White
@@ -215,7 +215,9 @@ OleDb.OleDbSchemaGuid.Tables, _
                 myCommand.Parameters.AddWithValue("@country", rw.Item(7))
                 n = myCommand.ExecuteNonQuery()
             Loop
+            rw.Close()
         Loop
+        rs.Close()
         myConnection.Close()
 
 
