@@ -43,14 +43,17 @@ Partial Public Class Stats
 
             Dim numRowsAffected_1 As Integer = myCommand3.ExecuteNonQuery()
 
-            Dim myData2 As DataTable = myConnection2.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, "rez", "TABLE"})
+            Dim myData2 As DataTable = myConnection2.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, "rez", Nothing})
 
-            ' rez is dropped and then created again as a saved query over the selected country's
-            ' table. The CREATE below would fail if the old rez were still there.
-            sStrn = "DROP TABLE rez"
+            ' rez, a table or a saved query, is dropped when it exists and then created again as a
+            ' saved query over the selected country's table. The CREATE below would fail if the old
+            ' rez were still there.
+            If myData2.Rows.Count > 0 Then
+                sStrn = "DROP TABLE rez"
 
-            Dim myCommand4 As New OleDbCommand(sStrn, myConnection2)
-            Dim numRowsAffected_2 As Integer = myCommand4.ExecuteNonQuery()
+                Dim myCommand4 As New OleDbCommand(sStrn, myConnection2)
+                Dim numRowsAffected_2 As Integer = myCommand4.ExecuteNonQuery()
+            End If
 
             Dim myConnection3 As OleDbConnection
             myConnection3 = New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=C:\sport-analyzer\dbase.mdb;")

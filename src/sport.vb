@@ -909,11 +909,13 @@ pabaiga:
         teams()
 
         connGetSchema.Open()
-        dataas = connGetSchema.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Catalog, "TABLE"})
-        ' rez must already exist; nothing here catches the failure of the DROP.
-        sqlGetSchema = "DROP TABLE rez"
-        trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
-        Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+        dataas = connGetSchema.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Catalog, Nothing})
+        ' rez, a table or a saved query, is dropped only when it exists.
+        If dataas.Rows.Count > 0 Then
+            sqlGetSchema = "DROP TABLE rez"
+            trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
+            Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+        End If
 
 
         conn = New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=C:\sport-analyzer\dbase.mdb;")

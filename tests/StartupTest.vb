@@ -43,6 +43,18 @@ Public Class StartupTest
         Assert.Equal("15", main.Skaicius.Text)
     End Sub
 
+    ' J2: where the database has no rez, choosing a country makes it.
+    <Fact>
+    Sub ChoosingACountryMakesAMissingRez()
+        LoadLeague("New Zealand", "Premiership 2012/2013")
+        LoadLeague("England", "Premier League 2012/2013")
+        Execute("DROP VIEW rez")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.cmb_salis.SelectedValue = "New Zealand"
+        Assert.Equal("Premiership 2012/2013", Execute("SELECT group_concat(DISTINCT lyg) FROM rez"))
+        Assert.Equal("Auckland City", main.MasterTemplate.Rows(0).Cells("Teams").Value)
+    End Sub
+
     ' J3: a league's table, and beside it the home and away games of the team chosen in it.
     <Fact>
     Sub ChoosingALeagueShowsItsTableAndATeamsGames()
