@@ -198,16 +198,17 @@ Partial Public Class Stats
 
                             ' Takes the 5 characters before the first "</a></span>" and drops ">",
                             ' so ">1.85" gives 1.85 and "10.50" stays whole. Odds longer than 5
-                            ' characters lose their leading digits.
-                            koef1 = Replace(Strings.Right(Strings.Left(str0, InStr(str0, "</a></span>", CompareMethod.Binary) - 1), 5), ">", "")
+                            ' characters lose their leading digits. The odds are read with a "."
+                            ' decimal point, whatever the current culture, and stored as numbers.
+                            koef1 = Double.Parse(Replace(Strings.Right(Strings.Left(str0, InStr(str0, "</a></span>", CompareMethod.Binary) - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
 
                             ' Cuts the line from 11 characters past where the first odds text
                             ' starts, so the next "</a></span>" in shart closes the second odds.
                             shart = Strings.Right(str0, Len(str0) - 10 - InStr(str0, Replace(Strings.Right(Strings.Left(str0, InStr(str0, "</a></span>", CompareMethod.Binary) - 1), 5), ">", ""), CompareMethod.Binary))
-                            koef2 = Replace(Strings.Right(Strings.Left(shart, InStr(shart, "</a></span>", CompareMethod.Binary) - 1), 5), ">", "")
+                            koef2 = Double.Parse(Replace(Strings.Right(Strings.Left(shart, InStr(shart, "</a></span>", CompareMethod.Binary) - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             ' The third odds sit at a fixed place: the 5 characters starting 74
                             ' characters from the end of the line.
-                            koefx = Replace(Strings.Left(Strings.Right(str0, 74), 5), ">", "")
+                            koefx = Double.Parse(Replace(Strings.Left(Strings.Right(str0, 74), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             ' Zero odds mark a fixture line without "<span>".
                             koef1 = 0.0
@@ -225,9 +226,9 @@ Partial Public Class Stats
                         ' Parameters bind by position, not by name. Column koefx gets koef2 (the
                         ' second odds on the line) and column koef2 gets koefx (the odds at the
                         ' fixed end offset).
-                        cmd.Parameters.AddWithValue("?", CStr(koef1))
-                        cmd.Parameters.AddWithValue("?", CStr(koef2))
-                        cmd.Parameters.AddWithValue("?", CStr(koefx))
+                        cmd.Parameters.AddWithValue("?", koef1)
+                        cmd.Parameters.AddWithValue("?", koef2)
+                        cmd.Parameters.AddWithValue("?", koefx)
 
                         rotten = cmd.ExecuteNonQuery()
                     End If

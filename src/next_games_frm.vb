@@ -66,18 +66,18 @@ Public Class next_games_frm
                         'koefi
                         If InStr(matcha, "<span>") > 0 Then
                             ' Takes the 5 characters before the first "</a></span>" and drops ">",
-                            ' so ">2.10" gives "2.10". The string-to-Double conversion follows the
-                            ' current culture's decimal separator, and so does CStr on insert.
-                            koef1 = Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", "")
+                            ' so ">2.10" gives 2.1. The odds are read with a "." decimal point,
+                            ' whatever the current culture, and stored as numbers.
+                            koef1 = Double.Parse(Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             Dim vard1 As String
                             ' Starts 11 characters after the first place the koef1 text appears in
                             ' the line, so the next "</a></span>" search finds the X odds. That
                             ' first place can also be earlier in the line than the odds cell.
                             vard1 = VB.Right(matcha, Len(matcha) - 10 - InStr(matcha, Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", "")))
-                            koefx = Replace(VB.Right(VB.Left(vard1, InStr(vard1, "</a></span>") - 1), 5), ">", "")
+                            koefx = Double.Parse(Replace(VB.Right(VB.Left(vard1, InStr(vard1, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             ' The away odds sit at a fixed distance of 79 characters from the line
                             ' end. Any change in the trailing markup shifts them.
-                            koef2 = Replace(VB.Left(VB.Right(matcha, 79), 5), ">", "")
+                            koef2 = Double.Parse(Replace(VB.Left(VB.Right(matcha, 79), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             ' Lines without odds store 0, not null.
                             koef1 = 0
@@ -93,9 +93,9 @@ Public Class next_games_frm
                         sqlCMD.Parameters.AddWithValue("?", tmimeto)
                         sqlCMD.Parameters.AddWithValue("?", Trim(vard))
                         sqlCMD.Parameters.AddWithValue("?", Trim(kom2))
-                        sqlCMD.Parameters.AddWithValue("?", CStr(koef1))
-                        sqlCMD.Parameters.AddWithValue("?", CStr(koefx))
-                        sqlCMD.Parameters.AddWithValue("?", CStr(koef2))
+                        sqlCMD.Parameters.AddWithValue("?", koef1)
+                        sqlCMD.Parameters.AddWithValue("?", koefx)
+                        sqlCMD.Parameters.AddWithValue("?", koef2)
                         sqlCMD.Parameters.AddWithValue("?", Stats.cmb_salis.Text)
                         rowInsertCount = sqlCMD.ExecuteNonQuery()
 
@@ -192,13 +192,13 @@ Public Class next_games_frm
                             kom2 = Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a>") - 1), Len(VB.Left(matcha, InStr(matcha, "</a>") - 1)) - Len(VB.Left(matcha, InStr(matcha, " - ") + 1))), "'", "")
                             'koefi
                             If InStr(matcha, "<span>") > 0 Then
-                                koef1 = Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", "")
+                                koef1 = Double.Parse(Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                                 Dim vard1 As String
                                 vard1 = VB.Right(matcha, Len(matcha) - 10 - InStr(matcha, Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", "")))
-                                koefx = Replace(VB.Right(VB.Left(vard1, InStr(vard1, "</a></span>") - 1), 5), ">", "")
+                                koefx = Double.Parse(Replace(VB.Right(VB.Left(vard1, InStr(vard1, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                                 ' Here the away odds are 26 characters from the line end, matching
                                 ' this page's layout rather than the league page's.
-                                koef2 = Replace(VB.Left(VB.Right(matcha, 26), 5), ">", "")
+                                koef2 = Double.Parse(Replace(VB.Left(VB.Right(matcha, 26), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 koef1 = 0
                                 koefx = 0
@@ -237,9 +237,9 @@ Public Class next_games_frm
                             sqlCMD.Parameters.AddWithValue("?", tmimeto)
                             sqlCMD.Parameters.AddWithValue("?", Trim(vard))
                             sqlCMD.Parameters.AddWithValue("?", Trim(kom2))
-                            sqlCMD.Parameters.AddWithValue("?", CStr(koef1))
-                            sqlCMD.Parameters.AddWithValue("?", CStr(koefx))
-                            sqlCMD.Parameters.AddWithValue("?", CStr(koef2))
+                            sqlCMD.Parameters.AddWithValue("?", koef1)
+                            sqlCMD.Parameters.AddWithValue("?", koefx)
+                            sqlCMD.Parameters.AddWithValue("?", koef2)
                             sqlCMD.Parameters.AddWithValue("?", If(Datblc, ""))
                             sqlCMD.Parameters.AddWithValue("?", If(league, ""))
                             rowInsertCount = sqlCMD.ExecuteNonQuery()

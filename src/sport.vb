@@ -500,25 +500,26 @@ point:
 
 
                         ' The odds are the 9th, 11th and 13th "<" pieces. Only the last four
-                        ' characters of each are read; for example, ">2.15" becomes 2.15. If the
-                        ' first odds cell ends in "/td", the row has no odds and all three are
-                        ' stored as 0.
+                        ' characters of each are read, with a "." decimal point whatever the
+                        ' current culture; for example, ">2.15" becomes 2.15. If the first odds
+                        ' cell ends in "/td", the row has no odds and all three are stored as 0.
                         If Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(8), 4), ">", ""), "bsp;", "0") = "/td" Then
 
                             koef_1 = 0
                             koef_x = 0
                             koef_2 = 0
                         Else
-                            koef_1 = Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(8), 4), ">", ""), "bsp;", "0")
-                            koef_x = Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(10), 4), ">", ""), "bsp;", "0")
-                            koef_2 = Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(12), 4), ">", ""), "bsp;", "0")
+                            koef_1 = Double.Parse(Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(8), 4), ">", ""), "bsp;", "0"), System.Globalization.CultureInfo.InvariantCulture)
+                            koef_x = Double.Parse(Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(10), 4), ">", ""), "bsp;", "0"), System.Globalization.CultureInfo.InvariantCulture)
+                            koef_2 = Double.Parse(Replace(Replace(Microsoft.VisualBasic.Right(testis.Split("<")(12), 4), ">", ""), "bsp;", "0"), System.Globalization.CultureInfo.InvariantCulture)
                         End If
 
 
-                        ' The numbers are inlined as quoted literals. The text values bind by
+                        ' The numbers are inlined as quoted literals, the odds with a "." decimal
+                        ' point. The text values bind by
                         ' position: dat, team1, team2, lyg, round. The half-time fields are always
                         ' 0 here.
-                        sqklas = "INSERT INTO [#" + Replace(temp, " ", "-") + "] (dat, team1, team2, iv1, iv2, koef_1, koef_x, koef_2, lyg, round, HT1IV1, HT1IV2, HT2IV1, HT2IV2) VALUES(?,?,?,'" & POS1 & "','" & POS2 & "','" & koef_1 & "','" & koef_x & "','" & koef_2 & "',?,?,'" & HT1IV1 & "','" & HT1IV2 & "','" & HT2IV1 & "','" & HT2IV2 & "')"
+                        sqklas = "INSERT INTO [#" + Replace(temp, " ", "-") + "] (dat, team1, team2, iv1, iv2, koef_1, koef_x, koef_2, lyg, round, HT1IV1, HT1IV2, HT2IV1, HT2IV2) VALUES(?,?,?,'" & POS1 & "','" & POS2 & "','" & koef_1.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & koef_x.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & koef_2.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',?,?,'" & HT1IV1 & "','" & HT1IV2 & "','" & HT2IV1 & "','" & HT2IV2 & "')"
                         Stats.ProgressBar1.Value = testint
                         trinkimo_komanda = New OleDbCommand(sqklas, conn)
                         trinkimo_komanda.Parameters.AddWithValue("?", data_)

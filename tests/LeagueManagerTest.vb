@@ -35,6 +35,17 @@ Public Class LeagueManagerTest
         Assert.Equal(13, main.MasterTemplate.Rows(0).Cells("PO").Value)
     End Sub
 
+    ' Under a culture that writes decimals with a comma, a league's results keep their odds.
+    <Fact>
+    Sub DownloadsOddsUnderACommaDecimalCulture()
+        ' Mono's Windows Forms fails to start under lt-LT, so the main form is made first.
+        sport_analyzer.My.MyProject.Forms.Stats.Show()
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("lt-LT")
+        LoadLeague("England", "Premier League 2012/2013")
+        Assert.Equal(15L, Execute("SELECT COUNT(*) FROM ""#England"""))
+        Assert.Equal("1.85 3.6 4.2", Execute("SELECT koef_1 || ' ' || koef_x || ' ' || koef_2 FROM ""#England"" WHERE team1 = 'Arsenal' AND team2 = 'Tottenham'"))
+    End Sub
+
     ' J8: the menu's "Updates" opens the league manager in the main form's place; "Delete league"
     ' removes a stored league's results, and it can be downloaded again.
     <Fact>

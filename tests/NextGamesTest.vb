@@ -41,6 +41,17 @@ Public Class NextGamesTest
         Assert.Equal(3.0, CDbl(frm.RadGridView1.Rows(1).Cells("koef1").Value))
     End Sub
 
+    ' Under a culture that writes decimals with a comma, the league's and the day's odds keep their value.
+    <Fact>
+    Sub OddsKeepTheirValueUnderACommaDecimalCulture()
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("lt-LT")
+        frm.RadButton3.PerformClick()
+        Assert.Equal("2.6 3.3 2.7", Execute("SELECT koef1 || ' ' || koefx || ' ' || koef2 FROM next_games WHERE kom1 = 'Tottenham'"))
+        frm.RadCalendar1.SelectedDate = Date.Today.AddDays(1)
+        frm.RadButton1.PerformClick()
+        Assert.Equal("3.4 3.5 2.05", Execute("SELECT koef1 || ' ' || koefx || ' ' || koef2 FROM next_games WHERE kom1 = 'Hawkes Bay United'"))
+    End Sub
+
     <Fact>
     Sub DoubleClickPutsTheFixtureIntoTheMainForm()
         frm.RadCalendar1.SelectedDate = Date.Today.AddDays(1)
