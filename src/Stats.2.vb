@@ -57,11 +57,12 @@ Partial Public Class Stats
         Me.Guest_allTableAdapter.Fill(Me.DbaseDataSet.Guest_all)
         Me.Home_allTableAdapter.Fill(Me.DbaseDataSet.Home_all)
         Me.Team2NewTableAdapter.Fill(Me.DbaseDataSet.Team2New)
+        Me.RoundsTableAdapter.Fill(Me.DbaseDataSet.rounds)
         Timer1.Start()
 
 
         ' Any error from here on jumps to l0 and ends the method. If there is no current grid cell
-        ' or a logo line fails, the rounds table is not filled.
+        ' or a logo line fails, the logos are not set.
         On Error GoTo l0
         ' With no current cell, the cast yields Nothing and reading RowIndex raises, which jumps
         ' straight to l0.
@@ -71,7 +72,6 @@ Partial Public Class Stats
         PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & Me.MasterTemplate.Rows.Item(selRowIndex).Cells.Item("Teams").Value & ".GIF"
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & tms2.Text & ".GIF"
 
-        Me.RoundsTableAdapter.Fill(Me.DbaseDataSet.rounds)
 l0:
     End Sub
 

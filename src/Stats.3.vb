@@ -206,6 +206,7 @@ Partial Public Class Stats
             ProgressBar1.Value = 0
             con.Close()
         End If
+        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
         ' Errors are trapped only from here on. Anything thrown in the database block above still
         ' reaches the caller, while a failure below, such as having no current cell, silently
@@ -220,7 +221,6 @@ Partial Public Class Stats
         ' exactly as shown.
         PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & tms2.Text & ".GIF"
-        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
 aaa:
 
@@ -280,6 +280,7 @@ aaa:
 
             ProgressBar1.Value = 0
         End If
+        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
         On Error GoTo aaa
 
@@ -288,8 +289,6 @@ aaa:
 
         PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & tms2.Text & ".GIF"
-
-        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
 aaa:
 

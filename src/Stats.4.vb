@@ -88,8 +88,9 @@ Partial Public Class Stats
 
             Me.Lyg_countTableAdapter.Fill(Me.DbaseDataSet.Lyg_count)
         End If
+        Me.RoundsTableAdapter.Fill(Me.DbaseDataSet.rounds)
         ' From here on, any error jumps to myerr and the rest of the handler is skipped. With no
-        ' current grid cell, neither picture changes and rounds is not refilled.
+        ' current grid cell, neither picture changes.
         On Error GoTo myerr
         Dim sXX As String = MasterTemplate.CurrentCell.RowIndex
 
@@ -101,7 +102,6 @@ Partial Public Class Stats
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" + tms2.Text + ".GIF"
 
 
-        Me.RoundsTableAdapter.Fill(Me.DbaseDataSet.rounds)
 myerr:
     End Sub
 

@@ -55,6 +55,17 @@ Public Class StartupTest
         Assert.Equal("Auckland City", main.MasterTemplate.Rows(0).Cells("Teams").Value)
     End Sub
 
+    ' J2: a country whose league has no games yet lists no rounds, not those of the league before.
+    <Fact>
+    Sub ALeagueWithNoGamesListsNoRounds()
+        LoadLeague("England", "Premier League 2012/2013")
+        Site.Add("league|Italy|serie-a-2012-2013|Serie A|2012/2013")
+        LoadLeague("Italy", "Serie A 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        Assert.Equal("Serie A 2012/2013", main.cmb_league.Text)
+        Assert.Equal(0, main.RoundasComboBox.Items.Count)
+    End Sub
+
     ' J3: a league's table, and beside it the home and away games of the team chosen in it.
     <Fact>
     Sub ChoosingALeagueShowsItsTableAndATeamsGames()
