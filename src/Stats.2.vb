@@ -76,13 +76,18 @@ l0:
     End Sub
 
     ''' <summary>
-    ''' Colours the main grid per cell. Grid cell elements are reused as rows scroll, so any style
-    ''' set here stays on the element until a later pass sets it again.
+    ''' Colours the main grid per cell. Grid cell elements are reused as rows scroll, so each cell
+    ''' first takes back the grid's own style before the handler sets its own.
     ''' </summary>
     Private Sub RadGridView1_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles MasterTemplate.CellFormatting
         ' An error on any line below, such as a non-numeric or null cell value, skips the rest of
         ' the formatting for this cell only.
         On Error GoTo l0
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ImageProperty, ValueResetFlags.Local)
         ' TryCast returns Nothing for a column that is not a GridViewDataColumn. The FieldName
         ' checks below then raise, and the handler above ends formatting of that cell.
         Dim ColumnInfo As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
@@ -148,7 +153,7 @@ l0:
         ' Avg is split into ten bands of width 10. Each band excludes its lower bound and includes
         ' its upper bound, except the last band, which includes 0. For example Avg 90 falls in the
         ' 80-90 band, and 90.5 falls in the top band. Values above 100 or below 0 match no band
-        ' and keep their previous colours. Bands above 50 use white text; bands at 50 and below
+        ' and keep the grid's colours. Bands above 50 use white text; bands at 50 and below
         ' use black.
         If ColumnInfo.FieldName = "Teams" Or ColumnInfo.FieldName = "Avg" Then
             If e.CellElement.RowInfo.Cells.Item("Avg").Value > 90 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 100 Then
@@ -223,6 +228,10 @@ l0:
     ''' inside this method.
     ''' </summary>
     Private Sub RadGridView2_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView2.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, ValueResetFlags.Local)
         Dim ColumnInfo As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
 
         ' Goal difference sets the colour of both the iv and Diff cells. A positive value gives

@@ -4,6 +4,10 @@ Partial Public Class Stats
     Inherits Telerik.WinControls.UI.RadForm
 
     Private Sub RadGridView3_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView3.CellFormatting
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         Dim dataColumn As Telerik.WinControls.UI.GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, Telerik.WinControls.UI.GridViewDataColumn)
 
         ' Both the "iv" and the "Diff" cells are coloured by the row's "diff" value: green above
