@@ -202,9 +202,9 @@ Partial Public Class Stats
                             ' decimal point, whatever the current culture, and stored as numbers.
                             koef1 = Double.Parse(Replace(Strings.Right(Strings.Left(str0, InStr(str0, "</a></span>", CompareMethod.Binary) - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
 
-                            ' Cuts the line from 11 characters past where the first odds text
-                            ' starts, so the next "</a></span>" in shart closes the second odds.
-                            shart = Strings.Right(str0, Len(str0) - 10 - InStr(str0, Replace(Strings.Right(Strings.Left(str0, InStr(str0, "</a></span>", CompareMethod.Binary) - 1), 5), ">", ""), CompareMethod.Binary))
+                            ' Cuts the line just after the start of the first "</a></span>", so the
+                            ' next "</a></span>" in shart closes the second odds.
+                            shart = Strings.Right(str0, Len(str0) - InStr(str0, "</a></span>", CompareMethod.Binary))
                             koef2 = Double.Parse(Replace(Strings.Right(Strings.Left(shart, InStr(shart, "</a></span>", CompareMethod.Binary) - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             ' The third odds sit at a fixed place: the 5 characters starting 74
                             ' characters from the end of the line.

@@ -70,10 +70,9 @@ Public Class next_games_frm
                             ' whatever the current culture, and stored as numbers.
                             koef1 = Double.Parse(Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             Dim vard1 As String
-                            ' Starts 11 characters after the first place the koef1 text appears in
-                            ' the line, so the next "</a></span>" search finds the X odds. That
-                            ' first place can also be earlier in the line than the odds cell.
-                            vard1 = VB.Right(matcha, Len(matcha) - 10 - InStr(matcha, Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", "")))
+                            ' Starts just after the start of the first "</a></span>", so the next
+                            ' "</a></span>" search finds the X odds.
+                            vard1 = VB.Right(matcha, Len(matcha) - InStr(matcha, "</a></span>"))
                             koefx = Double.Parse(Replace(VB.Right(VB.Left(vard1, InStr(vard1, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                             ' The away odds sit at a fixed distance of 79 characters from the line
                             ' end. Any change in the trailing markup shifts them.
@@ -194,7 +193,7 @@ Public Class next_games_frm
                             If InStr(matcha, "<span>") > 0 Then
                                 koef1 = Double.Parse(Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                                 Dim vard1 As String
-                                vard1 = VB.Right(matcha, Len(matcha) - 10 - InStr(matcha, Replace(VB.Right(VB.Left(matcha, InStr(matcha, "</a></span>") - 1), 5), ">", "")))
+                                vard1 = VB.Right(matcha, Len(matcha) - InStr(matcha, "</a></span>"))
                                 koefx = Double.Parse(Replace(VB.Right(VB.Left(vard1, InStr(vard1, "</a></span>") - 1), 5), ">", ""), System.Globalization.CultureInfo.InvariantCulture)
                                 ' Here the away odds are 26 characters from the line end, matching
                                 ' this page's layout rather than the league page's.
