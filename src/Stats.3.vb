@@ -163,9 +163,9 @@ Partial Public Class Stats
             cmd.Parameters.AddWithValue("lygaa", lyg)
             Dim rowsaffected As Integer = cmd.ExecuteNonQuery()
 
-            ' rez is a table or a saved query, so the check takes any type; it is dropped only when it exists.
-            Dim schema As DataTable = con.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, rez, Nothing})
-            If schema.Rows.Count > 0 Then
+            Dim schema As DataTable = con.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, rez, "TABLE"})
+            ' rez, a table or a saved query, is dropped only when it exists.
+            If DoesTableExist() Then
                 query = "DROP TABLE rez"
                 cmd = New OleDb.OleDbCommand(query, con)
                 rowsaffected = cmd.ExecuteNonQuery()

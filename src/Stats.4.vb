@@ -43,12 +43,12 @@ Partial Public Class Stats
 
             Dim numRowsAffected_1 As Integer = myCommand3.ExecuteNonQuery()
 
-            Dim myData2 As DataTable = myConnection2.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, "rez", Nothing})
+            Dim myData2 As DataTable = myConnection2.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, "rez", "TABLE"})
 
             ' rez, a table or a saved query, is dropped when it exists and then created again as a
             ' saved query over the selected country's table. The CREATE below would fail if the old
             ' rez were still there.
-            If myData2.Rows.Count > 0 Then
+            If DoesTableExist() Then
                 sStrn = "DROP TABLE rez"
 
                 Dim myCommand4 As New OleDbCommand(sStrn, myConnection2)

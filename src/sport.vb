@@ -516,9 +516,8 @@ point:
 
 
                         ' The numbers are inlined as quoted literals, the odds with a "." decimal
-                        ' point. The text values bind by
-                        ' position: dat, team1, team2, lyg, round. The half-time fields are always
-                        ' 0 here.
+                        ' point. The text values bind by position: dat, team1, team2, lyg, round.
+                        ' The half-time fields are always 0 here.
                         sqklas = "INSERT INTO [#" + Replace(temp, " ", "-") + "] (dat, team1, team2, iv1, iv2, koef_1, koef_x, koef_2, lyg, round, HT1IV1, HT1IV2, HT2IV1, HT2IV2) VALUES(?,?,?,'" & POS1 & "','" & POS2 & "','" & koef_1.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & koef_x.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & koef_2.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',?,?,'" & HT1IV1 & "','" & HT1IV2 & "','" & HT2IV1 & "','" & HT2IV2 & "')"
                         Stats.ProgressBar1.Value = testint
                         trinkimo_komanda = New OleDbCommand(sqklas, conn)
@@ -910,9 +909,9 @@ pabaiga:
         teams()
 
         connGetSchema.Open()
-        dataas = connGetSchema.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Catalog, Nothing})
+        dataas = connGetSchema.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Catalog, "TABLE"})
         ' rez, a table or a saved query, is dropped only when it exists.
-        If dataas.Rows.Count > 0 Then
+        If DoesTableExist() Then
             sqlGetSchema = "DROP TABLE rez"
             trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
             Trinkimas = trinkimo_komanda.ExecuteNonQuery()
