@@ -4,6 +4,10 @@ Partial Public Class Stats
     Inherits Telerik.WinControls.UI.RadForm
 
     Private Sub RadGridView3_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView3.CellFormatting
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         Dim dataColumn As Telerik.WinControls.UI.GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, Telerik.WinControls.UI.GridViewDataColumn)
 
         ' Both the "iv" and the "Diff" cells are coloured by the row's "diff" value: green above
@@ -160,9 +164,12 @@ Partial Public Class Stats
             Dim rowsaffected As Integer = cmd.ExecuteNonQuery()
 
             Dim schema As DataTable = con.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, rez, "TABLE"})
-            query = "DROP TABLE rez"
-            cmd = New OleDb.OleDbCommand(query, con)
-            rowsaffected = cmd.ExecuteNonQuery()
+            ' rez, a table or a saved query, is dropped only when it exists.
+            If DoesTableExist() Then
+                query = "DROP TABLE rez"
+                cmd = New OleDb.OleDbCommand(query, con)
+                rowsaffected = cmd.ExecuteNonQuery()
+            End If
 
             Dim ccmd As OleDbCommand
             Dim cconn As OleDbConnection
@@ -203,6 +210,7 @@ Partial Public Class Stats
             ProgressBar1.Value = 0
             con.Close()
         End If
+        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
         ' Errors are trapped only from here on. Anything thrown in the database block above still
         ' reaches the caller, while a failure below, such as having no current cell, silently
@@ -217,7 +225,6 @@ Partial Public Class Stats
         ' exactly as shown.
         PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & tms2.Text & ".GIF"
-        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
 aaa:
 
@@ -277,6 +284,7 @@ aaa:
 
             ProgressBar1.Value = 0
         End If
+        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
         On Error GoTo aaa
 
@@ -285,8 +293,6 @@ aaa:
 
         PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & tms2.Text & ".GIF"
-
-        RoundsTableAdapter.Fill(DbaseDataSet.rounds)
 
 aaa:
 

@@ -45,12 +45,15 @@ Partial Public Class Stats
 
             Dim myData2 As DataTable = myConnection2.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, "rez", "TABLE"})
 
-            ' rez is dropped and then created again as a saved query over the selected country's
-            ' table. The CREATE below would fail if the old rez were still there.
-            sStrn = "DROP TABLE rez"
+            ' rez, a table or a saved query, is dropped when it exists and then created again as a
+            ' saved query over the selected country's table. The CREATE below would fail if the old
+            ' rez were still there.
+            If DoesTableExist() Then
+                sStrn = "DROP TABLE rez"
 
-            Dim myCommand4 As New OleDbCommand(sStrn, myConnection2)
-            Dim numRowsAffected_2 As Integer = myCommand4.ExecuteNonQuery()
+                Dim myCommand4 As New OleDbCommand(sStrn, myConnection2)
+                Dim numRowsAffected_2 As Integer = myCommand4.ExecuteNonQuery()
+            End If
 
             Dim myConnection3 As OleDbConnection
             myConnection3 = New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=C:\sport-analyzer\dbase.mdb;")
@@ -85,8 +88,9 @@ Partial Public Class Stats
 
             Me.Lyg_countTableAdapter.Fill(Me.DbaseDataSet.Lyg_count)
         End If
+        Me.RoundsTableAdapter.Fill(Me.DbaseDataSet.rounds)
         ' From here on, any error jumps to myerr and the rest of the handler is skipped. With no
-        ' current grid cell, neither picture changes and rounds is not refilled.
+        ' current grid cell, neither picture changes.
         On Error GoTo myerr
         Dim sXX As String = MasterTemplate.CurrentCell.RowIndex
 
@@ -98,7 +102,6 @@ Partial Public Class Stats
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" + tms2.Text + ".GIF"
 
 
-        Me.RoundsTableAdapter.Fill(Me.DbaseDataSet.rounds)
 myerr:
     End Sub
 

@@ -43,6 +43,29 @@ Public Class StartupTest
         Assert.Equal("15", main.Skaicius.Text)
     End Sub
 
+    ' J2: where the database has no rez, choosing a country makes it.
+    <Fact>
+    Sub ChoosingACountryMakesAMissingRez()
+        LoadLeague("New Zealand", "Premiership 2012/2013")
+        LoadLeague("England", "Premier League 2012/2013")
+        Execute("DROP VIEW rez")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.cmb_salis.SelectedValue = "New Zealand"
+        Assert.Equal("Premiership 2012/2013", Execute("SELECT group_concat(DISTINCT lyg) FROM rez"))
+        Assert.Equal("Auckland City", main.MasterTemplate.Rows(0).Cells("Teams").Value)
+    End Sub
+
+    ' J2: a country whose league has no games yet lists no rounds, not those of the league before.
+    <Fact>
+    Sub ALeagueWithNoGamesListsNoRounds()
+        LoadLeague("England", "Premier League 2012/2013")
+        Site.Add("league|Italy|serie-a-2012-2013|Serie A|2012/2013")
+        LoadLeague("Italy", "Serie A 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        Assert.Equal("Serie A 2012/2013", main.cmb_league.Text)
+        Assert.Equal(0, main.RoundasComboBox.Items.Count)
+    End Sub
+
     ' J3: a league's table, and beside it the home and away games of the team chosen in it.
     <Fact>
     Sub ChoosingALeagueShowsItsTableAndATeamsGames()
