@@ -13,31 +13,34 @@ Public Class betting
         MyConnection1.Open()
         command = New OleDbCommand("SELECT [q-prognoz_total].* FROM [q-prognoz_total]", MyConnection1)
         Dim Reader1 As OleDbDataReader = command.ExecuteReader
-        ' The boxes end up holding the last row read. If the totals query returns no row they stay
-        ' empty.
-        While Reader1.Read()
-            Me.Total.Text = Reader1(0)
-            Me.wins.Text = Reader1(1)
-            Me.lost.Text = Reader1(2)
-            Me.totalstake.Text = Reader1(3)
-            ' Positive values get a leading "+"; zero and negative values are shown as they come,
-            ' a negative one with its own minus sign.
-            If Reader1(4) > 0 Then
-                Me.profit.Text = "+" & Reader1(4)
-            Else
-                Me.profit.Text = Reader1(4)
-            End If
-            If Reader1(5) > 0 Then
-                Me.yield.Text = "+" & Reader1(5)
-            Else
-                Me.yield.Text = Reader1(5)
-            End If
-            Me.Strikerate.Text = Reader1(6)
-        End While
-        Reader1.Close()
-        MyConnection1.Close()
+        Try
+            ' The boxes end up holding the last row read. If the totals query returns no row they stay
+            ' empty.
+            While Reader1.Read()
+                Me.Total.Text = Reader1(0)
+                Me.wins.Text = Reader1(1)
+                Me.lost.Text = Reader1(2)
+                Me.totalstake.Text = Reader1(3)
+                ' Positive values get a leading "+"; zero and negative values are shown as they come,
+                ' a negative one with its own minus sign.
+                If Reader1(4) > 0 Then
+                    Me.profit.Text = "+" & Reader1(4)
+                Else
+                    Me.profit.Text = Reader1(4)
+                End If
+                If Reader1(5) > 0 Then
+                    Me.yield.Text = "+" & Reader1(5)
+                Else
+                    Me.yield.Text = Reader1(5)
+                End If
+                Me.Strikerate.Text = Reader1(6)
+            End While
+        Finally
+            Reader1.Close()
+            MyConnection1.Close()
+        End Try
         '...........................................................................................
-        If Me.yield.Text > 0 Then
+        If Me.yield.Text <> "" AndAlso Me.yield.Text > 0 Then
             Me.yield.ForeColor = Color.Green
         Else
             Me.yield.ForeColor = Color.Red
