@@ -191,13 +191,16 @@ Public Class Chess
 
     'great cell color.......
     Private Sub RadGridView1_CellFormatting(ByVal sender As Object, ByVal e As CellFormattingEventArgs) Handles RadGridView1.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
 
 
         ' Colours each result cell by comparing the two sides of a score written around a colon.
         ' The left side higher gives dark green, the right side higher gives dark red, and equal
         ' sides give dark goldenrod. Every branch turns the fill off, so only the text colour
-        ' shows. A column this handler does not name keeps whatever style its cell element already
-        ' has.
+        ' shows. A column this handler does not name keeps the grid's own style.
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         ' Rows whose hidden tbl value is 1 get their position and team name neither filled nor
         ' drawn, so those two cells look empty. The lookup of Cells("tbl") relies on the tbl grid
