@@ -4,10 +4,14 @@ Partial Public Class Vs
 
     ''' <summary>
     ''' Called for each cell of RadGridView2 as it is formatted. It colours only the columns named
-    ''' below and leaves other cells untouched. Where two rules hit the same cell, the later one in
-    ''' this method sets the final colour.
+    ''' below and leaves other cells in the grid's own colours. Where two rules hit the same cell,
+    ''' the later one in this method sets the final colour.
     ''' </summary>
     Private Sub RadGridView2_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView2.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         ' Both the "iv" and "Diff" cells take their colour from the row's "diff" value, so they
         ' always share one colour. Above 0 is green, exactly 0 is yellow and anything else is
@@ -36,7 +40,7 @@ Partial Public Class Vs
             ' Each band excludes its lower bound and includes its upper one. For example, Avg 90
             ' falls in the 80 to 90 band and 90.5 in the top band. Only the last band includes its
             ' lower bound, so 0 to 10 is white. An Avg above 100 or below 0 matches no band, and
-            ' the cell keeps whatever colour it already has.
+            ' the cell keeps the grid's own colours.
             If e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100 Then
                 ' The five darkest bands (Avg above 50) use white text and the lighter ones use
                 ' black.
@@ -129,6 +133,10 @@ Partial Public Class Vs
     ''' change in the other, or the two grids will colour the same data differently.
     ''' </summary>
     Private Sub RadGridView3_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView3.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "iv" Or column.FieldName = "Diff" Then
             If e.CellElement.RowInfo.Cells("diff").Value > 0 Then

@@ -9,6 +9,10 @@ Partial Public Class Vs
     ''' turned brown if it is the selected team.
     ''' </summary>
     Private Sub RadGridView4_CellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView4.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "iv" Or column.FieldName = "Diff" Then
             ' Both the iv and Diff cells take their colour from the row's diff value, so the
@@ -37,8 +41,8 @@ Partial Public Class Vs
         If column.FieldName = "team2" Then
             ' Ten bands, each open at the bottom and closed at the top, as (90,100], (80,90] and
             ' so on down to a closed [0,10]. For example, Avg 90 falls in the second band and 90.5
-            ' in the top one. An Avg above 100 or below 0 matches no band and leaves the cell's
-            ' colours unchanged.
+            ' in the top one. An Avg above 100 or below 0 matches no band and leaves the cell in
+            ' the grid's own colours.
             If e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100 Then
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 ' Bands above 50 use white text on the darker blues. From 50 down the text is
@@ -137,6 +141,10 @@ Partial Public Class Vs
     ''' or band limits need to be made in both handlers to keep the grids consistent.
     ''' </summary>
     Private Sub RadGridView1_CellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView1.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "iv" Or column.FieldName = "Diff" Then
             ' The iv and Diff cells are both coloured from diff: positive is a win, 0 is a draw,
@@ -161,7 +169,7 @@ Partial Public Class Vs
 
         If column.FieldName = "team1" Then
             ' These are the same ten Avg bands as the other grid, applied to the team1 cell.
-            ' Values outside 0 to 100 leave the cell as it was.
+            ' Values outside 0 to 100 leave the cell in the grid's own colours.
             If e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100 Then
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White

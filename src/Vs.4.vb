@@ -9,13 +9,17 @@ Partial Public Class Vs
     ''' 100.
     ''' </summary>
     Private Sub RadGridView5_CellFormatting(sender As Object, e As CellFormattingEventArgs) Handles RadGridView5.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, ValueResetFlags.Local)
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         ' Both columns read the same row's Avg cell, so a team's name always gets the same colour
         ' as its average.
         If column.FieldName = "Teams" Or column.FieldName = "Avg" Then
             ' Each band excludes its lower bound and includes its upper one: an average of exactly
             ' 90 falls in the 80–90 band, while 90.5 falls here. Values above 100 or below 0 match
-            ' no band and leave the cell's colours as they were.
+            ' no band and leave the cell in the grid's own colours.
             If (e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100) Then
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
