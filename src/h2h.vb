@@ -12,6 +12,9 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class h2h
 
+    ' Bold font of the chosen team's name in the top-eight grids, made on first use from the grids' font.
+    Private bold As Font
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -421,6 +424,10 @@ Public Class h2h
     ''' colours.
     ''' </summary>
     Private Sub RadGridView1_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView1.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
 
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "a" Or column.FieldName = "v1" Or column.FieldName = "team1" Then
@@ -587,10 +594,16 @@ Public Class h2h
     ''' <summary>
     ''' Results of the first team (Stats.tms1) against top-eight sides, coloured from tms1's point
     ''' of view whether it is listed as team1 or team2. The draw branch is checked last. If neither
-    ''' team column equals tms1 and the scores differ, no branch runs and the cell keeps whatever
-    ''' colours it had.
+    ''' team column equals tms1 and the scores differ, no branch runs and the cell keeps the grid's
+    ''' own colours.
     ''' </summary>
     Private Sub RadGridView2_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView2.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.FontProperty, Telerik.WinControls.ValueResetFlags.Local)
+        If bold Is Nothing Then bold = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
 
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "team1" Or column.FieldName = "sc" Or column.FieldName = "team2" Then
@@ -624,13 +637,12 @@ Public Class h2h
 
         If column.FieldName = "team1" Then
             If e.CellElement.RowInfo.Cells("team1").Value = Stats.tms1.Text Then
-                ' A new bold Font is created on every formatting pass where tms1 appears.
-                e.CellElement.Font = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
+                e.CellElement.Font = bold
             End If
         End If
         If column.FieldName = "team2" Then
             If e.CellElement.RowInfo.Cells("team2").Value = Stats.tms1.Text Then
-                e.CellElement.Font = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
+                e.CellElement.Font = bold
             End If
         End If
 
@@ -650,7 +662,7 @@ Public Class h2h
         End If
 
         ' Same ten bands as ProxTextBox, but the top band ends at 100. Values above 100 or below 0
-        ' are left unchanged.
+        ' keep the grid's own colours.
         If column.FieldName = "avg1" Then
             If e.CellElement.RowInfo.Cells("avg1").Value > 90 And e.CellElement.RowInfo.Cells("avg1").Value <= 100 Then
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
@@ -769,6 +781,10 @@ Public Class h2h
     ''' value.
     ''' </summary>
     Private Sub MasterTemplate_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles MasterTemplate.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
 
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "Teams" Or column.FieldName = "Avg" Then
@@ -832,6 +848,12 @@ Public Class h2h
     ''' goal line and bands.
     ''' </summary>
     Private Sub RadGridView3_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView3.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.FontProperty, Telerik.WinControls.ValueResetFlags.Local)
+        If bold Is Nothing Then bold = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
 
         Dim indicator As Integer
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
@@ -867,12 +889,12 @@ Public Class h2h
 
         If column.FieldName = "team1" Then
             If e.CellElement.RowInfo.Cells("team1").Value = Stats.tms2.Text Then
-                e.CellElement.Font = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
+                e.CellElement.Font = bold
             End If
         End If
         If column.FieldName = "team2" Then
             If e.CellElement.RowInfo.Cells("team2").Value = Stats.tms2.Text Then
-                e.CellElement.Font = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
+                e.CellElement.Font = bold
             End If
         End If
 
@@ -1006,6 +1028,10 @@ Public Class h2h
     ''' Same colouring as MasterTemplate: Teams and Avg both shaded by Avg.
     ''' </summary>
     Private Sub RadGridView4_CellFormatting(ByVal sender As Object, ByVal e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles RadGridView4.CellFormatting
+        e.CellElement.ResetValue(LightVisualElement.BackColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.ForeColorProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
+        e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
 
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "Teams" Or column.FieldName = "Avg" Then
