@@ -1674,7 +1674,7 @@ Partial Class Vs
         'A2
         '
         Me.A2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.A2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Statsh2h2BindingSource, "GG", True))
+        Me.A2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Statsh2h2BindingSource, "GG", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.A2.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(186, Byte))
         Me.A2.Location = New System.Drawing.Point(938, 83)
         Me.A2.Name = "A2"
@@ -1685,7 +1685,7 @@ Partial Class Vs
         'A1
         '
         Me.A1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.A1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Statsh2hBindingSource, "GG", True))
+        Me.A1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Statsh2hBindingSource, "GG", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.A1.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(186, Byte))
         Me.A1.Location = New System.Drawing.Point(74, 83)
         Me.A1.Name = "A1"

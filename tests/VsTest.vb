@@ -41,4 +41,18 @@ Public Class VsTest
         Assert.Equal(3, vs.RadGridView2.Rows.Count)
         Assert.Equal(Color.FromArgb(255, 192, 128).ToArgb(), CellColours(vs.RadGridView2, "T", 0)(0))
     End Sub
+
+    ' Arsenal took no away points; the form still closes, its difference boxes holding their own values.
+    <Fact>
+    Sub VsClosesWhenATeamTookNoAwayPoints()
+        LoadLeague("England", "Premier League 2012/2013")
+        Dim main = sport_analyzer.My.MyProject.Forms.Stats
+        main.tms1.SelectedValue = "Arsenal"
+        main.tms2.SelectedValue = "Liverpool"
+        main.RadButton6.PerformClick()
+        Dim vs = sport_analyzer.My.MyProject.Forms.Vs
+        Assert.Equal({"0", "-24.45", "+24.45"}, {vs.GGTextBox.Text, vs.A1.Text, vs.A2.Text})
+        vs.RadButton2.PerformClick()
+        Assert.True(vs.IsDisposed)
+    End Sub
 End Class
