@@ -42,7 +42,7 @@ Public Class VsTest
         Assert.Equal(Color.FromArgb(255, 192, 128).ToArgb(), CellColours(vs.RadGridView2, "T", 0)(0))
     End Sub
 
-    ' Arsenal took no away points; the form still closes, its difference boxes holding their own values.
+    ' Arsenal played no away game (away share 0); the form still closes, its difference boxes holding their own values.
     <Fact>
     Sub VsClosesWhenATeamTookNoAwayPoints()
         LoadLeague("England", "Premier League 2012/2013")
