@@ -20,7 +20,7 @@ Namespace Global.Telerik.WinControls
         Public Shared ReadOnly BackColorProperty As New RadProperty("BackColor")
         Public Shared ReadOnly ForeColorProperty As New RadProperty("ForeColor")
         Public Shared ReadOnly FontProperty As New RadProperty("Font")
-        Private kept As Dictionary(Of String, Object)
+        Private kept As VisualElement
 
         Public Property BackColor As Color
         Public Property ForeColor As Color
@@ -28,15 +28,13 @@ Namespace Global.Telerik.WinControls
 
         ' Keeps the style the grid gave the element, before the CellFormatting handlers set their own.
         Friend Sub Keep()
-            kept = New Dictionary(Of String, Object)
-            For Each p In GetType(Telerik.WinControls.UI.LightVisualElement).GetProperties()
-                If p.CanWrite Then kept(p.Name) = p.GetValue(Me)
-            Next
+            kept = CType(MemberwiseClone(), VisualElement)
         End Sub
 
         ' Takes a property back to the style the grid gave the element.
         Public Sub ResetValue(p As RadProperty, flags As ValueResetFlags)
-            GetType(Telerik.WinControls.UI.LightVisualElement).GetProperty(p.Name).SetValue(Me, kept(p.Name))
+            Dim prop = GetType(Telerik.WinControls.UI.LightVisualElement).GetProperty(p.Name)
+            prop.SetValue(Me, prop.GetValue(kept))
         End Sub
     End Class
 
