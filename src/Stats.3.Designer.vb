@@ -1,4 +1,0 @@
-Partial Class Stats
-    Inherits Telerik.WinControls.UI.RadForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Vs
-    Inherits Telerik.WinControls.UI.RadForm
-
-End Class
