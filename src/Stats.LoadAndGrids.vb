@@ -64,9 +64,8 @@ Partial Public Class Stats
         ' Any error from here on jumps to l0 and ends the method. If there is no current grid cell
         ' or a logo line fails, the logos are not set.
         On Error GoTo l0
-        ' With no current cell, the cast yields Nothing and reading RowIndex raises, which jumps
-        ' straight to l0.
-        selRowIndex = ((CType(Me.MasterTemplate.CurrentCell, Telerik.WinControls.UI.GridCellElement)).RowIndex)
+        ' With no current cell, reading RowIndex raises, which jumps straight to l0.
+        selRowIndex = Me.MasterTemplate.CurrentCell.RowIndex
         ' Logos are read from a folder named after the country, with the file named after the team
         ' in the current row plus ".GIF".
         PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" & cmb_salis.Text & "\" & Me.MasterTemplate.Rows.Item(selRowIndex).Cells.Item("Teams").Value & ".GIF"
@@ -100,11 +99,11 @@ l0:
                 ' R1 greater than R2 shows the down arrow, equal shows no-change, and less shows
                 ' the up arrow. For example R1 = 5 and R2 = 3 gives down.
                 If e.CellElement.RowInfo.Cells.Item("R1").Value > e.CellElement.RowInfo.Cells.Item("R2").Value Then
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Image = My.Resources.down
+                    e.CellElement.Image = My.Resources.down
                 ElseIf e.CellElement.RowInfo.Cells.Item("R1").Value = e.CellElement.RowInfo.Cells.Item("R2").Value Then
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Image = My.Resources.no
+                    e.CellElement.Image = My.Resources.no
                 ElseIf e.CellElement.RowInfo.Cells.Item("R1").Value < e.CellElement.RowInfo.Cells.Item("R2").Value Then
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Image = My.Resources.up
+                    e.CellElement.Image = My.Resources.up
                 End If
             End If
 
@@ -112,7 +111,7 @@ l0:
                 ' Only positive values get a leading "+". For example 4 shows as "+4", while 0 and
                 ' -2 keep their own text.
                 If e.CellElement.RowInfo.Cells.Item("diff").Value > 0 Then
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Text = "+" & e.CellElement.RowInfo.Cells.Item("diff").Value
+                    e.CellElement.Text = "+" & e.CellElement.RowInfo.Cells.Item("diff").Value
                 End If
             End If
 
@@ -137,7 +136,7 @@ l0:
                     e.CellElement.ForeColor = Color.White
 
                     e.CellElement.DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawText = True
 
                 End If
             End If
@@ -157,65 +156,65 @@ l0:
         ' use black.
         If ColumnInfo.FieldName = "Teams" Or ColumnInfo.FieldName = "Avg" Then
             If e.CellElement.RowInfo.Cells.Item("Avg").Value > 90 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 100 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(0, 34, 102)
+                e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 80 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 90 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(39, 64, 139)
+                e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 70 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 80 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(58, 95, 205)
+                e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 60 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 70 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(72, 118, 255)
+                e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 50 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 60 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(108, 166, 205)
+                e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 40 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 50 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(126, 192, 238)
+                e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 30 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 40 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(174, 238, 238)
+                e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 20 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 30 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(209, 238, 238)
+                e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 10 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 20 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(224, 238, 238)
+                e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value >= 0 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 10 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.White
+                e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -238,30 +237,30 @@ l0:
         ' green, zero gives yellow, and anything else gives coral. For example -1 gives coral.
         If ColumnInfo.FieldName = "iv" Or ColumnInfo.FieldName = "Diff" Then
             If e.CellElement.RowInfo.Cells.Item("diff").Value > 0 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.LimeGreen
+                e.CellElement.BackColor = Color.LimeGreen
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("diff").Value = 0 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.Yellow
+                e.CellElement.BackColor = Color.Yellow
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             Else
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.Coral
+                e.CellElement.BackColor = Color.Coral
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
         If ColumnInfo.FieldName = "Diff" Then
             ' Same rule as in the main grid: only positive values get a "+", so 3 shows as "+3".
             If e.CellElement.RowInfo.Cells.Item("diff").Value > 0 Then
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Text = "+" & e.CellElement.RowInfo.Cells.Item("diff").Value
+                e.CellElement.Text = "+" & e.CellElement.RowInfo.Cells.Item("diff").Value
             End If
         End If
 
@@ -269,65 +268,65 @@ l0:
         ' columns. Change both blocks together to keep the two grids consistent.
         If ColumnInfo.FieldName = "team2" Or ColumnInfo.FieldName = "Avg" Then
             If e.CellElement.RowInfo.Cells.Item("Avg").Value > 90 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 100 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(0, 34, 102)
+                e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 80 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 90 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(39, 64, 139)
+                e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 70 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 80 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(58, 95, 205)
+                e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 60 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 70 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(72, 118, 255)
+                e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 50 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 60 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(108, 166, 205)
+                e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 40 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 50 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(126, 192, 238)
+                e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 30 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 40 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(174, 238, 238)
+                e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 20 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 30 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(209, 238, 238)
+                e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value > 10 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 20 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.FromArgb(224, 238, 238)
+                e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells.Item("Avg").Value >= 0 And e.CellElement.RowInfo.Cells.Item("Avg").Value <= 10 Then
-                CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.White
+                e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
 
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 

@@ -22,18 +22,18 @@ Partial Public Class Vs
                 e.CellElement.ForeColor = Color.Black
                 ' Without DrawFill the BackColor set above is not painted. DrawText keeps the
                 ' value visible over the fill, and every branch below repeats this pair.
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("diff").Value = 0 Then
                 e.CellElement.BackColor = Color.Yellow
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             Else
                 e.CellElement.BackColor = Color.Coral
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
         If column.FieldName = "team2" Then
@@ -46,53 +46,53 @@ Partial Public Class Vs
                 ' black.
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 80 And e.CellElement.RowInfo.Cells("Avg").Value <= 90 Then
                 e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 70 And e.CellElement.RowInfo.Cells("Avg").Value <= 80 Then
                 e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 60 And e.CellElement.RowInfo.Cells("Avg").Value <= 70 Then
                 e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 50 And e.CellElement.RowInfo.Cells("Avg").Value <= 60 Then
                 e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 40 And e.CellElement.RowInfo.Cells("Avg").Value <= 50 Then
                 e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 30 And e.CellElement.RowInfo.Cells("Avg").Value <= 40 Then
                 e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 20 And e.CellElement.RowInfo.Cells("Avg").Value <= 30 Then
                 e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 10 And e.CellElement.RowInfo.Cells("Avg").Value <= 20 Then
                 e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value >= 0 And e.CellElement.RowInfo.Cells("Avg").Value <= 10 Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
         ' This runs after the Avg bands, so when the team2 name matches the team chosen in
@@ -101,8 +101,8 @@ Partial Public Class Vs
         If (column.FieldName = "dat" Or column.FieldName = "team2") AndAlso e.CellElement.RowInfo.Cells("team2").Value = Stats.tms2.Text Then
             e.CellElement.BackColor = Color.SaddleBrown
             e.CellElement.ForeColor = Color.White
-            DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-            DirectCast(e.CellElement, LightVisualElement).DrawText = True
+            e.CellElement.DrawFill = True
+            e.CellElement.DrawText = True
         End If
         If column.FieldName = "T" Then
             ' Cells("T").Value is an Object, so these comparisons are late-bound. With a numeric
@@ -112,18 +112,18 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("T").Value > RadTotal.Text Then
                 e.CellElement.BackColor = Color.PaleGreen
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value < RadTotal.Text Then
                 e.CellElement.BackColor = Color.FromArgb(255, 192, 128)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value = RadTotal.Text Then
                 e.CellElement.BackColor = Color.Khaki
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
     End Sub
@@ -142,18 +142,18 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("diff").Value > 0 Then
                 e.CellElement.BackColor = Color.LimeGreen
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("diff").Value = 0 Then
                 e.CellElement.BackColor = Color.Yellow
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             Else
                 e.CellElement.BackColor = Color.Coral
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
         If column.FieldName = "team1" Then
@@ -162,53 +162,53 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100 Then
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 80 And e.CellElement.RowInfo.Cells("Avg").Value <= 90 Then
                 e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 70 And e.CellElement.RowInfo.Cells("Avg").Value <= 80 Then
                 e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 60 And e.CellElement.RowInfo.Cells("Avg").Value <= 70 Then
                 e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 50 And e.CellElement.RowInfo.Cells("Avg").Value <= 60 Then
                 e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 40 And e.CellElement.RowInfo.Cells("Avg").Value <= 50 Then
                 e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 30 And e.CellElement.RowInfo.Cells("Avg").Value <= 40 Then
                 e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 20 And e.CellElement.RowInfo.Cells("Avg").Value <= 30 Then
                 e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 10 And e.CellElement.RowInfo.Cells("Avg").Value <= 20 Then
                 e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value >= 0 And e.CellElement.RowInfo.Cells("Avg").Value <= 10 Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
         ' As in the RadGridView2 handler, this comes after the bands, so the SaddleBrown marking
@@ -216,8 +216,8 @@ Partial Public Class Vs
         If (column.FieldName = "dat" Or column.FieldName = "team1") AndAlso e.CellElement.RowInfo.Cells("team1").Value = Stats.tms2.Text Then
             e.CellElement.BackColor = Color.SaddleBrown
             e.CellElement.ForeColor = Color.White
-            DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-            DirectCast(e.CellElement, LightVisualElement).DrawText = True
+            e.CellElement.DrawFill = True
+            e.CellElement.DrawText = True
 
         End If
         If column.FieldName = "T" Then
@@ -226,18 +226,18 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("T").Value > RadTotal.Text Then
                 e.CellElement.BackColor = Color.PaleGreen
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value < RadTotal.Text Then
                 e.CellElement.BackColor = Color.FromArgb(255, 192, 128)
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value = RadTotal.Text Then
                 e.CellElement.BackColor = Color.Khaki
                 e.CellElement.ForeColor = Color.Black
-                DirectCast(e.CellElement, LightVisualElement).DrawFill = True
-                DirectCast(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
     End Sub

@@ -24,54 +24,54 @@ Partial Public Class Vs
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
                 ' DrawFill has to be on for the BackColor to be painted.
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 80 And e.CellElement.RowInfo.Cells("Avg").Value <= 90) Then
                 e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 70 And e.CellElement.RowInfo.Cells("Avg").Value <= 80) Then
                 e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 60 And e.CellElement.RowInfo.Cells("Avg").Value <= 70) Then
                 e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 50 And e.CellElement.RowInfo.Cells("Avg").Value <= 60) Then
                 e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 40 And e.CellElement.RowInfo.Cells("Avg").Value <= 50) Then
                 e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 ' From this band down the fill is light enough that the text switches to black.
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 30 And e.CellElement.RowInfo.Cells("Avg").Value <= 40) Then
                 e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 20 And e.CellElement.RowInfo.Cells("Avg").Value <= 30) Then
                 e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value > 10 And e.CellElement.RowInfo.Cells("Avg").Value <= 20) Then
                 e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf (e.CellElement.RowInfo.Cells("Avg").Value >= 0 And e.CellElement.RowInfo.Cells("Avg").Value <= 10) Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
     End Sub

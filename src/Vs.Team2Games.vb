@@ -23,18 +23,18 @@ Partial Public Class Vs
                 e.CellElement.ForeColor = Color.Black
                 ' DrawFill has to be on for BackColor to be painted. DrawText keeps the value
                 ' visible over the fill.
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("diff").Value = 0 Then
                 e.CellElement.BackColor = Color.Yellow
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             Else
                 e.CellElement.BackColor = Color.Coral
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -48,53 +48,53 @@ Partial Public Class Vs
                 ' Bands above 50 use white text on the darker blues. From 50 down the text is
                 ' black.
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 80 And e.CellElement.RowInfo.Cells("Avg").Value <= 90 Then
                 e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 70 And e.CellElement.RowInfo.Cells("Avg").Value <= 80 Then
                 e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 60 And e.CellElement.RowInfo.Cells("Avg").Value <= 70 Then
                 e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 50 And e.CellElement.RowInfo.Cells("Avg").Value <= 60 Then
                 e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 40 And e.CellElement.RowInfo.Cells("Avg").Value <= 50 Then
                 e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 30 And e.CellElement.RowInfo.Cells("Avg").Value <= 40 Then
                 e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 20 And e.CellElement.RowInfo.Cells("Avg").Value <= 30 Then
                 e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 10 And e.CellElement.RowInfo.Cells("Avg").Value <= 20 Then
                 e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value >= 0 And e.CellElement.RowInfo.Cells("Avg").Value <= 10 Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -106,8 +106,8 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("team2").Value = Stats.tms1.Text Then
                 e.CellElement.BackColor = Color.SaddleBrown
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -119,18 +119,18 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("T").Value > RadTotal.Text Then
                 e.CellElement.BackColor = Color.PaleGreen
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value < RadTotal.Text Then
                 e.CellElement.BackColor = Color.FromArgb(255, 192, 128)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value = RadTotal.Text Then
                 e.CellElement.BackColor = Color.Khaki
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -152,18 +152,18 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("diff").Value > 0 Then
                 e.CellElement.BackColor = Color.LimeGreen
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("diff").Value = 0 Then
                 e.CellElement.BackColor = Color.Yellow
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             Else
                 e.CellElement.BackColor = Color.Coral
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -173,53 +173,53 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100 Then
                 e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 80 And e.CellElement.RowInfo.Cells("Avg").Value <= 90 Then
                 e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 70 And e.CellElement.RowInfo.Cells("Avg").Value <= 80 Then
                 e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 60 And e.CellElement.RowInfo.Cells("Avg").Value <= 70 Then
                 e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 50 And e.CellElement.RowInfo.Cells("Avg").Value <= 60 Then
                 e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 40 And e.CellElement.RowInfo.Cells("Avg").Value <= 50 Then
                 e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 30 And e.CellElement.RowInfo.Cells("Avg").Value <= 40 Then
                 e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 20 And e.CellElement.RowInfo.Cells("Avg").Value <= 30 Then
                 e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 10 And e.CellElement.RowInfo.Cells("Avg").Value <= 20 Then
                 e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value >= 0 And e.CellElement.RowInfo.Cells("Avg").Value <= 10 Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -229,8 +229,8 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("team1").Value = Stats.tms1.Text Then
                 e.CellElement.BackColor = Color.SaddleBrown
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 
@@ -241,18 +241,18 @@ Partial Public Class Vs
             If e.CellElement.RowInfo.Cells("T").Value > RadTotal.Text Then
                 e.CellElement.BackColor = Color.PaleGreen
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value < RadTotal.Text Then
                 e.CellElement.BackColor = Color.FromArgb(255, 192, 128)
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("T").Value = RadTotal.Text Then
                 e.CellElement.BackColor = Color.Khaki
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, LightVisualElement).DrawText = True
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
             End If
         End If
 

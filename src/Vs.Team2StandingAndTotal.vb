@@ -28,7 +28,7 @@ Partial Public Class Vs
             ' short-circuit, so both bounds are read for every band tried. The bands are tested
             ' from the top down and the first match wins.
             If e.CellElement.RowInfo.Cells("Avg").Value > 90 And e.CellElement.RowInfo.Cells("Avg").Value <= 100 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(102, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(0, 34, 102)
                 ' Text is white on the five darker bands above 50 and black on the five lighter
                 ' bands at 50 and below, to keep it readable.
                 e.CellElement.ForeColor = Color.White
@@ -38,25 +38,25 @@ Partial Public Class Vs
                 e.CellElement.DrawText = True
 
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 80 And e.CellElement.RowInfo.Cells("Avg").Value <= 90 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(39, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(139, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 70 And e.CellElement.RowInfo.Cells("Avg").Value <= 80 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(95, Byte), Integer), CType(CType(205, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 60 And e.CellElement.RowInfo.Cells("Avg").Value <= 70 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(118, Byte), Integer), CType(CType(255, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 50 And e.CellElement.RowInfo.Cells("Avg").Value <= 60 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(108, Byte), Integer), CType(CType(166, Byte), Integer), CType(CType(205, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(108, 166, 205)
                 ' 50–60 is the lightest band that still uses white text. The next band down
                 ' switches to black.
                 e.CellElement.ForeColor = Color.White
@@ -64,26 +64,26 @@ Partial Public Class Vs
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 40 And e.CellElement.RowInfo.Cells("Avg").Value <= 50 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(126, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 30 And e.CellElement.RowInfo.Cells("Avg").Value <= 40 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(174, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
 
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 20 And e.CellElement.RowInfo.Cells("Avg").Value <= 30 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(209, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("Avg").Value > 10 And e.CellElement.RowInfo.Cells("Avg").Value <= 20 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
@@ -106,57 +106,57 @@ Partial Public Class Vs
         If (col.FieldName = "hh") Then
 
             If e.CellElement.RowInfo.Cells("hh").Value > 90 And e.CellElement.RowInfo.Cells("hh").Value <= 100 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(102, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
 
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 80 And e.CellElement.RowInfo.Cells("hh").Value <= 90 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(39, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(139, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 70 And e.CellElement.RowInfo.Cells("hh").Value <= 80 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(95, Byte), Integer), CType(CType(205, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 60 And e.CellElement.RowInfo.Cells("hh").Value <= 70 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(118, Byte), Integer), CType(CType(255, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 50 And e.CellElement.RowInfo.Cells("hh").Value <= 60 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(108, Byte), Integer), CType(CType(166, Byte), Integer), CType(CType(205, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 40 And e.CellElement.RowInfo.Cells("hh").Value <= 50 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(126, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 30 And e.CellElement.RowInfo.Cells("hh").Value <= 40 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(174, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
 
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 20 And e.CellElement.RowInfo.Cells("hh").Value <= 30 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(209, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("hh").Value > 10 And e.CellElement.RowInfo.Cells("hh").Value <= 20 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
@@ -174,57 +174,57 @@ Partial Public Class Vs
         If (col.FieldName = "gg") Then
 
             If e.CellElement.RowInfo.Cells("gg").Value > 90 And e.CellElement.RowInfo.Cells("gg").Value <= 100 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(34, Byte), Integer), CType(CType(102, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(0, 34, 102)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
 
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 80 And e.CellElement.RowInfo.Cells("gg").Value <= 90 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(39, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(139, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(39, 64, 139)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 70 And e.CellElement.RowInfo.Cells("gg").Value <= 80 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(95, Byte), Integer), CType(CType(205, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(58, 95, 205)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 60 And e.CellElement.RowInfo.Cells("gg").Value <= 70 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(118, Byte), Integer), CType(CType(255, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(72, 118, 255)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 50 And e.CellElement.RowInfo.Cells("gg").Value <= 60 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(108, Byte), Integer), CType(CType(166, Byte), Integer), CType(CType(205, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(108, 166, 205)
                 e.CellElement.ForeColor = Color.White
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 40 And e.CellElement.RowInfo.Cells("gg").Value <= 50 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(126, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(126, 192, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 30 And e.CellElement.RowInfo.Cells("gg").Value <= 40 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(174, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(174, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
 
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 20 And e.CellElement.RowInfo.Cells("gg").Value <= 30 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(209, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(209, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True
                 e.CellElement.DrawText = True
             ElseIf e.CellElement.RowInfo.Cells("gg").Value > 10 And e.CellElement.RowInfo.Cells("gg").Value <= 20 Then
-                e.CellElement.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
+                e.CellElement.BackColor = System.Drawing.Color.FromArgb(224, 238, 238)
                 e.CellElement.ForeColor = Color.Black
 
                 e.CellElement.DrawFill = True

@@ -603,7 +603,7 @@ Public Class h2h
         e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
         e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         e.CellElement.ResetValue(LightVisualElement.FontProperty, Telerik.WinControls.ValueResetFlags.Local)
-        If bold Is Nothing Then bold = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
+        If bold Is Nothing Then bold = New Font(e.CellElement.Font, FontStyle.Bold)
 
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
         If column.FieldName = "team1" Or column.FieldName = "sc" Or column.FieldName = "team2" Then
@@ -853,7 +853,7 @@ Public Class h2h
         e.CellElement.ResetValue(LightVisualElement.DrawFillProperty, Telerik.WinControls.ValueResetFlags.Local)
         e.CellElement.ResetValue(LightVisualElement.DrawTextProperty, Telerik.WinControls.ValueResetFlags.Local)
         e.CellElement.ResetValue(LightVisualElement.FontProperty, Telerik.WinControls.ValueResetFlags.Local)
-        If bold Is Nothing Then bold = New Font(DirectCast(e.CellElement.Font, Font), FontStyle.Bold)
+        If bold Is Nothing Then bold = New Font(e.CellElement.Font, FontStyle.Bold)
 
         Dim indicator As Integer
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)

@@ -301,57 +301,57 @@ Public Class next_games_frm
                 If (e.CellElement.RowInfo.Cells("t1").Value > 90) And (e.CellElement.RowInfo.Cells("t1").Value <= 100) Then
                     e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 80) And (e.CellElement.RowInfo.Cells("t1").Value <= 90) Then
                     e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 70) And (e.CellElement.RowInfo.Cells("t1").Value <= 80) Then
                     e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 60) And (e.CellElement.RowInfo.Cells("t1").Value <= 70) Then
 
                     e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 50) And (e.CellElement.RowInfo.Cells("t1").Value <= 60) Then
 
                     e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 40) And (e.CellElement.RowInfo.Cells("t1").Value <= 50) Then
 
                     e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 30) And (e.CellElement.RowInfo.Cells("t1").Value <= 40) Then
                     e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 20) And (e.CellElement.RowInfo.Cells("t1").Value <= 30) Then
 
                     e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value > 10) And (e.CellElement.RowInfo.Cells("t1").Value <= 20) Then
                     e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t1").Value >= 0) And (e.CellElement.RowInfo.Cells("t1").Value <= 10) Then
                     e.CellElement.BackColor = Color.White
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 End If
             End If
         End If
@@ -360,57 +360,57 @@ Public Class next_games_frm
                 If (e.CellElement.RowInfo.Cells("t2").Value > 90) And (e.CellElement.RowInfo.Cells("t2").Value <= 100) Then
                     e.CellElement.BackColor = Color.FromArgb(0, 34, 102)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 80) And (e.CellElement.RowInfo.Cells("t2").Value <= 90) Then
                     e.CellElement.BackColor = Color.FromArgb(39, 64, 139)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 70) And (e.CellElement.RowInfo.Cells("t2").Value <= 80) Then
                     e.CellElement.BackColor = Color.FromArgb(58, 95, 205)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 60) And (e.CellElement.RowInfo.Cells("t2").Value <= 70) Then
 
                     e.CellElement.BackColor = Color.FromArgb(72, 118, 255)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 50) And (e.CellElement.RowInfo.Cells("t2").Value <= 60) Then
 
                     e.CellElement.BackColor = Color.FromArgb(108, 166, 205)
                     e.CellElement.ForeColor = Color.White
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 40) And (e.CellElement.RowInfo.Cells("t2").Value <= 50) Then
 
                     e.CellElement.BackColor = Color.FromArgb(126, 192, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 30) And (e.CellElement.RowInfo.Cells("t2").Value <= 40) Then
                     e.CellElement.BackColor = Color.FromArgb(174, 238, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 20) And (e.CellElement.RowInfo.Cells("t2").Value <= 30) Then
 
                     e.CellElement.BackColor = Color.FromArgb(209, 238, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value > 10) And (e.CellElement.RowInfo.Cells("t2").Value <= 20) Then
                     e.CellElement.BackColor = Color.FromArgb(224, 238, 238)
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 ElseIf (e.CellElement.RowInfo.Cells("t2").Value >= 0) And (e.CellElement.RowInfo.Cells("t2").Value <= 10) Then
                     e.CellElement.BackColor = Color.White
                     e.CellElement.ForeColor = Color.Black
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                    CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
+                    e.CellElement.DrawFill = True
+                    e.CellElement.DrawText = True
                 End If
 
             End If
@@ -421,21 +421,21 @@ Public Class next_games_frm
             If e.CellElement.RowInfo.Cells("dat").Value = Now.Date Then
                 e.CellElement.BackColor = Color.Green
                 e.CellElement.ForeColor = Color.White
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).BackColor2 = Color.Green
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
+                e.CellElement.BackColor2 = Color.Green
             ElseIf e.CellElement.RowInfo.Cells("dat").Value = DateAdd(DateInterval.Day, 1, Now.Date) Then
                 e.CellElement.BackColor = Color.GreenYellow
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).BackColor2 = Color.GreenYellow
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
+                e.CellElement.BackColor2 = Color.GreenYellow
             ElseIf e.CellElement.RowInfo.Cells("dat").Value = DateAdd(DateInterval.Day, 2, Now.Date) Then
                 e.CellElement.BackColor = Color.Yellow
                 e.CellElement.ForeColor = Color.Black
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawText = True
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).BackColor2 = Color.Yellow
+                e.CellElement.DrawFill = True
+                e.CellElement.DrawText = True
+                e.CellElement.BackColor2 = Color.Yellow
             End If
 
         End If
