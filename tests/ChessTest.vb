@@ -4,7 +4,7 @@ Imports System.Drawing
 Public Class ChessTest
     Inherits JobTest
 
-    ' J12: "Matrix" shows the league's cross table in table order: each team's home scores in its first row and
+    ' "Matrix" shows the league's cross table in table order: each team's home scores in its first row and
     ' its away scores in the second (name and place hidden), its own goals first, under the opponent's place.
     <Fact>
     Sub MatrixShowsTheLeaguesCrossTable()

@@ -3,7 +3,7 @@ Imports sport_analyzer
 Public Class LeagueManagerTest
     Inherits JobTest
 
-    ' J8: "Edit Leagues" opens the league manager on the main form's country; another country lists
+    ' "Edit Leagues" opens the league manager on the main form's country; another country lists
     ' its leagues; a league split into stages comes down stage by stage, and the main form shows it.
     <Fact>
     Sub DownloadsALeagueWithItsStages()
@@ -46,7 +46,7 @@ Public Class LeagueManagerTest
         Assert.Equal("1.85 3.6 4.2", Execute("SELECT koef_1 || ' ' || koef_x || ' ' || koef_2 FROM ""#England"" WHERE team1 = 'Arsenal' AND team2 = 'Tottenham'"))
     End Sub
 
-    ' J8: the menu's "Updates" opens the league manager in the main form's place; "Delete league"
+    ' The menu's "Updates" opens the league manager in the main form's place; "Delete league"
     ' removes a stored league's results, and it can be downloaded again.
     <Fact>
     Sub DeletesAStoredLeague()

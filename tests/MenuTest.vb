@@ -1,6 +1,6 @@
 Imports sport_analyzer
 
-' J16 and the main form's menu: each item reaches what its button does.
+' The main form's menu: each item reaches what its button does.
 Public Class MenuTest
     Inherits JobTest
 

@@ -1,6 +1,6 @@
 Imports sport_analyzer
 
-' J13: the "Next Matches" form (next_games_frm), opened from the main form with the English league loaded.
+' The "Next Matches" form (next_games_frm), opened from the main form with the English league loaded.
 Public Class NextGamesTest
     Inherits JobTest
 

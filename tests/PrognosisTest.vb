@@ -1,6 +1,6 @@
 Imports sport_analyzer
 
-' J14 and J15: the prediction form (prognosis) and the bets record (betting), with the English league
+' The prediction form (prognosis) and the bets record (betting), with the English league
 ' loaded; today's fixtures are Tottenham-Arsenal (2.60 3.30 2.70) and Fulham-Chelsea.
 Public Class PrognosisTest
     Inherits JobTest

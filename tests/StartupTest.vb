@@ -12,7 +12,7 @@ Public Class StartupTest
         Assert.Equal("England", main.cmb_salis.Text)
     End Sub
 
-    ' J1: the main form opens on the country and league of the last session, with the date of the
+    ' The main form opens on the country and league of the last session, with the date of the
     ' latest game and the number of games.
     <Fact>
     Sub StartUpRestoresTheLastCountry()
@@ -30,7 +30,7 @@ Public Class StartupTest
         Assert.Equal({"Waitakere United", "1:0"}, {main.RadGridView2.Rows(0).Cells("team2").Value, main.RadGridView2.Rows(0).Cells("iv").Value})
     End Sub
 
-    ' J2: another country lists its leagues, and rez and the table follow it.
+    ' Another country lists its leagues, and rez and the table follow it.
     <Fact>
     Sub ChoosingACountryListsItsLeagues()
         LoadLeague("New Zealand", "Premiership 2012/2013")
@@ -43,7 +43,7 @@ Public Class StartupTest
         Assert.Equal("15", main.Skaicius.Text)
     End Sub
 
-    ' J2: where the database has no rez, choosing a country makes it.
+    ' Where the database has no rez, choosing a country makes it.
     <Fact>
     Sub ChoosingACountryMakesAMissingRez()
         LoadLeague("New Zealand", "Premiership 2012/2013")
@@ -55,7 +55,7 @@ Public Class StartupTest
         Assert.Equal("Auckland City", main.MasterTemplate.Rows(0).Cells("Teams").Value)
     End Sub
 
-    ' J2: a country whose league has no games yet lists no rounds, not those of the league before.
+    ' A country whose league has no games yet lists no rounds, not those of the league before.
     <Fact>
     Sub ALeagueWithNoGamesListsNoRounds()
         LoadLeague("England", "Premier League 2012/2013")
@@ -66,7 +66,7 @@ Public Class StartupTest
         Assert.Equal(0, main.RoundasComboBox.Items.Count)
     End Sub
 
-    ' J3: a league's table, and beside it the home and away games of the team chosen in it.
+    ' A league's table, and beside it the home and away games of the team chosen in it.
     <Fact>
     Sub ChoosingALeagueShowsItsTableAndATeamsGames()
         LoadLeague("Argentina", "Primera Division 2012/2013")
@@ -84,7 +84,7 @@ Public Class StartupTest
         Assert.Equal({"Racing Club", "2:2"}, {main.RadGridView3.Rows(0).Cells("team1").Value, main.RadGridView3.Rows(0).Cells("iv").Value})
     End Sub
 
-    ' J4: the table of home games, of away games, of the first and second halves, and after N rounds.
+    ' The table of home games, of away games, of the first and second halves, and after N rounds.
     <Fact>
     Sub TableViewsReloadTheTable()
         LoadLeague("England", "Premier League 2012/2013")
@@ -110,7 +110,7 @@ Public Class StartupTest
         Assert.Equal({"Liverpool", 11}, top())
     End Sub
 
-    ' J5: the team chosen in the table or as home team, and the away team, show their logos.
+    ' The team chosen in the table or as home team, and the away team, show their logos.
     <Fact>
     Sub PickingTeamsShowsTheirLogos()
         LoadLeague("England", "Premier League 2012/2013")

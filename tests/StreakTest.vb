@@ -1,6 +1,6 @@
 Imports sport_analyzer
 
-' J11: the Streak form's current runs of each team (stubs/site/site-data.txt, Premier League 2012/2013, oldest
+' The Streak form's current runs of each team (stubs/site/site-data.txt, Premier League 2012/2013, oldest
 ' first): Liverpool D D W W W and Chelsea W D W D D lead the table, Everton D W D D W comes third.
 Public Class StreakTest
     Inherits JobTest

@@ -3,7 +3,7 @@ Imports sport_analyzer
 Public Class UpdateTest
     Inherits JobTest
 
-    ' J6: "Update" brings the league's new results from the site; with none new it changes nothing.
+    ' "Update" brings the league's new results from the site; with none new it changes nothing.
     <Fact>
     Sub UpdateDownloadsTheLeaguesNewResults()
         LoadLeague("England", "Premier League 2012/2013")
@@ -31,7 +31,7 @@ Public Class UpdateTest
         Assert.Equal(16L, Execute("SELECT COUNT(*) FROM ""#Argentina"" WHERE lyg = 'Apertura Primera Division 2012/2013'"))
     End Sub
 
-    ' J7: the hidden "update all" brings every stored league's new results into its country's table.
+    ' The hidden "update all" brings every stored league's new results into its country's table.
     <Fact>
     Sub UpdateAllBringsEveryStoredLeaguesNewResults()
         LoadLeague("New Zealand", "Premiership 2012/2013")

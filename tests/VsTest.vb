@@ -4,7 +4,7 @@ Imports System.Drawing
 Public Class VsTest
     Inherits JobTest
 
-    ' J10: "VS" compares the two teams' standings and home/away points shares, and lists each team's home and
+    ' "VS" compares the two teams' standings and home/away points shares, and lists each team's home and
     ' away games against the goal line chosen in "Total:".
     <Fact>
     Sub VsComparesTheTwoTeamsHomeAndAway()

@@ -101,7 +101,7 @@ Public Class ResultsSite
         stream.Write(bytes, 0, bytes.Length)
     End Sub
 
-    ' The routes of design/web.md: the path is matched in lower case, with empty pieces ("//", a
+    ' The site's routes: the path is matched in lower case, with empty pieces ("//", a
     ' trailing "/") dropped; the query may hold a second "?" (".../results/?stage=12345?round=200").
     Private Function Page(url As String) As String
         If url.StartsWith("http://") Then url = url.Substring(url.IndexOf("/"c, 7))
