@@ -23,7 +23,6 @@ Partial Public Class Stats
         End If
 
 
-        Dim sSQL As String
         Dim sStrn As String
 
         Dim tekstas3 As String = cmb_league.Text
@@ -41,9 +40,8 @@ Partial Public Class Stats
             myCommand3.Parameters.AddWithValue("@countryy", Replace(cmb_salis.Text, " ", " "))
             myCommand3.Parameters.AddWithValue("@lygaa", tekstas3)
 
-            Dim numRowsAffected_1 As Integer = myCommand3.ExecuteNonQuery()
+            myCommand3.ExecuteNonQuery()
 
-            Dim myData2 As DataTable = myConnection2.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, "rez", "TABLE"})
 
             ' rez, a table or a saved query, is dropped when it exists and then created again as a
             ' saved query over the selected country's table. The CREATE below would fail if the old
@@ -52,7 +50,7 @@ Partial Public Class Stats
                 sStrn = "DROP TABLE rez"
 
                 Dim myCommand4 As New OleDbCommand(sStrn, myConnection2)
-                Dim numRowsAffected_2 As Integer = myCommand4.ExecuteNonQuery()
+                myCommand4.ExecuteNonQuery()
             End If
 
             Dim myConnection3 As OleDbConnection
@@ -92,11 +90,11 @@ Partial Public Class Stats
         ' From here on, any error jumps to myerr and the rest of the handler is skipped. With no
         ' current grid cell, neither picture changes.
         On Error GoTo myerr
-        Dim sXX As String = MasterTemplate.CurrentCell.RowIndex
+        Dim selectedRowIndex As String = MasterTemplate.CurrentCell.RowIndex
 
         ' The logo path is pix\<country>\<team>.GIF. The team name comes from the Teams cell of
         ' the current grid row.
-        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(sXX).Cells("Teams").Value & ".GIF"
+        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
 
         ' The second logo uses the typed tms2 text, not a grid cell.
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" + tms2.Text + ".GIF"
@@ -134,7 +132,7 @@ myerr:
                 sStrn = "UPDATE filtr SET filtr.h2h = [lygaa];"
 
                 Dim myCommand_11 As New OleDbCommand(sStrn, myConnection3)
-                Dim numRowsAffected11 As Integer = myCommand_11.ExecuteNonQuery()
+                myCommand_11.ExecuteNonQuery()
                 ProgressBar1.Value = 1
 
                 Me.KeliasTableAdapter.Fill(Me.DbaseDataSet.kelias)
@@ -182,14 +180,14 @@ myerr:
 
         Dim myCommand3 As New OleDbCommand(sStrn, myConnection2)
         myCommand3.Parameters.AddWithValue("@team1", tms1.Text)
-        Dim numRowsAffected_1 As Integer = myCommand3.ExecuteNonQuery()
+        myCommand3.ExecuteNonQuery()
         ProgressBar1.Value = 2
 
         sStrn = "UPDATE filtr SET filtr.team2 = ?"
 
         myCommand3 = New OleDbCommand(sStrn, myConnection2)
         myCommand3.Parameters.AddWithValue("@team2", tms2.Text)
-        numRowsAffected_1 = myCommand3.ExecuteNonQuery()
+        myCommand3.ExecuteNonQuery()
 
         Dim myCommand4 As New OleDbCommand("SELECT [h2h_count_all].* FROM [h2h_count_all]", myConnection2)
         Dim myReader4 As OleDbDataReader
@@ -240,7 +238,7 @@ myerr:
 
         Dim myCommand3 As New OleDbCommand(sStrn, myConnection2)
         myCommand3.Parameters.AddWithValue("@roundss", RoundasComboBox.SelectedValue)
-        Dim numRowsAffected_1 As Integer = myCommand3.ExecuteNonQuery()
+        myCommand3.ExecuteNonQuery()
         myConnection2.Close()
         ' RadioButton1 is cleared because the grid no longer shows the plain league fill.
         RadioButton1.Checked = False
@@ -255,9 +253,9 @@ myerr:
 
         ' On any error below, the jump skips the reset at the end and the progress bar stays at 4.
         On Error GoTo myerr
-        Dim sXX As String = MasterTemplate.CurrentCell.RowIndex
+        Dim selectedRowIndex As String = MasterTemplate.CurrentCell.RowIndex
 
-        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(sXX).Cells("Teams").Value & ".GIF"
+        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
 
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" + tms2.Text + ".GIF"
 
@@ -288,21 +286,21 @@ myerr:
                 sStrn = "UPDATE filtr SET filtr.h2h = [lygaa];"
 
                 Dim myCommand_11 As New OleDbCommand(sStrn, myConnection3)
-                Dim numRowsAffected11 As Integer = myCommand_11.ExecuteNonQuery()
+                myCommand_11.ExecuteNonQuery()
 
 
                 sStrn = "UPDATE filtr SET filtr.team1 = ?"
 
                 Dim myCommand3_1 As New OleDbCommand(sStrn, myConnection3)
                 myCommand3_1.Parameters.AddWithValue("@team1", tms1.Text)
-                Dim numRowsAffected1_1 As Integer = myCommand3_1.ExecuteNonQuery()
+                myCommand3_1.ExecuteNonQuery()
 
 
                 sStrn = "UPDATE filtr SET filtr.team2 = ?"
 
                 Dim myCommand3_2 As New OleDbCommand(sStrn, myConnection3)
                 myCommand3_2.Parameters.AddWithValue("@team2", tms2.Text)
-                Dim numRowsAffected2_2 As Integer = myCommand3_2.ExecuteNonQuery()
+                myCommand3_2.ExecuteNonQuery()
 
                 prognosis.Show()
             ElseIf myReader1(4) <> cmb_league.Text Then
@@ -314,20 +312,20 @@ myerr:
                 sStrn = "UPDATE filtr SET filtr.h2h = [lygaa];"
 
                 Dim myCommand_11 As New OleDbCommand(sStrn, myConnection3)
-                Dim numRowsAffected11 As Integer = myCommand_11.ExecuteNonQuery()
+                myCommand_11.ExecuteNonQuery()
 
 
                 sStrn = "UPDATE filtr SET filtr.team1 = ?"
 
                 Dim myCommand11 As New OleDbCommand(sStrn, myConnection3)
                 myCommand11.Parameters.AddWithValue("@team1", tms1.Text)
-                Dim numRowsAffected1 As Integer = myCommand11.ExecuteNonQuery()
+                myCommand11.ExecuteNonQuery()
 
                 sStrn = "UPDATE filtr SET filtr.team2 = ?"
 
                 Dim myCommand12 As New OleDbCommand(sStrn, myConnection3)
                 myCommand12.Parameters.AddWithValue("@team2", tms2.Text)
-                Dim numRowsAffected12 As Integer = myCommand12.ExecuteNonQuery()
+                myCommand12.ExecuteNonQuery()
 
                 ProgressBar1.Value = 1
                 Me.KeliasTableAdapter.Fill(Me.DbaseDataSet.kelias)
@@ -567,9 +565,9 @@ myerr:
         ProgressBar1.Value = 4
 
         On Error GoTo myerr
-        Dim sXX As String = MasterTemplate.CurrentCell.RowIndex
+        Dim selectedRowIndex As String = MasterTemplate.CurrentCell.RowIndex
 
-        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(sXX).Cells("Teams").Value & ".GIF"
+        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
 
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" + tms2.Text + ".GIF"
 
@@ -594,8 +592,8 @@ myerr:
         ProgressBar1.Value = 4
 
         On Error GoTo myerr
-        Dim sXX As String = MasterTemplate.CurrentCell.RowIndex
-        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(sXX).Cells("Teams").Value & ".GIF"
+        Dim selectedRowIndex As String = MasterTemplate.CurrentCell.RowIndex
+        PictureBox1.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" & MasterTemplate.Rows(selectedRowIndex).Cells("Teams").Value & ".GIF"
 
         PictureBox2.ImageLocation = "C:\Sport-Analyzer\pix\" + cmb_salis.Text + "\" + tms2.Text + ".GIF"
 
@@ -609,7 +607,6 @@ myerr:
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As System.EventArgs) Handles Button2.Click
 
-        Dim tablename As String = "rez"
 
 
         Dim con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
@@ -620,7 +617,6 @@ myerr:
 
         Dim myReader2 As OleDbDataReader
         myReader2 = myCommand2.ExecuteReader()
-        Dim numRowsAffected2 As Integer
 
         Dim sTaip As String
 
@@ -636,7 +632,7 @@ myerr:
 
                 Dim myCommand22 As New OleDbCommand(sTaip, con2)
                 con2.Open()
-                numRowsAffected2 = myCommand22.ExecuteNonQuery()
+                myCommand22.ExecuteNonQuery()
                 con2.Close()
 
             End If
@@ -658,7 +654,7 @@ myerr:
             ' gets a string.
             myCommand3.Parameters.AddWithValue("@lygaa", myReader2(2) & "")
 
-            Dim numRowsAffected_1 As Integer = myCommand3.ExecuteNonQuery()
+            myCommand3.ExecuteNonQuery()
 
 
             myConnection3.Close()

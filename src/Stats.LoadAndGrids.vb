@@ -23,7 +23,6 @@ Partial Public Class Stats
 
         Dim myConnection As OleDbConnection
         Dim myCommand As OleDbCommand
-        Dim RowsAffected As Integer
         Dim selRowIndex As String
 
         ' The database path is fixed. The Jet 4.0 OLE DB provider runs only in a 32-bit process.
@@ -36,7 +35,7 @@ Partial Public Class Stats
         Dim sql As String = "UPDATE filtr SET filtr.h2h = '123'"
 
         myCommand = New OleDbCommand(sql, myConnection)
-        RowsAffected = myCommand.ExecuteNonQuery()
+        myCommand.ExecuteNonQuery()
 
         myConnection.Close()
 

@@ -129,7 +129,6 @@ Partial Public Class Stats
         Local_leaguesTableAdapter.Fill(DbaseDataSet.local_leagues, cmb_salis.Text)
         Dim lyg As String
         Dim sl As String
-        Dim rez As String = "rez"
 
         lyg = cmb_league.Text
         sl = cmb_salis.Text
@@ -161,14 +160,13 @@ Partial Public Class Stats
             ' If(...) passes "" instead of Nothing when Replace returns Nothing.
             cmd.Parameters.AddWithValue("countryy", If(Replace(sl, " ", " "), ""))
             cmd.Parameters.AddWithValue("lygaa", lyg)
-            Dim rowsaffected As Integer = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
-            Dim schema As DataTable = con.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, rez, "TABLE"})
             ' rez, a table or a saved query, is dropped only when it exists.
             If DoesTableExist() Then
                 query = "DROP TABLE rez"
                 cmd = New OleDb.OleDbCommand(query, con)
-                rowsaffected = cmd.ExecuteNonQuery()
+                cmd.ExecuteNonQuery()
             End If
 
             Dim ccmd As OleDbCommand
@@ -262,7 +260,7 @@ aaa:
             cmd = New OleDb.OleDbCommand(query, con)
             cmd.Parameters.AddWithValue("countryy", If(Replace(sl, " ", " "), ""))
             cmd.Parameters.AddWithValue("lygaa", lyg)
-            Dim rowsaffected As Integer = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
             con.Close()
             skaic1()
@@ -428,7 +426,6 @@ aaa:
 
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 10
-        Dim rowsaffected As Integer
         Dim cmd As OleDbCommand
         Dim connn As OleDbConnection
         connn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
@@ -442,12 +439,12 @@ aaa:
         Dim query As String = "UPDATE filtr SET filtr.team1 = ?"
         cmd = New OleDb.OleDbCommand(query, connn)
         cmd.Parameters.AddWithValue("team1", tms1.Text)
-        rowsaffected = cmd.ExecuteNonQuery()
+        cmd.ExecuteNonQuery()
         ProgressBar1.Value = 2
         query = "UPDATE filtr SET filtr.team2 = ?"
         cmd = New OleDb.OleDbCommand(query, connn)
         cmd.Parameters.AddWithValue("team2", tms2.Text)
-        rowsaffected = cmd.ExecuteNonQuery()
+        cmd.ExecuteNonQuery()
 
         cmd = New OleDbCommand("SELECT [h2h_count_all].* FROM [h2h_count_all]", connn)
         reader = cmd.ExecuteReader()

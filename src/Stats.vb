@@ -15,12 +15,11 @@ Partial Public Class Stats
             "Data Source=C:\sport-analyzer\dbase.mdb;"
         Dim cnn As OleDbConnection = New OleDbConnection(sConnectionString_1)
         cnn.Open()
-        Dim rotten As Integer
         Dim strSQL As String
         ' Clearing first makes the numbering restart at 1 with no stale rows.
         strSQL = "DELETE numbering1.* FROM numbering1"
         Dim cmd As New OleDbCommand(strSQL, cnn)
-        rotten = cmd.ExecuteNonQuery()
+        cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("SELECT [All_table].* FROM [All_table]", cnn)
         Dim readerall_table As OleDbDataReader = cmd.ExecuteReader()
         ' There is no ORDER BY, so the numbers follow the order in which Jet returns the rows.
@@ -33,7 +32,7 @@ Partial Public Class Stats
             cmd.Parameters.AddWithValue("?", skaicStr)
             ' Column 2 of All_table, by position, is stored as the team.
             cmd.Parameters.AddWithValue("?", readerall_table(2).ToString())
-            rotten = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
         Loop
         readerall_table.Close()
@@ -47,11 +46,10 @@ Partial Public Class Stats
             "Data Source=C:\sport-analyzer\dbase.mdb;"
         Dim cnn As OleDbConnection = New OleDbConnection(sConnectionString_1)
         cnn.Open()
-        Dim rotten As Integer
         Dim strSQL As String
         strSQL = "DELETE numbering2.* FROM numbering2"
         Dim cmd As New OleDbCommand(strSQL, cnn)
-        rotten = cmd.ExecuteNonQuery()
+        cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("SELECT [All_table_last].* FROM [All_table_last]", cnn)
         Dim readerall_table As OleDbDataReader = cmd.ExecuteReader()
         Do While readerall_table.Read()
@@ -63,7 +61,7 @@ Partial Public Class Stats
             cmd.Parameters.AddWithValue("?", skaicStr)
             ' Here the team is column 0 of All_table_last, unlike column 2 in skaic1.
             cmd.Parameters.AddWithValue("?", readerall_table(0).ToString())
-            rotten = cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
 
         Loop
         readerall_table.Close()
@@ -83,13 +81,12 @@ Partial Public Class Stats
             ' numbering2 is not cleared here, so rows accumulate.
             If readerfrom(0) = 0 Then
 
-                Dim rotten As Integer
                 Dim strSQL As String
                 ' INSERT ... SELECT * matches columns by position, so numbering1 and numbering2
                 ' need the same column count and order.
                 strSQL = "INSERT INTO numbering2 SELECT numbering1.* FROM numbering1"
                 cmd = New OleDbCommand(strSQL, cnn)
-                rotten = cmd.ExecuteNonQuery()
+                cmd.ExecuteNonQuery()
             End If
 
         Loop
@@ -99,47 +96,28 @@ Partial Public Class Stats
 
     End Function
     Public Function next_games()
-        Dim table, lyg, leag_dbs, ka As String
-        leag_dbs = String.Empty
-        Dim tv, dd, mnn As String 'komanda, datum(), laikas()
-        Dim first, price, price2 As String
         Dim strSQL As String
-        ka = String.Empty
-        Dim rotten As Integer
         Dim nuo As String
         Dim daug As String
-        Dim tot As String
-        Dim dt As String
-        Dim mm As String
-        Dim mn As String
-        Dim yyyy As String
 
         '---------------------naujas kvieson------------------------------------------------------------
         Dim dwl As New System.Net.WebClient
         ' SelectedValue is appended directly, so it must be a path beginning with "/".
         Dim m_url As String = "http://www.betexplorer.com" & cmb_league.SelectedValue & "?round=200"
-        ka = m_url.Substring(m_url.LastIndexOf("/") + 1)
         ' The download runs before the table is cleared, so a failed download leaves the previous
         ' fixtures in next_games.
         dwl.DownloadFile(m_url, "C:\sport-analyzer\database.txt")
 
-        Dim array() As String
-        Dim lalg As String
+        Dim laikas As String
         Dim str0 As String
-        Dim kord1 As String
-        Dim kord2 As String
-        Dim kord3 As String
         Dim datt As String
-        Dim tim As String
         Dim lenta_is_url As String
-        Dim monn As String
         Dim shart As String
         Dim komanda1 As String
         Dim komanda2 As String
         Dim koef1 As Double
         Dim koefx As Double
         Dim koef2 As Double
-        monn = cmb_league.Text
 
         '-------------------------------------------------------------
         Dim sConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
@@ -150,25 +128,20 @@ Partial Public Class Stats
         ' Emptied on each call, so next_games holds only the league last downloaded.
         strSQL = "DELETE FROM next_games"
         cmd = New OleDbCommand(strSQL, cnn)
-        rotten = cmd.ExecuteNonQuery()
+        cmd.ExecuteNonQuery()
 
 
         ' Same file as the download target, because Windows paths ignore case.
         Using readerfrom As New StreamReader("C:\Sport-Analyzer\database.txt")
-            Dim ct = 0
             Try
                 Dim line As String = readerfrom.ReadLine()
-                Dim datalin() As String
                 While line IsNot Nothing
-
-                    datalin = Split(line, ",")
-                    ct = ct + 1
 
                     ' Only str0 moves forward, and the first line, held in line, is never parsed.
                     ' At end of file str0 is Nothing, Split throws, and the Catch below ends the
                     ' loop.
                     str0 = readerfrom.ReadLine()
-                    array = (str0.Split(New Char() {":"c}))
+                    str0.Split(New Char() {":"c})
 
                     If InStr(str0, "nextmatch", CompareMethod.Binary) > 0 Then
                         ' From the last 26 characters, characters 1-2, 4-5 and 7-10 are reordered,
@@ -177,7 +150,7 @@ Partial Public Class Stats
                         datt = Strings.Right(Strings.Left(Strings.Right(str0, 26), 10), 4) + "." + Strings.Right(Strings.Left(Strings.Right(str0, 26), 5), 2) + "." + Strings.Left(Strings.Right(str0, 26), 2)
                         ' Characters 12-16 of the same tail, the 5-character time, go to the tim
                         ' column.
-                        lalg = Strings.Right(Strings.Left(Strings.Right(str0, 26), 16), 5)
+                        laikas = Strings.Right(Strings.Left(Strings.Right(str0, 26), 16), 5)
                         ' A "nextmatch" line without " - " makes Left get -1 and throw. The Catch
                         ' then ends the whole import, keeping the rows already inserted.
                         lenta_is_url = Replace((Strings.Left(str0, InStr(str0, " - ", CompareMethod.Binary) - 1)), "'", "")
@@ -220,7 +193,7 @@ Partial Public Class Stats
                         strSQL = "INSERT INTO next_games (dat, tim, kom1, kom2, koef1, koefx, koef2) VALUES(?, ?, ?, ?, ?, ?, ?)"
                         cmd = New OleDbCommand(strSQL, cnn)
                         cmd.Parameters.AddWithValue("?", datt)
-                        cmd.Parameters.AddWithValue("?", lalg)
+                        cmd.Parameters.AddWithValue("?", laikas)
                         cmd.Parameters.AddWithValue("?", Trim(komanda1))
                         cmd.Parameters.AddWithValue("?", Trim(komanda2))
                         ' Parameters bind by position, not by name. Column koefx gets koef2 (the
@@ -230,7 +203,7 @@ Partial Public Class Stats
                         cmd.Parameters.AddWithValue("?", koef2)
                         cmd.Parameters.AddWithValue("?", koefx)
 
-                        rotten = cmd.ExecuteNonQuery()
+                        cmd.ExecuteNonQuery()
                     End If
 
                 End While
