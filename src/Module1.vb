@@ -9,10 +9,8 @@ Module Module1
    Public Function pasikartoja()
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
-        Dim rdr, rdr2, rdr3 As OleDbDataReader
-        Dim returnValue As Integer
+        Dim rdr, rdr3 As OleDbDataReader
         Dim sql As String
-        Dim eil_nr2 As Integer = 0
 
 
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
@@ -21,25 +19,22 @@ Module Module1
         ' whichever of the three streak functions ran last.
         sql = "DELETE streaks.*FROM streaks"
         cmd = New OleDbCommand(sql, con)
-        returnValue = cmd.ExecuteNonQuery
-        cmd = New OleDbCommand("SELECT [numbering3].* FROM [numbering3]", con)
-        rdr2 = cmd.ExecuteReader()
+        cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
-            Dim retvalulu As Integer = 0
-            Dim retvaluw As Integer = 0
-            Dim retvalul As Integer = 0
-            Dim retvalud As Integer = 0
-            Dim retvalud_nois As Integer = 0
-            Dim retvalud_nodr As Integer = 0
+            Dim wins As Integer = 0
+            Dim draws As Integer = 0
+            Dim losses As Integer = 0
+            Dim nowins As Integer = 0
+            Dim nodraws As Integer = 0
+            Dim nolosses As Integer = 0
             Dim count_o As Integer = 0
             Dim count_u As Integer = 0
             Dim goal_a_plus As Integer = 0
             Dim goal_a_minus As Integer = 0
             Dim goal_b_plus As Integer = 0
             Dim goal_b_minus As Integer = 0
-            eil_nr2 = eil_nr2 + 1
 
             ' There is no WHERE clause, so every row of filtr gets this team's name. It is written
             ' before ztreaks is opened, so anything reading filtr during that query sees the team
@@ -47,7 +42,7 @@ Module Module1
             sql = "UPDATE filtr SET filtr.streak_team = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             cmd = New OleDbCommand("SELECT [ztreaks].* FROM [ztreaks]", con)
             rdr3 = cmd.ExecuteReader()
@@ -58,14 +53,14 @@ Module Module1
                 ' its condition holds and drops to zero as soon as it fails. After the loop it holds
                 ' the length of this team's run at the end of the rows, in the order the query returns
                 ' them, so the query's sort order decides which run
-                ' counts as current. Example: field 12 reading 1, 3, 3, 0, 3, 3 leaves retvalulu
-                ' at 2, retvalul at 0, retvalud at 0 and retvalud_nodr at 2.
-                If rdr3(12) = 3 Then retvalulu = retvalulu + 1 Else retvalulu = 0
-                If rdr3(12) = 1 Then retvaluw = retvaluw + 1 Else retvaluw = 0
-                If rdr3(12) = 0 Then retvalul = retvalul + 1 Else retvalul = 0
-                If rdr3(12) <> 3 Then retvalud = retvalud + 1 Else retvalud = 0
-                If rdr3(12) <> 1 Then retvalud_nois = retvalud_nois + 1 Else retvalud_nois = 0
-                If rdr3(12) <> 0 Then retvalud_nodr = retvalud_nodr + 1 Else retvalud_nodr = 0
+                ' counts as current. Example: field 12 reading 1, 3, 3, 0, 3, 3 leaves wins
+                ' at 2, losses at 0, nowins at 0 and nolosses at 2.
+                If rdr3(12) = 3 Then wins = wins + 1 Else wins = 0
+                If rdr3(12) = 1 Then draws = draws + 1 Else draws = 0
+                If rdr3(12) = 0 Then losses = losses + 1 Else losses = 0
+                If rdr3(12) <> 3 Then nowins = nowins + 1 Else nowins = 0
+                If rdr3(12) <> 1 Then nodraws = nodraws + 1 Else nodraws = 0
+                If rdr3(12) <> 0 Then nolosses = nolosses + 1 Else nolosses = 0
                 ' Goals in fields 3 and 4 are summed. With whole-number scores the total never
                 ' equals 2.5, so each row extends one of count_o and count_u and resets the other.
                 ' Example: 2 and 1 give 3, which counts as over.
@@ -86,19 +81,19 @@ Module Module1
             sql = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            cmd.Parameters.AddWithValue("?", retvalulu)
-            cmd.Parameters.AddWithValue("?", retvaluw)
-            cmd.Parameters.AddWithValue("?", retvalul)
-            cmd.Parameters.AddWithValue("?", retvalud)
-            cmd.Parameters.AddWithValue("?", retvalud_nois)
-            cmd.Parameters.AddWithValue("?", retvalud_nodr)
+            cmd.Parameters.AddWithValue("?", wins)
+            cmd.Parameters.AddWithValue("?", draws)
+            cmd.Parameters.AddWithValue("?", losses)
+            cmd.Parameters.AddWithValue("?", nowins)
+            cmd.Parameters.AddWithValue("?", nodraws)
+            cmd.Parameters.AddWithValue("?", nolosses)
             cmd.Parameters.AddWithValue("?", count_o)
             cmd.Parameters.AddWithValue("?", count_u)
             cmd.Parameters.AddWithValue("?", goal_a_plus)
             cmd.Parameters.AddWithValue("?", goal_a_minus)
             cmd.Parameters.AddWithValue("?", goal_b_plus)
             cmd.Parameters.AddWithValue("?", goal_b_minus)
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
     End Function
@@ -110,40 +105,35 @@ Module Module1
     Public Function pasikartoja_namuos()
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
-        Dim rdr, rdr2, rdr3 As OleDbDataReader
-        Dim returnValue As Integer
+        Dim rdr, rdr3 As OleDbDataReader
         Dim sql As String
-        Dim eil_nr2 As Integer = 0
 
 
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         con.Open()
         sql = "DELETE streaks.*FROM streaks"
         cmd = New OleDbCommand(sql, con)
-        returnValue = cmd.ExecuteNonQuery
-        cmd = New OleDbCommand("SELECT [numbering3].* FROM [numbering3]", con)
-        rdr2 = cmd.ExecuteReader()
+        cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
-            Dim retvalulu As Integer = 0
-            Dim retvaluw As Integer = 0
-            Dim retvalul As Integer = 0
-            Dim retvalud As Integer = 0
-            Dim retvalud_nois As Integer = 0
-            Dim retvalud_nodr As Integer = 0
+            Dim wins As Integer = 0
+            Dim draws As Integer = 0
+            Dim losses As Integer = 0
+            Dim nowins As Integer = 0
+            Dim nodraws As Integer = 0
+            Dim nolosses As Integer = 0
             Dim count_o As Integer = 0
             Dim count_u As Integer = 0
             Dim goal_a_plus As Integer = 0
             Dim goal_a_minus As Integer = 0
             Dim goal_b_plus As Integer = 0
             Dim goal_b_minus As Integer = 0
-            eil_nr2 = eil_nr2 + 1
 
             sql = "UPDATE filtr SET filtr.streak_team = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             ' This source query is the only difference from pasikartoja.
             cmd = New OleDbCommand("SELECT [ztreaks_home].* FROM [ztreaks_home]", con)
@@ -151,12 +141,12 @@ Module Module1
             Do While rdr3.Read = True
 
 
-                If rdr3(12) = 3 Then retvalulu = retvalulu + 1 Else retvalulu = 0
-                If rdr3(12) = 1 Then retvaluw = retvaluw + 1 Else retvaluw = 0
-                If rdr3(12) = 0 Then retvalul = retvalul + 1 Else retvalul = 0
-                If rdr3(12) <> 3 Then retvalud = retvalud + 1 Else retvalud = 0
-                If rdr3(12) <> 1 Then retvalud_nois = retvalud_nois + 1 Else retvalud_nois = 0
-                If rdr3(12) <> 0 Then retvalud_nodr = retvalud_nodr + 1 Else retvalud_nodr = 0
+                If rdr3(12) = 3 Then wins = wins + 1 Else wins = 0
+                If rdr3(12) = 1 Then draws = draws + 1 Else draws = 0
+                If rdr3(12) = 0 Then losses = losses + 1 Else losses = 0
+                If rdr3(12) <> 3 Then nowins = nowins + 1 Else nowins = 0
+                If rdr3(12) <> 1 Then nodraws = nodraws + 1 Else nodraws = 0
+                If rdr3(12) <> 0 Then nolosses = nolosses + 1 Else nolosses = 0
                 If rdr3(3) + rdr3(4) > 2.5 Then count_o = count_o + 1 Else count_o = 0
                 If rdr3(3) + rdr3(4) < 2.5 Then count_u = count_u + 1 Else count_u = 0
                 If rdr3(13) <> 0 Then goal_a_plus = goal_a_plus + 1 Else goal_a_plus = 0
@@ -168,19 +158,19 @@ Module Module1
             sql = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            cmd.Parameters.AddWithValue("?", retvalulu)
-            cmd.Parameters.AddWithValue("?", retvaluw)
-            cmd.Parameters.AddWithValue("?", retvalul)
-            cmd.Parameters.AddWithValue("?", retvalud)
-            cmd.Parameters.AddWithValue("?", retvalud_nois)
-            cmd.Parameters.AddWithValue("?", retvalud_nodr)
+            cmd.Parameters.AddWithValue("?", wins)
+            cmd.Parameters.AddWithValue("?", draws)
+            cmd.Parameters.AddWithValue("?", losses)
+            cmd.Parameters.AddWithValue("?", nowins)
+            cmd.Parameters.AddWithValue("?", nodraws)
+            cmd.Parameters.AddWithValue("?", nolosses)
             cmd.Parameters.AddWithValue("?", count_o)
             cmd.Parameters.AddWithValue("?", count_u)
             cmd.Parameters.AddWithValue("?", goal_a_plus)
             cmd.Parameters.AddWithValue("?", goal_a_minus)
             cmd.Parameters.AddWithValue("?", goal_b_plus)
             cmd.Parameters.AddWithValue("?", goal_b_minus)
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
     End Function
@@ -191,40 +181,35 @@ Module Module1
     Public Function pasikartoja_isvykoje()
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
-        Dim rdr, rdr2, rdr3 As OleDbDataReader
-        Dim returnValue As Integer
+        Dim rdr, rdr3 As OleDbDataReader
         Dim sql As String
-        Dim eil_nr2 As Integer = 0
 
 
         con = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         con.Open()
         sql = "DELETE streaks.*FROM streaks"
         cmd = New OleDbCommand(sql, con)
-        returnValue = cmd.ExecuteNonQuery
-        cmd = New OleDbCommand("SELECT [numbering3].* FROM [numbering3]", con)
-        rdr2 = cmd.ExecuteReader()
+        cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", con)
         rdr = cmd.ExecuteReader()
         Do While rdr.Read = True
-            Dim retvalulu As Integer = 0
-            Dim retvaluw As Integer = 0
-            Dim retvalul As Integer = 0
-            Dim retvalud As Integer = 0
-            Dim retvalud_nois As Integer = 0
-            Dim retvalud_nodr As Integer = 0
+            Dim wins As Integer = 0
+            Dim draws As Integer = 0
+            Dim losses As Integer = 0
+            Dim nowins As Integer = 0
+            Dim nodraws As Integer = 0
+            Dim nolosses As Integer = 0
             Dim count_o As Integer = 0
             Dim count_u As Integer = 0
             Dim goal_a_plus As Integer = 0
             Dim goal_a_minus As Integer = 0
             Dim goal_b_plus As Integer = 0
             Dim goal_b_minus As Integer = 0
-            eil_nr2 = eil_nr2 + 1
 
             sql = "UPDATE filtr SET filtr.streak_team = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             ' This source query is the only difference from pasikartoja.
             cmd = New OleDbCommand("SELECT [ztreaks_away].* FROM [ztreaks_away]", con)
@@ -232,12 +217,12 @@ Module Module1
             Do While rdr3.Read = True
 
 
-                If rdr3(12) = 3 Then retvalulu = retvalulu + 1 Else retvalulu = 0
-                If rdr3(12) = 1 Then retvaluw = retvaluw + 1 Else retvaluw = 0
-                If rdr3(12) = 0 Then retvalul = retvalul + 1 Else retvalul = 0
-                If rdr3(12) <> 3 Then retvalud = retvalud + 1 Else retvalud = 0
-                If rdr3(12) <> 1 Then retvalud_nois = retvalud_nois + 1 Else retvalud_nois = 0
-                If rdr3(12) <> 0 Then retvalud_nodr = retvalud_nodr + 1 Else retvalud_nodr = 0
+                If rdr3(12) = 3 Then wins = wins + 1 Else wins = 0
+                If rdr3(12) = 1 Then draws = draws + 1 Else draws = 0
+                If rdr3(12) = 0 Then losses = losses + 1 Else losses = 0
+                If rdr3(12) <> 3 Then nowins = nowins + 1 Else nowins = 0
+                If rdr3(12) <> 1 Then nodraws = nodraws + 1 Else nodraws = 0
+                If rdr3(12) <> 0 Then nolosses = nolosses + 1 Else nolosses = 0
                 If rdr3(3) + rdr3(4) > 2.5 Then count_o = count_o + 1 Else count_o = 0
                 If rdr3(3) + rdr3(4) < 2.5 Then count_u = count_u + 1 Else count_u = 0
                 If rdr3(13) <> 0 Then goal_a_plus = goal_a_plus + 1 Else goal_a_plus = 0
@@ -249,19 +234,19 @@ Module Module1
             sql = "INSERT INTO streaks (team_name, wins, draw, lost, nowins, nodraws, nolosses, Over, Under, goal_a_plus, goal_a_minus, goal_b_plus, goal_b_minus) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            cmd.Parameters.AddWithValue("?", retvalulu)
-            cmd.Parameters.AddWithValue("?", retvaluw)
-            cmd.Parameters.AddWithValue("?", retvalul)
-            cmd.Parameters.AddWithValue("?", retvalud)
-            cmd.Parameters.AddWithValue("?", retvalud_nois)
-            cmd.Parameters.AddWithValue("?", retvalud_nodr)
+            cmd.Parameters.AddWithValue("?", wins)
+            cmd.Parameters.AddWithValue("?", draws)
+            cmd.Parameters.AddWithValue("?", losses)
+            cmd.Parameters.AddWithValue("?", nowins)
+            cmd.Parameters.AddWithValue("?", nodraws)
+            cmd.Parameters.AddWithValue("?", nolosses)
             cmd.Parameters.AddWithValue("?", count_o)
             cmd.Parameters.AddWithValue("?", count_u)
             cmd.Parameters.AddWithValue("?", goal_a_plus)
             cmd.Parameters.AddWithValue("?", goal_a_minus)
             cmd.Parameters.AddWithValue("?", goal_b_plus)
             cmd.Parameters.AddWithValue("?", goal_b_minus)
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
     End Function
@@ -275,7 +260,6 @@ Module Module1
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
         Dim rdr As OleDbDataReader
-        Dim returnValue As Integer
         Dim sql As String
 
         '1 kom ivertinimas
@@ -289,7 +273,7 @@ Module Module1
             cmd = New OleDbCommand(sql, con)
             ' The "" & turns the field into text before it is bound as the parameter.
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
 
@@ -301,7 +285,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.a1 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
 
@@ -313,7 +297,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.b1 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
 
@@ -332,22 +316,22 @@ Module Module1
             ' Fields are taken by position: 4 to a2, 5 to a5, 6 to a6 and 7 to a7. Reordering the
             ' query's columns moves values between prognosis fields without any error.
             cmd.Parameters.AddWithValue("?", "" & rdr(4))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             sql = "UPDATE prognosis SET prognosis.a5 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(5))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             sql = "UPDATE prognosis SET prognosis.a6 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(6))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             sql = "UPDATE prognosis SET prognosis.a7 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(7))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
         ' This rebuilds streaks with away-only runs before zz_prognoz_2b is read. When prognoze
@@ -363,22 +347,22 @@ Module Module1
             cmd = New OleDbCommand(sql, con)
             ' Same positional mapping as the home block: 4 to b2, 5 to b5, 6 to b6 and 7 to b7.
             cmd.Parameters.AddWithValue("?", "" & rdr(4))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             sql = "UPDATE prognosis SET prognosis.b5 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(5))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             sql = "UPDATE prognosis SET prognosis.b6 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(6))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
             sql = "UPDATE prognosis SET prognosis.b7 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(7))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
 
@@ -397,14 +381,14 @@ Module Module1
                 sql = "UPDATE prognosis SET prognosis.a3 = ?"
                 cmd = New OleDbCommand(sql, con)
                 cmd.Parameters.AddWithValue("?", "" & (rdr(1) * 2 + rdr(2) * 0.5))
-                returnValue = cmd.ExecuteNonQuery
+                cmd.ExecuteNonQuery()
             Else
                 sql = "UPDATE prognosis SET prognosis.a3 = ?"
                 cmd = New OleDbCommand(sql, con)
                 ' & binds looser than + and *, so rdr(1) + rdr(2) * 0.5 is worked out first and
                 ' only then turned into text. Example: 4 and 2 give 4 + 1 = 5.
                 cmd.Parameters.AddWithValue("?", "" & rdr(1) + rdr(2) * 0.5)
-                returnValue = cmd.ExecuteNonQuery
+                cmd.ExecuteNonQuery()
             End If
         Loop
         con.Close()
@@ -422,12 +406,12 @@ Module Module1
                 sql = "UPDATE prognosis SET prognosis.b3 = ?"
                 cmd = New OleDbCommand(sql, con)
                 cmd.Parameters.AddWithValue("?", "" & (Math.Round((rdr(3) * 2 + rdr(2) * 0.5), 1)))
-                returnValue = cmd.ExecuteNonQuery
+                cmd.ExecuteNonQuery()
             Else
                 sql = "UPDATE prognosis SET prognosis.b3 = ?"
                 cmd = New OleDbCommand(sql, con)
                 cmd.Parameters.AddWithValue("?", "" & (Math.Round((rdr(3) + rdr(2) * 0.5), 1)))
-                returnValue = cmd.ExecuteNonQuery
+                cmd.ExecuteNonQuery()
             End If
         Loop
         con.Close()
@@ -443,7 +427,7 @@ Module Module1
             cmd = New OleDbCommand(sql, con)
             ' a4 takes field 0 and b4 takes field 1, both from zz_prognoz_4b.
             cmd.Parameters.AddWithValue("?", "" & rdr(0))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
         Loop
         con.Close()
@@ -457,7 +441,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.b4 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(1))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
         Loop
         con.Close()
@@ -483,7 +467,7 @@ Module Module1
                         sql = "UPDATE prognosis SET prognosis.a10 = ?"
                         cmd = New OleDbCommand(sql, con)
                         cmd.Parameters.AddWithValue("?", "" & rdr(0))
-                        returnValue = cmd.ExecuteNonQuery
+                        cmd.ExecuteNonQuery()
                     End If
 
                 Loop
@@ -496,7 +480,7 @@ Module Module1
                     sql = "UPDATE prognosis SET prognosis.b10 = ?"
                     cmd = New OleDbCommand(sql, con)
                     cmd.Parameters.AddWithValue("?", "" & rdr(0))
-                    returnValue = cmd.ExecuteNonQuery
+                    cmd.ExecuteNonQuery()
                 Loop
             End If
         Loop
@@ -511,7 +495,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.a11 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(0))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
         'Z2
@@ -523,7 +507,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.b11 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(0))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
 
@@ -540,7 +524,7 @@ Module Module1
             ' Field 6 of zz_prognoz_8a feeds a8. The next block takes the same field of
             ' zz_prognoz_8b for b8.
             cmd.Parameters.AddWithValue("?", "" & rdr(6))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
         Loop
         con.Close()
@@ -554,7 +538,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.b8 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(6))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
         Loop
         con.Close()
@@ -582,7 +566,6 @@ Module Module1
         Dim con As OleDbConnection
         Dim cmd As OleDbCommand
         Dim rdr As OleDbDataReader
-        Dim returnValue As Integer
         Dim sql As String
 
         'Z1
@@ -594,7 +577,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.a9 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(2))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
         Loop
         con.Close()
         'Z2
@@ -607,7 +590,7 @@ Module Module1
             sql = "UPDATE prognosis SET prognosis.b9 = ?"
             cmd = New OleDbCommand(sql, con)
             cmd.Parameters.AddWithValue("?", "" & rdr(2))
-            returnValue = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
 
         Loop
         con.Close()

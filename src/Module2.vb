@@ -9,14 +9,9 @@ Module Module2
         Dim oCon As OleDbConnection
         Dim oCmd As OleDbCommand
         Dim oDR As OleDbDataReader
-        Dim oDR2 As OleDbDataReader
         Dim oDR3 As OleDbDataReader
-        Dim sqlstr, text1 As String
+        Dim sqlstr As String
 
-        Dim ians1 As Integer
-        Dim iansn As Integer
-        Dim i As Integer
-        Dim i_total As Integer = 0
         'atidaro ir isvalo isleista
         oCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\dbase.mdb;")
         oCon.Open()
@@ -25,86 +20,83 @@ Module Module2
                   & "FROM streaks"
 
         oCmd = New OleDbCommand(sqlstr, oCon)
-        iansn = oCmd.ExecuteNonQuery()
-        oCmd = New OleDbCommand("SELECT [numbering3].* FROM [numbering3]", oCon)
-        oDR2 = oCmd.ExecuteReader
+        oCmd.ExecuteNonQuery()
 
         oCmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", oCon)
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
-            Dim over25sum As Integer = 0
-            Dim under25sum As Integer = 0
-            Dim over25suml As Integer = 0
-            Dim over25sumr As Integer = 0
-            Dim c9sum As Integer = 0
-            Dim c8sum As Integer = 0
-            Dim r7sum As Integer = 0
-            Dim l8sum As Integer = 0
+            Dim wins As Integer = 0
+            Dim draws As Integer = 0
+            Dim losses As Integer = 0
+            Dim nowins As Integer = 0
+            Dim nolosses As Integer = 0
+            Dim nodraws As Integer = 0
+            Dim count_o As Integer = 0
+            Dim count_u As Integer = 0
 
             Dim i_goal As Integer = 0
             Dim i_nogoal As Integer = 0
             Dim i_goal_b As Integer = 0
             Dim i_nogoal_b As Integer = 0
-            i_total = i_total + 1
             ' There is no WHERE clause, so every row of filtr gets this team name. It is set
             ' before ztreaks_ is opened for this team.
             sqlstr = "UPDATE filtr SET filtr.streak_team = ?"
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(1))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
             oCmd = New OleDbCommand("SELECT [ztreaks_].* FROM [ztreaks_]", oCon)
             oDR3 = oCmd.ExecuteReader
             ' Each counter starts at 0 for each team (its Dim is inside the team loop), grows while
             ' its condition holds and resets to 0 otherwise. Its final value is therefore the length
             ' of this team's run at the end of ztreaks_, in the order the query returns rows, not a
-            ' total. Example: codes 0, 3, 3 leave over25sum at 2.
+            ' total. Example: codes 0, 3, 3 leave wins at 2.
             Do While oDR3.Read
                 ' The tests come in pairs (= 3 and <> 3, = 1 and <> 1, = 0 and <> 0) that together
                 ' cover every row. After any row exactly one counter of each pair is nonzero.
-                ' Example: codes 3, 3, 1 leave over25sum 0 and over25sumr 1.
+                ' Example: codes 3, 3, 1 leave wins 0 and nowins 1.
                 If oDR3(12) = 3 Then
-                    over25sum = over25sum + 1
+                    wins = wins + 1
                 Else
-                    over25sum = 0
+                    wins = 0
                 End If
                 If oDR3(12) = 1 Then
-                    under25sum = under25sum + 1
+                    draws = draws + 1
                 Else
-                    under25sum = 0
+                    draws = 0
                 End If
                 If oDR3(12) = 0 Then
-                    over25suml = over25suml + 1
+                    losses = losses + 1
                 Else
-                    over25suml = 0
+                    losses = 0
                 End If
                 If oDR3(12) <> 3 Then
-                    over25sumr = over25sumr + 1
+                    nowins = nowins + 1
                 Else
-                    over25sumr = 0
+                    nowins = 0
                 End If
                 If oDR3(12) <> 1 Then
-                    c8sum = c8sum + 1
+                    nodraws = nodraws + 1
                 Else
-                    c8sum = 0
+                    nodraws = 0
                 End If
                 If oDR3(12) <> 0 Then
-                    c9sum = c9sum + 1
+                    nolosses = nolosses + 1
                 Else
-                    c9sum = 0
+                    nolosses = 0
                 End If
-                ' With whole-number goal columns the sum is never 2.5, so exactly one of r7sum and
-                ' l8sum grows on each row. Example: 2 + 1 = 3 extends Over, and 1 + 1 = 2 extends
+                ' With whole-number goal columns the sum is never 2.5, so exactly one of count_o and
+                ' count_u grows on each row. Example: 2 + 1 = 3 extends Over, and 1 + 1 = 2 extends
                 ' Under.
                 If oDR3(3) + oDR3(4) > 2.5 Then
-                    r7sum = r7sum + 1
+                    count_o = count_o + 1
                 Else
-                    r7sum = 0
+                    count_o = 0
                 End If
                 If oDR3(3) + oDR3(4) < 2.5 Then
-                    l8sum = l8sum + 1
+                    count_u = count_u + 1
                 Else
-                    l8sum = 0
+                    count_u = 0
                 End If
                 ' Columns 13 and 14 each feed a pair of counters, one for nonzero and one for
                 ' zero, so only one counter of each pair is nonzero after a row.
@@ -137,22 +129,21 @@ Module Module2
                 & "VALUES(?,?,?,?,?,?,?,?,?,?,?,?,?)"
             oCmd = New OleDbCommand(sqlstr, oCon)
             ' OleDb binds ? placeholders by position, not by name, so the values must stay in the
-            ' listed column order. over25sum goes to wins, under25sum to draw, over25suml to lost,
-            ' then the three not-counters, Over, Under and the four goal columns.
+            ' listed column order.
             oCmd.Parameters.AddWithValue("?", oDR(1))
-            oCmd.Parameters.AddWithValue("?", over25sum)
-            oCmd.Parameters.AddWithValue("?", under25sum)
-            oCmd.Parameters.AddWithValue("?", over25suml)
-            oCmd.Parameters.AddWithValue("?", over25sumr)
-            oCmd.Parameters.AddWithValue("?", c8sum)
-            oCmd.Parameters.AddWithValue("?", c9sum)
-            oCmd.Parameters.AddWithValue("?", r7sum)
-            oCmd.Parameters.AddWithValue("?", l8sum)
+            oCmd.Parameters.AddWithValue("?", wins)
+            oCmd.Parameters.AddWithValue("?", draws)
+            oCmd.Parameters.AddWithValue("?", losses)
+            oCmd.Parameters.AddWithValue("?", nowins)
+            oCmd.Parameters.AddWithValue("?", nodraws)
+            oCmd.Parameters.AddWithValue("?", nolosses)
+            oCmd.Parameters.AddWithValue("?", count_o)
+            oCmd.Parameters.AddWithValue("?", count_u)
             oCmd.Parameters.AddWithValue("?", i_goal)
             oCmd.Parameters.AddWithValue("?", i_nogoal)
             oCmd.Parameters.AddWithValue("?", i_goal_b)
             oCmd.Parameters.AddWithValue("?", i_nogoal_b)
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
 
@@ -165,14 +156,9 @@ Module Module2
         Dim oCon As OleDbConnection
         Dim oCmd As OleDbCommand
         Dim oDR As OleDbDataReader
-        Dim oDR2 As OleDbDataReader
         Dim oDR3 As OleDbDataReader
-        Dim sqlstr, text1 As String
+        Dim sqlstr As String
 
-        Dim ians1 As Integer
-        Dim iansn As Integer
-        Dim i As Integer
-        Dim i_total As Integer = 0
         'atidaro ir isvalo isleista
         oCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\dbase.mdb;")
         oCon.Open()
@@ -181,74 +167,71 @@ Module Module2
                   & "FROM streaks"
 
         oCmd = New OleDbCommand(sqlstr, oCon)
-        iansn = oCmd.ExecuteNonQuery()
-        oCmd = New OleDbCommand("SELECT [numbering3].* FROM [numbering3]", oCon)
-        oDR2 = oCmd.ExecuteReader
+        oCmd.ExecuteNonQuery()
 
         oCmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", oCon)
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
-            Dim over25sum As Integer = 0
-            Dim under25sum As Integer = 0
-            Dim over25suml As Integer = 0
-            Dim over25sumr As Integer = 0
-            Dim c9sum As Integer = 0
-            Dim c8sum As Integer = 0
-            Dim r7sum As Integer = 0
-            Dim l8sum As Integer = 0
+            Dim wins As Integer = 0
+            Dim draws As Integer = 0
+            Dim losses As Integer = 0
+            Dim nowins As Integer = 0
+            Dim nolosses As Integer = 0
+            Dim nodraws As Integer = 0
+            Dim count_o As Integer = 0
+            Dim count_u As Integer = 0
 
             Dim i_goal As Integer = 0
             Dim i_nogoal As Integer = 0
             Dim i_goal_b As Integer = 0
             Dim i_nogoal_b As Integer = 0
-            i_total = i_total + 1
             sqlstr = "UPDATE filtr SET filtr.streak_team = ?"
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(1))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
             oCmd = New OleDbCommand("SELECT [ztreaks_home_].* FROM [ztreaks_home_]", oCon)
             oDR3 = oCmd.ExecuteReader
             Do While oDR3.Read
                 If oDR3(12) = 3 Then
-                    over25sum = over25sum + 1
+                    wins = wins + 1
                 Else
-                    over25sum = 0
+                    wins = 0
                 End If
                 If oDR3(12) = 1 Then
-                    under25sum = under25sum + 1
+                    draws = draws + 1
                 Else
-                    under25sum = 0
+                    draws = 0
                 End If
                 If oDR3(12) = 0 Then
-                    over25suml = over25suml + 1
+                    losses = losses + 1
                 Else
-                    over25suml = 0
+                    losses = 0
                 End If
                 If oDR3(12) <> 3 Then
-                    over25sumr = over25sumr + 1
+                    nowins = nowins + 1
                 Else
-                    over25sumr = 0
+                    nowins = 0
                 End If
                 If oDR3(12) <> 1 Then
-                    c8sum = c8sum + 1
+                    nodraws = nodraws + 1
                 Else
-                    c8sum = 0
+                    nodraws = 0
                 End If
                 If oDR3(12) <> 0 Then
-                    c9sum = c9sum + 1
+                    nolosses = nolosses + 1
                 Else
-                    c9sum = 0
+                    nolosses = 0
                 End If
                 If oDR3(3) + oDR3(4) > 2.5 Then
-                    r7sum = r7sum + 1
+                    count_o = count_o + 1
                 Else
-                    r7sum = 0
+                    count_o = 0
                 End If
                 If oDR3(3) + oDR3(4) < 2.5 Then
-                    l8sum = l8sum + 1
+                    count_u = count_u + 1
                 Else
-                    l8sum = 0
+                    count_u = 0
                 End If
                 If oDR3(13) <> 0 Then
                     i_goal = i_goal + 1
@@ -279,19 +262,19 @@ Module Module2
                 & "VALUES(?,?,?,?,?,?,?,?,?,?,?,?,?)"
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(1))
-            oCmd.Parameters.AddWithValue("?", over25sum)
-            oCmd.Parameters.AddWithValue("?", under25sum)
-            oCmd.Parameters.AddWithValue("?", over25suml)
-            oCmd.Parameters.AddWithValue("?", over25sumr)
-            oCmd.Parameters.AddWithValue("?", c8sum)
-            oCmd.Parameters.AddWithValue("?", c9sum)
-            oCmd.Parameters.AddWithValue("?", r7sum)
-            oCmd.Parameters.AddWithValue("?", l8sum)
+            oCmd.Parameters.AddWithValue("?", wins)
+            oCmd.Parameters.AddWithValue("?", draws)
+            oCmd.Parameters.AddWithValue("?", losses)
+            oCmd.Parameters.AddWithValue("?", nowins)
+            oCmd.Parameters.AddWithValue("?", nodraws)
+            oCmd.Parameters.AddWithValue("?", nolosses)
+            oCmd.Parameters.AddWithValue("?", count_o)
+            oCmd.Parameters.AddWithValue("?", count_u)
             oCmd.Parameters.AddWithValue("?", i_goal)
             oCmd.Parameters.AddWithValue("?", i_nogoal)
             oCmd.Parameters.AddWithValue("?", i_goal_b)
             oCmd.Parameters.AddWithValue("?", i_nogoal_b)
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
 
@@ -304,14 +287,9 @@ Module Module2
         Dim oCon As OleDbConnection
         Dim oCmd As OleDbCommand
         Dim oDR As OleDbDataReader
-        Dim oDR2 As OleDbDataReader
         Dim oDR3 As OleDbDataReader
-        Dim sqlstr, text1 As String
+        Dim sqlstr As String
 
-        Dim ians1 As Integer
-        Dim iansn As Integer
-        Dim i As Integer
-        Dim i_total As Integer = 0
         'atidaro ir isvalo isleista
         oCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\dbase.mdb;")
         oCon.Open()
@@ -320,74 +298,71 @@ Module Module2
                   & "FROM streaks"
 
         oCmd = New OleDbCommand(sqlstr, oCon)
-        iansn = oCmd.ExecuteNonQuery()
-        oCmd = New OleDbCommand("SELECT [numbering3].* FROM [numbering3]", oCon)
-        oDR2 = oCmd.ExecuteReader
+        oCmd.ExecuteNonQuery()
 
         oCmd = New OleDbCommand("SELECT [numbering1].* FROM [numbering1]", oCon)
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
-            Dim over25sum As Integer = 0
-            Dim under25sum As Integer = 0
-            Dim over25suml As Integer = 0
-            Dim over25sumr As Integer = 0
-            Dim c9sum As Integer = 0
-            Dim c8sum As Integer = 0
-            Dim r7sum As Integer = 0
-            Dim l8sum As Integer = 0
+            Dim wins As Integer = 0
+            Dim draws As Integer = 0
+            Dim losses As Integer = 0
+            Dim nowins As Integer = 0
+            Dim nolosses As Integer = 0
+            Dim nodraws As Integer = 0
+            Dim count_o As Integer = 0
+            Dim count_u As Integer = 0
 
             Dim i_goal As Integer = 0
             Dim i_nogoal As Integer = 0
             Dim i_goal_b As Integer = 0
             Dim i_nogoal_b As Integer = 0
-            i_total = i_total + 1
             sqlstr = "UPDATE filtr SET filtr.streak_team = ?"
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(1))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
             oCmd = New OleDbCommand("SELECT [ztreaks_away_].* FROM [ztreaks_away_]", oCon)
             oDR3 = oCmd.ExecuteReader
             Do While oDR3.Read
                 If oDR3(12) = 3 Then
-                    over25sum = over25sum + 1
+                    wins = wins + 1
                 Else
-                    over25sum = 0
+                    wins = 0
                 End If
                 If oDR3(12) = 1 Then
-                    under25sum = under25sum + 1
+                    draws = draws + 1
                 Else
-                    under25sum = 0
+                    draws = 0
                 End If
                 If oDR3(12) = 0 Then
-                    over25suml = over25suml + 1
+                    losses = losses + 1
                 Else
-                    over25suml = 0
+                    losses = 0
                 End If
                 If oDR3(12) <> 3 Then
-                    over25sumr = over25sumr + 1
+                    nowins = nowins + 1
                 Else
-                    over25sumr = 0
+                    nowins = 0
                 End If
                 If oDR3(12) <> 1 Then
-                    c8sum = c8sum + 1
+                    nodraws = nodraws + 1
                 Else
-                    c8sum = 0
+                    nodraws = 0
                 End If
                 If oDR3(12) <> 0 Then
-                    c9sum = c9sum + 1
+                    nolosses = nolosses + 1
                 Else
-                    c9sum = 0
+                    nolosses = 0
                 End If
                 If oDR3(3) + oDR3(4) > 2.5 Then
-                    r7sum = r7sum + 1
+                    count_o = count_o + 1
                 Else
-                    r7sum = 0
+                    count_o = 0
                 End If
                 If oDR3(3) + oDR3(4) < 2.5 Then
-                    l8sum = l8sum + 1
+                    count_u = count_u + 1
                 Else
-                    l8sum = 0
+                    count_u = 0
                 End If
                 If oDR3(13) <> 0 Then
                     i_goal = i_goal + 1
@@ -418,19 +393,19 @@ Module Module2
                 & "VALUES(?,?,?,?,?,?,?,?,?,?,?,?,?)"
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(1))
-            oCmd.Parameters.AddWithValue("?", over25sum)
-            oCmd.Parameters.AddWithValue("?", under25sum)
-            oCmd.Parameters.AddWithValue("?", over25suml)
-            oCmd.Parameters.AddWithValue("?", over25sumr)
-            oCmd.Parameters.AddWithValue("?", c8sum)
-            oCmd.Parameters.AddWithValue("?", c9sum)
-            oCmd.Parameters.AddWithValue("?", r7sum)
-            oCmd.Parameters.AddWithValue("?", l8sum)
+            oCmd.Parameters.AddWithValue("?", wins)
+            oCmd.Parameters.AddWithValue("?", draws)
+            oCmd.Parameters.AddWithValue("?", losses)
+            oCmd.Parameters.AddWithValue("?", nowins)
+            oCmd.Parameters.AddWithValue("?", nodraws)
+            oCmd.Parameters.AddWithValue("?", nolosses)
+            oCmd.Parameters.AddWithValue("?", count_o)
+            oCmd.Parameters.AddWithValue("?", count_u)
             oCmd.Parameters.AddWithValue("?", i_goal)
             oCmd.Parameters.AddWithValue("?", i_nogoal)
             oCmd.Parameters.AddWithValue("?", i_goal_b)
             oCmd.Parameters.AddWithValue("?", i_nogoal_b)
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
 
@@ -449,7 +424,6 @@ Module Module2
         Dim oCmd As OleDbCommand
         Dim oDR As OleDbDataReader
         Dim sqlstr As String
-        Dim iansn As Integer  'ar uzpildo
         oCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\dbase.mdb;")
         oCon.Open()
         oCmd = New OleDbCommand("SELECT [tot_a1].* FROM [tot_a1]", oCon)
@@ -462,7 +436,7 @@ Module Module2
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(7))
             oCmd.Parameters.AddWithValue("?", oDR(8))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
 
@@ -484,7 +458,7 @@ Module Module2
             ' placeholder order, not the column numbers.
             oCmd.Parameters.AddWithValue("?", oDR(12))
             oCmd.Parameters.AddWithValue("?", oDR(11))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
         pasikartoja_isvykoje1()
@@ -499,7 +473,7 @@ Module Module2
             oCmd = New OleDbCommand(sqlstr, oCon)
             oCmd.Parameters.AddWithValue("?", oDR(7))
             oCmd.Parameters.AddWithValue("?", oDR(8))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
         pasikartoja_isvykoje()
@@ -518,7 +492,7 @@ Module Module2
             oCmd.Parameters.AddWithValue("?", oDR(10))
             oCmd.Parameters.AddWithValue("?", oDR(12))
             oCmd.Parameters.AddWithValue("?", oDR(11))
-            iansn = oCmd.ExecuteNonQuery()
+            oCmd.ExecuteNonQuery()
         Loop
         oCon.Close()
 
@@ -537,19 +511,16 @@ Module Module2
         oDR = oCmd.ExecuteReader
 
         Do While oDR.Read
-            Dim iansn As Integer
             Dim sqlstr, line2 As String
             Dim cells() As String
-            Dim oddsOver, oddsUnder, fileName As String
+            Dim oddsOver, oddsUnder As String
             Dim client As System.Net.WebClient
             Dim url As String = String.Empty
-            fileName = String.Empty
             client = New System.Net.WebClient()
             ' Column 0 holds the stored link with an onclick attribute attached. The attribute is
             ' stripped for the request, but the raw value is what matches the row in the UPDATE
             ' below.
             url = "http://www.betexplorer.com/" & Replace(oDR(0), " onclick=win(this.href,500,500,0,1); return false;", "") & "&section=uo-odds"
-            fileName = url.Substring(url.LastIndexOf("/") + 1)
             ' Every game overwrites the same file, so only the current game's page is read. A
             ' failed download throws out of totals, and games already processed keep their new
             ' odds.
@@ -560,10 +531,8 @@ Module Module2
             oddsOver = 0
             ' Windows paths ignore case, so this is the file just downloaded.
             Using sr As New System.IO.StreamReader("C:\Sport-Analyzer\database1.txt")
-                Dim lineCount As Integer = 0
                 Try
                     Dim line As String
-                    Dim fields() As String
                     Try
                         line = sr.ReadLine()
                         ' line is read once before the loop and never again, so the loop does not
@@ -571,8 +540,6 @@ Module Module2
                         ' throws, and the empty Catch below ends the loop. The first line of the
                         ' file is never searched.
                         Do While line IsNot Nothing
-                            fields = Split(line, ",")
-                            lineCount = lineCount + 1
                             line2 = sr.ReadLine()
                             cells = line2.Split("<"c)
                             ' A line counts only if it holds both the 2.50 marker and the
@@ -599,7 +566,7 @@ Module Module2
                                 oCmd.Parameters.AddWithValue("?", oddsOver)
                                 oCmd.Parameters.AddWithValue("?", oddsUnder)
                                 oCmd.Parameters.AddWithValue("?", oDR(0))
-                                iansn = oCmd.ExecuteNonQuery()
+                                oCmd.ExecuteNonQuery()
                             End If
                         Loop
                     Catch ex As Exception
