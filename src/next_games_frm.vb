@@ -6,21 +6,18 @@ Imports System.IO
 
 Public Class next_games_frm
     Private Sub next_games()
-        Dim tekstas As String = String.Empty
         Dim matcha As String = String.Empty
-        Dim lä As WebClient = New WebClient
+        Dim myWebClient As WebClient = New WebClient
         ' SelectedValue is appended as a path, so it must begin with "/".
         Dim tekstas0 As String = "http://www.betexplorer.com" & Stats.cmb_league.SelectedValue & "/"
         If InStr(tekstas0, "?") > 0 Then
             tekstas0 = tekstas0.Split("/")(0) & "/" & tekstas0.Split("/")(1) & "/" & tekstas0.Split("/")(2) & "/" & tekstas0.Split("/")(3) & "/" & tekstas0.Split("/")(4) & "/" & tekstas0.Split("/")(5)
         End If
-        matcha = tekstas0.Substring(tekstas0.LastIndexOf("/") + 1)
         ' The download runs before the connection opens, so a failed request throws here and
         ' leaves the existing rows untouched.
-        lä.DownloadFile(tekstas0, "C:\sport-analyzer\database.txt")
+        myWebClient.DownloadFile(tekstas0, "C:\sport-analyzer\database.txt")
         Dim Datblc, tmimeto, Kom1, kom2 As String
         Dim koef1, koefx, koef2 As Double
-        Dim kkkkkk As String = Stats.cmb_league.Text
         Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\" & "dbase.mdb;")
         cn.Open()
         ' All rows are deleted before any parsing, so a page with no matching lines leaves
@@ -28,19 +25,16 @@ Public Class next_games_frm
         Dim sql As String = "DELETE FROM next_games"
         Dim sqlCMD As OleDbCommand
         sqlCMD = New OleDbCommand(sql, cn)
-        Dim rowInsertCount As Integer = sqlCMD.ExecuteNonQuery()
+        sqlCMD.ExecuteNonQuery()
         Dim streamReader1 As StreamReader = New StreamReader("C:\Sport-Analyzer\database.txt")
         Using streamReader1
             Dim contents As String
-            Dim i As Integer = 0
             Try
                 contents = streamReader1.ReadLine()
                 ' The loop never re-reads contents, so it runs until ReadLine returns Nothing at
                 ' end of file; the Split below then throws and the empty Catch ends the import.
                 ' The first line of the file is read into contents and never parsed.
                 Do While (contents Is Nothing) = False
-                    Dim teams() As String = Split(contents, ",")
-                    i = i + 1
                     Dim nnn() As String
                     matcha = streamReader1.ReadLine()
                     nnn = matcha.Split(">")
@@ -96,7 +90,7 @@ Public Class next_games_frm
                         sqlCMD.Parameters.AddWithValue("?", koefx)
                         sqlCMD.Parameters.AddWithValue("?", koef2)
                         sqlCMD.Parameters.AddWithValue("?", Stats.cmb_salis.Text)
-                        rowInsertCount = sqlCMD.ExecuteNonQuery()
+                        sqlCMD.ExecuteNonQuery()
 
                     End If
 
@@ -124,38 +118,32 @@ Public Class next_games_frm
     Public Function nextt(ByVal dd1 As Date, ByVal dd2 As Date) As Object
         Dim tekstas As String = String.Empty
         Dim matcha As String = String.Empty
-        Dim lä As WebClient = New WebClient
+        Dim myWebClient As WebClient = New WebClient
         ' Year, month and day are not zero-padded, for example "month=3&day=5".
         tekstas = "http://www.betexplorer.com/next/soccer/?year=" & Year(dd1) & "&month=" & Month(dd1) & "&day=" & DateAndTime.Day(dd1) & "&sortby=1"
-        matcha = tekstas.Substring(tekstas.LastIndexOf("/") + 1)
-        lä.DownloadFile(tekstas, "C:\sport-analyzer\database.txt")
+        myWebClient.DownloadFile(tekstas, "C:\sport-analyzer\database.txt")
         ' These locals live outside the loop. A "league-title" line sets league for every
         ' following match line until the next title line, and tmimeto and vard also carry over
         ' between lines.
         Dim Datblc, tmimeto, Kom1, kom2, league As String
         Dim koef1, koefx, koef2 As Double
-        Dim kkkkkk As String
+        Dim dateText As String
         Dim vard As String
         Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\" & "dbase.mdb;")
         cn.Open()
         Dim sql As String = "DELETE FROM next_games"
         Dim sqlCMD As OleDbCommand
         sqlCMD = New OleDbCommand(sql, cn)
-        Dim rowInsertCount As Integer = sqlCMD.ExecuteNonQuery()
+        sqlCMD.ExecuteNonQuery()
         Dim streamReader1 As StreamReader = New StreamReader("C:\Sport-Analyzer\database.txt")
         Using streamReader1
             Dim contents As String
-            Dim i As Integer = 0
             Try
                 contents = streamReader1.ReadLine()
                 Do While (contents Is Nothing) = False
-                    Dim teams() As String = Split(contents, ",")
-                    i = i + 1
                     Dim nnn() As String
-                    Dim nnn1() As String
                     matcha = streamReader1.ReadLine()
                     nnn = matcha.Split("/")
-                    nnn1 = matcha.Split(">")
                     If InStr(matcha, "league-title") > 0 Then
                         ' Drops the first 11 characters of the sixth "<" piece. A title line with
                         ' fewer pieces throws and ends the import.
@@ -205,7 +193,7 @@ Public Class next_games_frm
                             End If
                             ' The Date becomes a string in the current culture's format, and that
                             ' string is what goes into dat.
-                            kkkkkk = dd2
+                            dateText = dd2
                             ' The fourth "/" piece, title-cased with hyphens as spaces, becomes
                             ' the country. For example "south-korea" gives "South Korea". The
                             ' replacements below then adjust only the listed patterns.
@@ -232,7 +220,7 @@ Public Class next_games_frm
                             Dim sqlString As String = "INSERT INTO next_games (http, dat, tim, kom1, kom2, koef1, koefx, koef2, country, league) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
                             sqlCMD = New OleDbCommand(sqlString, cn)
                             sqlCMD.Parameters.AddWithValue("?", If(href, ""))
-                            sqlCMD.Parameters.AddWithValue("?", kkkkkk)
+                            sqlCMD.Parameters.AddWithValue("?", dateText)
                             sqlCMD.Parameters.AddWithValue("?", tmimeto)
                             sqlCMD.Parameters.AddWithValue("?", Trim(vard))
                             sqlCMD.Parameters.AddWithValue("?", Trim(kom2))
@@ -241,7 +229,7 @@ Public Class next_games_frm
                             sqlCMD.Parameters.AddWithValue("?", koef2)
                             sqlCMD.Parameters.AddWithValue("?", If(Datblc, ""))
                             sqlCMD.Parameters.AddWithValue("?", If(league, ""))
-                            rowInsertCount = sqlCMD.ExecuteNonQuery()
+                            sqlCMD.ExecuteNonQuery()
                         End If
                     End If
 

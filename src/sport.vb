@@ -22,7 +22,6 @@ Public Class sport
         Dim i As Integer
         Dim ivarciusnr As String
         Dim htmlCode As String = String.Empty
-        Dim fileName As String = String.Empty
         Dim myWebClient As WebClient = New WebClient
 
 
@@ -32,7 +31,6 @@ Public Class sport
 
 
             htmlCode = "http://www.betexplorer.com/soccer/" + x + "/"
-            fileName = htmlCode.Substring(htmlCode.LastIndexOf("/") + 1)
             myWebClient.DownloadFile(htmlCode, "C:\sport-analyzer\database.txt")
 
             Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
@@ -42,18 +40,16 @@ Public Class sport
             ' selected country.
             Dim sqklas As String = "DELETE FROM leagues"
             Dim trinkimo_komanda As New OleDbCommand(sqklas, conn)
-            Dim trinkimas As Integer = trinkimo_komanda.ExecuteNonQuery()
+            trinkimo_komanda.ExecuteNonQuery()
 
             Dim eilute As String
             Dim temp() As String
             Dim tempa() As String
-            Dim tempb() As String
 
 
             ' Windows paths ignore case, so this is the file just downloaded.
             Using reader As StreamReader = New StreamReader("C:\Sport-Analyzer\database.txt")
 
-                Dim x1 As Integer = 0
 
                 Try
 
@@ -65,11 +61,9 @@ Public Class sport
                         ' ends the parse there. A parse error on any other line also ends the
                         ' parse silently, and the rows already inserted stay. The first line read
                         ' before the loop is never checked.
-                        x1 = x1 + 1
                         eilute = reader.ReadLine
                         temp = eilute.Split("/")
                         tempa = eilute.Split("<")
-                        tempb = eilute.Split(">")
 
 
                         ' A group header sets izoliacija to its text without tags or quotes, and i
@@ -107,7 +101,7 @@ Public Class sport
                                 trinkimo_komanda.Parameters.AddWithValue("?", RadListControl1.Text)
                                 trinkimo_komanda.Parameters.AddWithValue("?", Microsoft.VisualBasic.Right(izoliacija, 4))
                                 trinkimo_komanda.Parameters.AddWithValue("?", Microsoft.VisualBasic.Left(izoliacija, 4))
-                                trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                                trinkimo_komanda.ExecuteNonQuery()
                             End If
 
 
@@ -142,14 +136,11 @@ Public Class sport
         ' LIGOS KOMANDOS
 
         Dim htmlCode As String = String.Empty
-        Dim fileName As String = String.Empty
         Dim myWebClient As WebClient = New WebClient
 
         htmlCode = "http://www.betexplorer.com" & Lygos.SelectedValue & "/"
-        fileName = htmlCode.Substring(htmlCode.LastIndexOf("/") + 1)
         myWebClient.DownloadFile(htmlCode, "C:\sport-analyzer\database2.txt")
 
-        Dim trinkimas As Integer
         Dim eilute As String
         Dim country_name As String = Lygos.Text
 
@@ -161,16 +152,15 @@ Public Class sport
         Dim sqklas As String = "DELETE FROM teams WHERE (league =?)"
         Dim trinkimo_komanda As New OleDbCommand(sqklas, conn)
         trinkimo_komanda.Parameters.AddWithValue("?", country_name)
-        trinkimas = trinkimo_komanda.ExecuteNonQuery()
+        trinkimo_komanda.ExecuteNonQuery()
 
         sqklas = "DELETE FROM [places] WHERE (lyga =?)"
         trinkimo_komanda = New OleDbCommand(sqklas, conn)
         trinkimo_komanda.Parameters.AddWithValue("?", country_name)
-        trinkimas = trinkimo_komanda.ExecuteNonQuery()
+        trinkimo_komanda.ExecuteNonQuery()
 
 
         Using reader As StreamReader = New StreamReader("C:\Sport-Analyzer\database2.txt")
-            Dim x As Integer = 0
 
 
             eilute = reader.ReadLine
@@ -178,7 +168,6 @@ Public Class sport
             ' database2.txt with that stage's page, which the second pass then reads.
             Do Until eilute Is Nothing
 
-                x = x + 1
                 eilute = reader.ReadLine
                 If InStr(eilute, ">Away<") > 0 Then
                     Exit Do
@@ -192,7 +181,6 @@ Public Class sport
                         ' because the open reader still holds that file. Exit Do follows at once
                         ' because the reader can no longer be read.
                         reader.Close()
-                        fileName = htmlCode.Substring(htmlCode.LastIndexOf("/") + 1)
                         myWebClient.DownloadFile(htmlCode, "C:\sport-analyzer\database2.txt")
 
                         Exit Do
@@ -205,7 +193,6 @@ Public Class sport
 
         Using readeris As StreamReader = New StreamReader("C:\Sport-Analyzer\database2.txt")
 
-            Dim x As Integer = 0
 
             Try
 
@@ -214,19 +201,12 @@ Public Class sport
                 Dim spalva As String
 
                 Do Until eilute Is Nothing
-                    Dim temp() As String
-                    temp = Split(eilute, ",")
 
-                    x = x + 1
                     eilute = readeris.ReadLine
-                    Dim tempb() As String
                     Dim tempd() As String
                     Dim tempf() As String
-                    Dim tempe() As String
-                    tempb = eilute.Split("=")
                     tempd = eilute.Split(">")
                     tempf = eilute.Split("""")
-                    tempe = eilute.Split("-")
 
                     ' The country is the text between the first and second "-" after the first
                     ' comma, trimmed. For example, "<title>A, B - C - D</title>" gives "C".
@@ -275,7 +255,7 @@ Public Class sport
                         trinkimo_komanda.Parameters.AddWithValue("?", If(spalva, ""))
                         trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(country, "-", " "), ""))
                         trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(country, " ", "-"), ""))
-                        trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                        trinkimo_komanda.ExecuteNonQuery()
                     End If
 
 
@@ -312,7 +292,7 @@ Public Class sport
                             trinkimo_komanda.Parameters.AddWithValue("?", Trim(team))
                             trinkimo_komanda.Parameters.AddWithValue("?", If(countryis, ""))
                             trinkimo_komanda.Parameters.AddWithValue("?", If(country, ""))
-                            trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                            trinkimo_komanda.ExecuteNonQuery()
                         End If
 
                     End If
@@ -339,14 +319,11 @@ Public Class sport
     Public Sub results(ByVal salx As String, ByVal lygax As String, ByVal keliasx As String, ByVal numberis As Integer)
 
         Dim sqklas As String
-        Dim trinkimas As Integer
 
         Dim htmlCode1 As String = String.Empty
-        Dim fileName As String = String.Empty
         Dim myWebClient As WebClient = New WebClient
 
         htmlCode1 = "http://www.betexplorer.com" + keliasx
-        fileName = htmlCode1.Substring(htmlCode1.LastIndexOf("/") + 1)
         myWebClient.DownloadFile(htmlCode1, "C:\sport-analyzer\database.txt")
 
 
@@ -356,7 +333,6 @@ Public Class sport
         Dim data_, komanda1, komanda2 As String
         Dim conn As OleDbConnection
         Dim trinkimo_komanda As OleDbCommand
-        Dim i As Integer
 
         Dim ivarciu_skaicius As Integer
         Dim filein As StreamReader
@@ -366,7 +342,6 @@ Public Class sport
 
 
         temp = salx
-        i = 0
 
         conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         conn.Open()
@@ -404,7 +379,7 @@ point:
         sqklas = "DELETE FROM [#" + Replace(temp, " ", "-") + "] WHERE (lyg =?)"
         trinkimo_komanda = New OleDbCommand(sqklas, conn)
         trinkimo_komanda.Parameters.AddWithValue("?", If(lygax, ""))
-        trinkimas = trinkimo_komanda.ExecuteNonQuery()
+        trinkimo_komanda.ExecuteNonQuery()
 
         Stats.ProgressBar1.Minimum = 0
         Stats.ProgressBar1.Maximum = ivarciu_skaicius
@@ -413,7 +388,6 @@ point:
         Using reader As StreamReader = New StreamReader("C:\Sport-Analyzer\database.txt")
             Dim testint As Integer = 0
             Try
-                Dim sitump() As String
 
 
                 eil = reader.ReadLine
@@ -422,7 +396,6 @@ point:
                 ' below. Any parse or conversion error ends it the same way, keeping the rows
                 ' inserted so far.
                 Do Until eil Is Nothing
-                    sitump = Split(eil, ",")
                     testis = reader.ReadLine
                     Dim temp5() As String = testis.Split(":")
 
@@ -526,7 +499,7 @@ point:
                         trinkimo_komanda.Parameters.AddWithValue("?", Trim(komanda2))
                         trinkimo_komanda.Parameters.AddWithValue("?", If(lygax, ""))
                         trinkimo_komanda.Parameters.AddWithValue("?", If(status, ""))
-                        trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                        trinkimo_komanda.ExecuteNonQuery()
 
 p:
                     End If
@@ -605,13 +578,8 @@ pabaiga:
     ''' </summary>
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
-        Dim conn As OleDbConnection
-        Dim dataas As DataTable
-        Dim myCommand As OleDbCommand
-        Dim Trinkimas As Integer
 
         Dim htmlCode As String = String.Empty
-        Dim fileName As String = String.Empty
         Dim myWebClient As WebClient = New WebClient
         Dim countrys As String = Lygos.SelectedValue
 
@@ -622,14 +590,12 @@ pabaiga:
 
         Dim trinkimo_komanda As OleDbCommand
         Dim sqlGetSchema As String
-        Dim Catalog As String = "rez"
 
         Dim reader As StreamReader
         Dim lin As String
         Dim connGetSchema As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
 
         htmlCode = "http://www.betexplorer.com" & Lygos.SelectedValue & "/results/"
-        fileName = htmlCode.Substring(htmlCode.LastIndexOf("/") + 1)
         myWebClient.DownloadFile(htmlCode, "C:\sport-analyzer\database1.txt")
         reader = File.OpenText("C:\sport-analyzer\database1.txt")
         Do While reader.Peek() >= 0
@@ -649,7 +615,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "Apertura " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
                 ' Opened here for the INSERT after results, which uses its own connection.
@@ -665,7 +631,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "Apertura " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -679,7 +645,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "Clausura " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
 
@@ -691,7 +657,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "Clausura " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -704,7 +670,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "Apertura - Play Offs " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
 
@@ -716,7 +682,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "Apertura - Play Offs " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
             End If
 
@@ -729,7 +695,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "Clausura - Play Offs " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
 
@@ -740,7 +706,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "Clausura - Play Offs " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -755,7 +721,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "First Stage " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
                 connGetSchema.Open()
@@ -765,7 +731,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "First Stage " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -779,7 +745,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "Second Stage " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
                 connGetSchema.Open()
@@ -790,7 +756,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "Second Stage " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -804,7 +770,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "North " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
                 connGetSchema.Open()
@@ -815,7 +781,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "North " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
 
                 connGetSchema.Close()
 
@@ -830,7 +796,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", "South " + Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
                 connGetSchema.Open()
@@ -842,7 +808,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", "South " + Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -864,7 +830,7 @@ pabaiga:
                 trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
                 trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
                 connGetSchema.Open()
@@ -875,7 +841,7 @@ pabaiga:
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
                 trinkimo_komanda.Parameters.AddWithValue("?", CStr(Lygos.SelectedValue & "/results/?stage=" & lyg))
                 trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-                Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+                trinkimo_komanda.ExecuteNonQuery()
                 connGetSchema.Close()
 
             End If
@@ -890,7 +856,7 @@ pabaiga:
             trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
             trinkimo_komanda.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
             trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-            Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+            trinkimo_komanda.ExecuteNonQuery()
             connGetSchema.Close()
 
             connGetSchema.Open()
@@ -900,7 +866,7 @@ pabaiga:
             sqlGetSchema = "INSERT INTO local_leagues (sport, country, league, y, y2, numer, kelias )  SELECT 'soccer' AS Expr1, leagues.country, leagues.pav, leagues.y, leagues.y2, leagues.nr, leagues.cemp FROM leagues WHERE (((leagues.pav)=?))"
             trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
             trinkimo_komanda.Parameters.AddWithValue("?", Lygos.Text)
-            Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+            trinkimo_komanda.ExecuteNonQuery()
 
             connGetSchema.Close()
 
@@ -909,23 +875,20 @@ pabaiga:
         teams()
 
         connGetSchema.Open()
-        dataas = connGetSchema.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Catalog, "TABLE"})
         ' rez, a table or a saved query, is dropped only when it exists.
         If DoesTableExist() Then
             sqlGetSchema = "DROP TABLE rez"
             trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
-            Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+            trinkimo_komanda.ExecuteNonQuery()
         End If
 
 
-        conn = New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=C:\sport-analyzer\dbase.mdb;")
-        myCommand = New OleDbCommand("CREATE PROC rez AS SELECT * FROM [#" + Replace(RadListControl1.SelectedValue, " ", "-") + "]", conn)
 
         ' rez is recreated as a full copy of the current country's results table, covering all of
         ' its leagues.
         sqlGetSchema = "SELECT [#" & Replace(RadListControl1.SelectedValue, " ", "-") & "].* INTO rez FROM [#" & Replace(RadListControl1.SelectedValue, " ", "-") & "]"
         trinkimo_komanda = New OleDbCommand(sqlGetSchema, connGetSchema)
-        Trinkimas = trinkimo_komanda.ExecuteNonQuery()
+        trinkimo_komanda.ExecuteNonQuery()
 
 
         connGetSchema.Close()
@@ -944,7 +907,6 @@ pabaiga:
         Dim lyg_1 As String
         Dim komanda_1 As OleDbCommand
         Dim konektas As OleDbConnection
-        Dim trinkimas As Integer
 
 
         lyg_1 = ListBox1.Text
@@ -957,7 +919,7 @@ pabaiga:
         komanda_1.Parameters.AddWithValue("?", lyg_1)
 
         konektas.Open()
-        trinkimas = komanda_1.ExecuteNonQuery()
+        komanda_1.ExecuteNonQuery()
         konektas.Close()
 
         SQL = "DELETE * FROM local_leagues WHERE ((country=?) AND (league=?))"
@@ -965,12 +927,12 @@ pabaiga:
         komanda_1.Parameters.AddWithValue("?", If(CStr(RadListControl1.SelectedValue), ""))
         komanda_1.Parameters.AddWithValue("?", lyg_1)
         konektas.Open()
-        trinkimas = komanda_1.ExecuteNonQuery()
+        komanda_1.ExecuteNonQuery()
 
         SQL = "UPDATE    filtr SET countryy =  ?, lygaa = 0"
         komanda_1 = New OleDbCommand(SQL, konektas)
         komanda_1.Parameters.AddWithValue("?", If(Replace(RadListControl1.SelectedValue, " ", " "), ""))
-        trinkimas = komanda_1.ExecuteNonQuery()
+        komanda_1.ExecuteNonQuery()
 
         konektas.Close()
 
@@ -986,14 +948,12 @@ pabaiga:
     ''' </summary>
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Dim htmlCode As String = String.Empty
-        Dim fileName As String = String.Empty
         Dim myWebClient As WebClient = New WebClient
         Dim countrys As String = Lygos.SelectedValue
 
         Dim lyg As String = 0
 
         htmlCode = "http://www.betexplorer.com" & Lygos.SelectedValue & "/results/"
-        fileName = htmlCode.Substring(htmlCode.LastIndexOf("/") + 1)
         myWebClient.DownloadFile(htmlCode, "C:\sport-analyzer\database.txt")
         Dim reader As StreamReader = File.OpenText("C:\sport-analyzer\database.txt")
 
