@@ -19,9 +19,7 @@ Public Class Chess
         Dim My_Conn As OleDbConnection
         Dim table As DataTable
         Dim SrcReader As System.Data.OleDb.OleDbDataReader
-        Dim n_str As Integer = 0
         Dim My_cmd_str As String
-        Dim temp As Integer
         Dim sTableName As String = "matrix"
         ' The Jet 4.0 OLE DB provider exists only for 32-bit processes, so this connection cannot
         ' open from a 64-bit process.
@@ -36,7 +34,7 @@ Public Class Chess
         If table.Rows.Count > 0 Then
             My_cmd_str = "DROP TABLE matrix"
             My_cmd = New OleDbCommand(My_cmd_str, My_Conn)
-            temp = My_cmd.ExecuteNonQuery()
+            My_cmd.ExecuteNonQuery()
         End If
 
         'create bew table
@@ -44,7 +42,7 @@ Public Class Chess
         ' tbl and k1 are single-precision numbers, and team1 holds up to 80 characters. These
         ' three come first, and the team columns are appended after them in the loop below.
         My_cmd = New OleDbCommand(My_cmd_str, My_Conn)
-        temp = My_cmd.ExecuteNonQuery()
+        My_cmd.ExecuteNonQuery()
 
         'count teams and add columns
         My_cmd = New OleDbCommand("SELECT [w_chess_sub_cross_a].* FROM [w_chess_sub_cross_a]", My_Conn)
@@ -59,7 +57,7 @@ Public Class Chess
             ' up to 10 characters.
             My_cmd_str = "ALTER TABLE matrix Add Column [" & SrcReader(1).ToString & "] TEXT(10)"
             My_cmd = New OleDbCommand(My_cmd_str, My_Conn)
-            temp = My_cmd.ExecuteNonQuery()
+            My_cmd.ExecuteNonQuery()
         Loop
         'add data to matrix table
 
@@ -67,13 +65,13 @@ Public Class Chess
         ' Appends every field of the query into matrix. The columns built above have to fit the
         ' fields of w_chess_sub_cross_a, or the insert fails.
         My_cmd = New OleDbCommand(My_cmd_str, My_Conn)
-        temp = My_cmd.ExecuteNonQuery()
+        My_cmd.ExecuteNonQuery()
 
         ' The second query goes into the same columns, so it must return a field set that fits
         ' matrix just as w_chess_sub_cross_a does.
         My_cmd_str = "INSERT INTO matrix SELECT w_chess_sub_cross_b.* FROM w_chess_sub_cross_b"
         My_cmd = New OleDbCommand(My_cmd_str, My_Conn)
-        temp = My_cmd.ExecuteNonQuery()
+        My_cmd.ExecuteNonQuery()
 
         ' The reader from the column loop stays open through both inserts and is closed only here.
         SrcReader.Close()

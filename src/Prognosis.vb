@@ -13,14 +13,13 @@ Public Class prognosis
         Dim myConnection As System.Data.OleDb.OleDbConnection
         Dim SQL As String
         Dim myCommand As OleDbCommand
-        Dim n As Integer
         myConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         myConnection.Open()
         ' Clears earlier results so prognosis_rez holds only this call's ten rows, numbered 1 to
         ' 10.
         SQL = "DELETE prognosis_rez.*FROM prognosis_rez"
         myCommand = New OleDbCommand(SQL, myConnection)
-        n = myCommand.ExecuteNonQuery()
+        myCommand.ExecuteNonQuery()
         myConnection.Close()
         prognoze()
         i = 0
@@ -110,8 +109,8 @@ Public Class prognosis
             myCommand.Parameters.AddWithValue("@iv2", IV2.Text)
             myCommand.Parameters.AddWithValue("@k1", CStr(k1))
             myCommand.Parameters.AddWithValue("@k2", CStr(k2))
-            myCommand.Parameters.AddWithValue("@wdlost", CStr(w))
-            n = myCommand.ExecuteNonQuery()
+            myCommand.Parameters.AddWithValue("@wdlost", w)
+            myCommand.ExecuteNonQuery()
             myConnection.Close()
 
             ' The bar's Maximum is 10, so values 1 to 10 track the passes; it is reset to 0 when
@@ -135,21 +134,18 @@ Public Class prognosis
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim koef As String = "rez"
         Dim myCommand As OleDbCommand
-        Dim m As String
         Dim rs As OleDbDataReader
         Dim sql3 As String
-        Dim n As Integer
         Dim datt As String
-        Dim s As String = 0, ss As String
+        Dim ss As String
 
         Dim myConnection As System.Data.OleDb.OleDbConnection
         myConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         myConnection.Open()
         sql3 = "DELETE next_prognosis.*FROM next_prognosis"
         myCommand = New OleDbCommand(sql3, myConnection)
-        n = myCommand.ExecuteNonQuery()
+        myCommand.ExecuteNonQuery()
         next_games_frm.nextt(Date.Now, Date.Now)
         myCommand = New OleDbCommand("SELECT [next_games_by_date].* FROM [next_games_by_date]", myConnection)
         rs = myCommand.ExecuteReader
@@ -165,17 +161,14 @@ Public Class prognosis
             myCommand.Parameters.AddWithValue("@lygaa", rs.Item(8))
             myCommand.Parameters.AddWithValue("@countryy", datt)
             myCommand.Parameters.AddWithValue("@yn", 0)
-            n = myCommand.ExecuteNonQuery()
-            Dim schema As DataTable = myConnection.GetOleDbSchemaTable( _
-OleDb.OleDbSchemaGuid.Tables, _
- New Object() {Nothing, Nothing, koef, "Query"})
+            myCommand.ExecuteNonQuery()
 
             ' From here to the end of the sub, any runtime error continues at the next statement.
             ' A DROP of a missing rez therefore does not stop the batch.
             On Error Resume Next
             sql3 = "DROP TABLE rez"
             myCommand = New OleDbCommand(sql3, myConnection)
-            n = myCommand.ExecuteNonQuery()
+            myCommand.ExecuteNonQuery()
 
             Dim conCreateView As OleDb.OleDbConnection = New OleDb.OleDbConnection( _
                 "Provider=Microsoft.jet.oledb.4.0;data source=C:\sport-analyzer\dbase.mdb;")
@@ -213,7 +206,7 @@ OleDb.OleDbSchemaGuid.Tables, _
                 myCommand.Parameters.AddWithValue("@units", rw.Item(4))
                 myCommand.Parameters.AddWithValue("@lyga", rw.Item(5))
                 myCommand.Parameters.AddWithValue("@country", rw.Item(7))
-                n = myCommand.ExecuteNonQuery()
+                myCommand.ExecuteNonQuery()
             Loop
             rw.Close()
         Loop
@@ -231,13 +224,12 @@ OleDb.OleDbSchemaGuid.Tables, _
         myConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         myConnection.Open()
         Dim myCommand As OleDbCommand
-        Dim n As Integer
         Dim s As String
         ' Anti-join: only fixtures whose kom1, kom2 and dat are not already saved are inserted, so
         ' saving twice adds no duplicates.
         s = "INSERT INTO next_prognosis_save SELECT next_prognosis.* FROM next_prognosis LEFT JOIN next_prognosis_save ON (next_prognosis.kom1 = next_prognosis_save.kom1) AND (next_prognosis.kom2 = next_prognosis_save.kom2) AND (next_prognosis.dat = next_prognosis_save.dat) WHERE (((next_prognosis_save.dat) Is Null))"
         myCommand = New OleDbCommand(s, myConnection)
-        n = myCommand.ExecuteNonQuery()
+        myCommand.ExecuteNonQuery()
         myConnection.Close()
 
     End Sub

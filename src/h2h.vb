@@ -134,9 +134,8 @@ Public Class h2h
         Dim oledbcommand As OleDbCommand
         Dim conn As OleDbConnection
         Dim oledbdatareader As OleDbDataReader
-        Dim x As Integer
         Dim nom As Integer = 0
-        Dim classbymm As Single = 0
+        Dim points As Single = 0
 
         conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         conn.Open()
@@ -145,14 +144,14 @@ Public Class h2h
         ' this, inserts from an earlier pair would pile up behind the new rows.
         Dim s As String = "DELETE series1.* FROM series1"
         oledbcommand = New OleDbCommand(s, conn)
-        x = oledbcommand.ExecuteNonQuery()
+        oledbcommand.ExecuteNonQuery()
 
         s = "UPDATE filtr SET filtr.team1 = ?"
         oledbcommand = New OleDbCommand(s, conn)
         ' The name "?" is ignored because OLE DB binds by position. The UPDATE has no WHERE
         ' clause, so every row of filtr gets this team name.
         oledbcommand.Parameters.AddWithValue("?", Stats.tms1.Text)
-        x = oledbcommand.ExecuteNonQuery()
+        oledbcommand.ExecuteNonQuery()
 
         ' This is read only after filtr.team1 has been written above. Keep that order if the query
         ' draws on filtr.
@@ -167,11 +166,11 @@ Public Class h2h
             ' they are equal, -1 when it is lower. Example: rows won, drawn, lost give points 1,
             ' 1, 0 at nom 1, 2, 3.
             If oledbdatareader(3) > oledbdatareader(4) Then
-                classbymm = classbymm + 1
+                points = points + 1
             ElseIf oledbdatareader(3) = oledbdatareader(4) Then
-                classbymm = classbymm + 0
+                points = points + 0
             ElseIf oledbdatareader(3) < oledbdatareader(4) Then
-                classbymm = classbymm - 1
+                points = points - 1
             End If
 
             ' One row is written per match, in the order the query returns them. nom counts from 1
@@ -179,8 +178,8 @@ Public Class h2h
             s = "INSERT INTO series1 (nom, points) VALUES(?, ?)"
             oledbcommand = New OleDbCommand(s, conn)
             oledbcommand.Parameters.AddWithValue("?", nom)
-            oledbcommand.Parameters.AddWithValue("?", classbymm)
-            x = oledbcommand.ExecuteNonQuery()
+            oledbcommand.Parameters.AddWithValue("?", points)
+            oledbcommand.ExecuteNonQuery()
         End While
         oledbdatareader.Close()
         conn.Close()
@@ -195,9 +194,8 @@ Public Class h2h
         Dim oledbcommand As OleDbCommand
         Dim conn As OleDbConnection
         Dim oledbdatareader As OleDbDataReader
-        Dim x As Integer
         Dim nom As Integer = 0
-        Dim classbymm As Single = 0
+        Dim points As Single = 0
 
         conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\sport-analyzer\dbase.mdb;")
         conn.Open()
@@ -205,11 +203,11 @@ Public Class h2h
         Dim s As String = "UPDATE filtr SET filtr.team2 = ?"
         oledbcommand = New OleDbCommand(s, conn)
         oledbcommand.Parameters.AddWithValue("?", Stats.tms2.Text)
-        x = oledbcommand.ExecuteNonQuery()
+        oledbcommand.ExecuteNonQuery()
 
         s = "DELETE series2.* FROM series2"
         oledbcommand = New OleDb.OleDbCommand(s, conn)
-        x = oledbcommand.ExecuteNonQuery()
+        oledbcommand.ExecuteNonQuery()
 
         oledbcommand = New OleDbCommand("SELECT [w_home_u2].* FROM [w_home_u2]", conn)
 
@@ -221,18 +219,18 @@ Public Class h2h
 
             ' Same scoring as wins1: +1 when column 3 exceeds column 4, 0 on equal, -1 when lower.
             If oledbdatareader(3) > oledbdatareader(4) Then
-                classbymm = classbymm + 1
+                points = points + 1
             ElseIf oledbdatareader(3) = oledbdatareader(4) Then
-                classbymm = classbymm + 0
+                points = points + 0
             ElseIf oledbdatareader(3) < oledbdatareader(4) Then
-                classbymm = classbymm - 1
+                points = points - 1
             End If
 
             s = "INSERT INTO series2 (nom, points) VALUES(?, ?)"
             oledbcommand = New OleDbCommand(s, conn)
             oledbcommand.Parameters.AddWithValue("?", nom)
-            oledbcommand.Parameters.AddWithValue("?", classbymm)
-            x = oledbcommand.ExecuteNonQuery()
+            oledbcommand.Parameters.AddWithValue("?", points)
+            oledbcommand.ExecuteNonQuery()
         End While
         oledbdatareader.Close()
         conn.Close()
@@ -855,9 +853,7 @@ Public Class h2h
         e.CellElement.ResetValue(LightVisualElement.FontProperty, Telerik.WinControls.ValueResetFlags.Local)
         If bold Is Nothing Then bold = New Font(e.CellElement.Font, FontStyle.Bold)
 
-        Dim indicator As Integer
         Dim column As GridViewDataColumn = TryCast(e.CellElement.ColumnInfo, GridViewDataColumn)
-        indicator = 0
         If column.FieldName = "team1" Or column.FieldName = "sc" Or column.FieldName = "team2" Then
             If e.CellElement.RowInfo.Cells("team1").Value = Stats.tms2.Text And e.CellElement.RowInfo.Cells("iv1").Value > e.CellElement.RowInfo.Cells("iv2").Value Then
                 e.CellElement.BackColor = Color.LimeGreen
