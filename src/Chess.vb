@@ -219,18 +219,18 @@ Public Class Chess
             ' score. For "2:1" that is "2" and "1", and a draw "1:1" gives "1" and "1". The check
             ' on Left(..., 1) keeps an empty cell out of the draw branch, since two empty sides
             ' would otherwise count as equal.
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 1).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 1) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("1").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("1").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -244,18 +244,18 @@ Public Class Chess
             ' From this block on, Left takes a length equal to the column number instead of 1. Any
             ' positive length still yields "" only for an empty cell, so the draw test works the
             ' same as in column "1".
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("2").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("2").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -264,18 +264,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "3" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 3).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 3) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("3").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("3").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -284,18 +284,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "4" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 4).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 4) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("4").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("4").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -304,18 +304,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "5" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 5).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 5) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("5").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("5").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -324,18 +324,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "6" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 6).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 6) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("6").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("6").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -344,18 +344,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "7" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 7).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 7) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("7").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("7").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -364,18 +364,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "8" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 8).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 8) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("8").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("8").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -384,18 +384,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "9" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 9).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 9) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("9").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("9").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -404,18 +404,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "10" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 10).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 10) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("10").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("10").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -424,18 +424,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "11" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 11).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 11) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("11").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("11").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -444,18 +444,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "12" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 12).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 12) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("12").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("12").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -464,18 +464,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "13" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 13).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 13) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("13").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("13").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -484,18 +484,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "14" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 14).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 14) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("14").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("14").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -504,18 +504,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "15" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 15).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 15) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("15").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("15").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -525,18 +525,18 @@ Public Class Chess
 
 
         If column.FieldName = "16" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 16).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 16) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("16").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("16").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -545,18 +545,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "17" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 17).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 17) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("17").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("17").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -565,18 +565,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "18" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 18).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 18) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("18").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("18").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -585,18 +585,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "19" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 19).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 19) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("19").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("19").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -605,18 +605,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "20" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 20).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 20) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("20").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("20").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -625,18 +625,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "21" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 21).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 21) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("21").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("21").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -645,18 +645,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "22" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 22).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 22) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("22").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("22").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -665,18 +665,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "23" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 23).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 23) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("23").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("23").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -685,18 +685,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "24" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 24).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 24) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("24").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("24").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -705,18 +705,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "25" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 25).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 25) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("25").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("25").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -725,18 +725,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "26" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 26).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 26) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("26").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("26").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -745,18 +745,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "27" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 27).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 27) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("27").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("27").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -765,18 +765,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "28" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 28).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 28) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("28").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("28").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -785,18 +785,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "29" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 29).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 29) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("29").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("29").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -806,18 +806,18 @@ Public Class Chess
 
 
         If column.FieldName = "30" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 30).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 30) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("30").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("30").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -826,18 +826,18 @@ Public Class Chess
         End If
 
         If column.FieldName = "31" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 31).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 31) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("31").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("31").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
@@ -848,18 +848,18 @@ Public Class Chess
         ' This is the last column handled. A grid with more than 32 team columns shows the extra
         ' results as plain text.
         If column.FieldName = "32" Then
-            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 32).ToString <> "" Then
+            If Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2), ":", "") = Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2), ":", "") And Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 32) <> "" Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGoldenrod
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
 
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2), ":", "") > Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkGreen
                 e.CellElement.DrawFill = False
                 e.CellElement.DrawText = True
-            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2).ToString, ":", "") Then
+            ElseIf Replace(Strings.Left(e.CellElement.RowInfo.Cells("32").Value.ToString, 2), ":", "") < Replace(Strings.Right(e.CellElement.RowInfo.Cells("32").Value.ToString, 2), ":", "") Then
                 e.CellElement.BackColor = Color.White
                 e.CellElement.ForeColor = Color.DarkRed
                 e.CellElement.DrawFill = False
