@@ -16,7 +16,7 @@ Public Class next_games_frm
         ' The download runs before the connection opens, so a failed request throws here and
         ' leaves the existing rows untouched.
         myWebClient.DownloadFile(tekstas0, "C:\sport-analyzer\database.txt")
-        Dim Datblc, tmimeto, Kom1, kom2 As String
+        Dim Datblc, laikas, Kom1, kom2 As String
         Dim koef1, koefx, koef2 As Double
         Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\sport-analyzer\" & "dbase.mdb;")
         cn.Open()
@@ -45,9 +45,9 @@ Public Class next_games_frm
                         Datblc = VB.Right(VB.Left(VB.Right(matcha, 26), 10), 4) & "." & VB.Right(VB.Left(VB.Right(matcha, 26), 5), 2) & "." & VB.Left(VB.Right(matcha, 26), 2)
                         ' Date and time are cut from the last 26 characters, which must start as
                         ' "dd.MM.yyyy HH:mm". Characters 1–2 give the day, 4–5 the month, 7–10 the
-                        ' year and 12–16 the time, so Datblc comes out as "yyyy.MM.dd" and tmimeto
+                        ' year and 12–16 the time, so Datblc comes out as "yyyy.MM.dd" and laikas
                         ' as "HH:mm".
-                        tmimeto = VB.Right(VB.Left(VB.Right(matcha, 26), 16), 5)
+                        laikas = VB.Right(VB.Left(VB.Right(matcha, 26), 16), 5)
                         '1
                         kom1 = Replace(VB.Left(matcha, InStr(matcha, " - ") - 1), "'", "")
                         Dim vard As String
@@ -83,7 +83,7 @@ Public Class next_games_frm
                         sqlCMD = New OleDbCommand(sqlString, cn)
                         sqlCMD.Parameters.AddWithValue("?", If(href, ""))
                         sqlCMD.Parameters.AddWithValue("?", Datblc)
-                        sqlCMD.Parameters.AddWithValue("?", tmimeto)
+                        sqlCMD.Parameters.AddWithValue("?", laikas)
                         sqlCMD.Parameters.AddWithValue("?", Trim(vard))
                         sqlCMD.Parameters.AddWithValue("?", Trim(kom2))
                         sqlCMD.Parameters.AddWithValue("?", koef1)
@@ -123,9 +123,9 @@ Public Class next_games_frm
         tekstas = "http://www.betexplorer.com/next/soccer/?year=" & Year(dd1) & "&month=" & Month(dd1) & "&day=" & DateAndTime.Day(dd1) & "&sortby=1"
         myWebClient.DownloadFile(tekstas, "C:\sport-analyzer\database.txt")
         ' These locals live outside the loop. A "league-title" line sets league for every
-        ' following match line until the next title line, and tmimeto and vard also carry over
+        ' following match line until the next title line, and laikas and vard also carry over
         ' between lines.
-        Dim Datblc, tmimeto, Kom1, kom2, league As String
+        Dim country, laikas, Kom1, kom2, league As String
         Dim koef1, koefx, koef2 As Double
         Dim dateText As String
         Dim vard As String
@@ -151,7 +151,7 @@ Public Class next_games_frm
                     End If
                     ' Only lines containing "first-" become rows.
                     If InStr(matcha, "first-") > 0 Then
-                        tmimeto = VB.Right(matcha.Split("<")(2), 5)
+                        laikas = VB.Right(matcha.Split("<")(2), 5)
                         Dim href As String
                         ' Removing "<a href=/" stores the path without its leading slash, unlike
                         ' next_games, which keeps it.
@@ -197,12 +197,12 @@ Public Class next_games_frm
                             ' The fourth "/" piece, title-cased with hyphens as spaces, becomes
                             ' the country. For example "south-korea" gives "South Korea". The
                             ' replacements below then adjust only the listed patterns.
-                            Datblc = StrConv(Replace(nnn(3), "-", " "), VbStrConv.ProperCase)
-                            Datblc = Replace(Datblc, "1St", "1st")
-                            Datblc = Replace(Datblc, "2Nd", "2nd")
-                            Datblc = Replace(Datblc, "3Rd", "3rd")
-                            Datblc = Replace(Datblc, "C1 A", "C1/A")
-                            Datblc = Replace(Datblc, "C1 B", "C1/B")
+                            country = StrConv(Replace(nnn(3), "-", " "), VbStrConv.ProperCase)
+                            country = Replace(country, "1St", "1st")
+                            country = Replace(country, "2Nd", "2nd")
+                            country = Replace(country, "3Rd", "3rd")
+                            country = Replace(country, "C1 A", "C1/A")
+                            country = Replace(country, "C1 B", "C1/B")
                             ' Only "&amp;" is decoded. Other HTML entities are stored as they
                             ' appear.
                             vard = Replace(vard, "&amp;", "&")
@@ -215,19 +215,18 @@ Public Class next_games_frm
                             If InStr(kom2, """") > 0 Then
                                 kom2 = kom2.Split("""")(0)
                             End If
-                            ' Here country receives Datblc and league receives the last title line
-                            ' seen.
+                            ' league is the last title line seen.
                             Dim sqlString As String = "INSERT INTO next_games (http, dat, tim, kom1, kom2, koef1, koefx, koef2, country, league) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
                             sqlCMD = New OleDbCommand(sqlString, cn)
                             sqlCMD.Parameters.AddWithValue("?", If(href, ""))
                             sqlCMD.Parameters.AddWithValue("?", dateText)
-                            sqlCMD.Parameters.AddWithValue("?", tmimeto)
+                            sqlCMD.Parameters.AddWithValue("?", laikas)
                             sqlCMD.Parameters.AddWithValue("?", Trim(vard))
                             sqlCMD.Parameters.AddWithValue("?", Trim(kom2))
                             sqlCMD.Parameters.AddWithValue("?", koef1)
                             sqlCMD.Parameters.AddWithValue("?", koefx)
                             sqlCMD.Parameters.AddWithValue("?", koef2)
-                            sqlCMD.Parameters.AddWithValue("?", If(Datblc, ""))
+                            sqlCMD.Parameters.AddWithValue("?", If(country, ""))
                             sqlCMD.Parameters.AddWithValue("?", If(league, ""))
                             sqlCMD.ExecuteNonQuery()
                         End If
